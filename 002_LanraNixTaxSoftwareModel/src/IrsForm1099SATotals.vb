@@ -1,0 +1,11 @@
+''' <summary>
+''' Holds one payer's totals; Entity Framework treats Id as the key.
+''' </summary>
+Public Class IrsForm1099SaTotals
+	Public Property Id As Long
+	Public Property P_NAME As String
+	Public Property FINISHED As Boolean
+	Public Property P_NAME2 As String
+	Public Property Location As String
+	Public Property FEDERALID As String
+End Class
