@@ -43,7 +43,7 @@ Public Class DbUpdate
                 ProgressBar1.Value = e.Value
             End Sub)
         If Me.InvokeRequired Then
-            ProgressBar1.Invoke(method, New Object() {e})
+            ProgressBar1.Invoke(method)
         Else
             method.Invoke()
         End If

@@ -11,7 +11,7 @@ Partial Friend Class MdiHost
     ''' 86400000 milliseconds is one day: 24 × 60 × 60 × 1000.
     ''' </summary>
     Dim interval As Object = CType(86400000, Object)
-    Private Shared path As String = ConstantString.UpdateScriptFilePath & ConstantString.UpdateScriptFileName
+    Private Shared updateScriptPath As String = Common.ConstantString.UpdateScriptFilePath & Common.ConstantString.UpdateScriptFileName
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Public Sub New()

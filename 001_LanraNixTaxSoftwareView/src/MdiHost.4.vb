@@ -193,7 +193,7 @@ Partial Friend Class MdiHost
             Exit Sub
         End If
         Try
-            Dim frm = Me.MdiChildren.FirstOrDefault(Function(f) f Is My.Forms.ManagePayersAndRecipients.GetType)
+            Dim frm = Me.MdiChildren.FirstOrDefault(Function(f) TypeOf f Is ManagePayersAndRecipients)
             If Not frm Is Nothing Then
                 frm.Show()
             Else

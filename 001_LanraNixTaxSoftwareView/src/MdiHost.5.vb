@@ -19,7 +19,7 @@ Partial Class MdiHost
         ' The menu action runs only when no MDI child has a name containing "datalist", with case
         ' ignored.
         If MdiChildren.Where(Function(child) child.Name.ToLower().Contains("datalist")).Select(Function(child) 1).Count() <= 0 Then
-            Dim meForm = MdiChildren.FirstOrDefault(Function(f) f Is TutorialOnScreen.GetType())
+            Dim meForm = MdiChildren.FirstOrDefault(Function(f) TypeOf f Is TutorialOnScreen)
 
             If meForm IsNot Nothing Then
                 meForm.Show()
@@ -127,7 +127,7 @@ Partial Class MdiHost
 
         CloseForms()
         If MdiChildren.Where(Function(child) child.Name.ToLower().Contains("datalist")).Select(Function(child) 1).Count() <= 0 Then
-            Dim meForm = MdiChildren.FirstOrDefault(Function(f) f Is TaxPrint.GetType())
+            Dim meForm = MdiChildren.FirstOrDefault(Function(f) TypeOf f Is TaxPrint)
             If meForm IsNot Nothing Then
                 meForm.Show()
             Else

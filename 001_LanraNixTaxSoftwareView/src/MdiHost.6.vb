@@ -105,19 +105,9 @@ Partial Friend Class MdiHost
     ''' Remove all files in Temp folder
     ''' </summary>
     Private Sub CleanUpTempFolder()
-        ' The Temp folder under the application directory must exist, or GetFiles throws. Files go
-        ' first, then each subfolder with its contents. Nothing is caught, so one locked file
-        ' stops the cleanup.
-        Dim tempFolderName As String = "Temp"
-        Dim tempFolderPath As String = My.Application.Info.DirectoryPath & "\" & tempFolderName
-        Dim info As New DirectoryInfo(tempFolderPath)
-        For Each file As FileInfo In info.GetFiles
-            file.Delete()
-        Next
-
-        For Each dir As DirectoryInfo In info.GetDirectories()
-            dir.Delete(True)
-        Next
+        ' The view model empties the Temp folder beside the program, creating it when missing.
+        ' Nothing is caught, so one locked file stops the cleanup.
+        CurrMdiHostVm.CleanUpTempFolder()
     End Sub
 
     ''' <summary>
@@ -460,6 +450,7 @@ Partial Friend Class MdiHost
         None
         Downloading
         Downloaded
+        NotUpdated = None
     End Enum
 
 #End Region

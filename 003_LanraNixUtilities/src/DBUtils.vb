@@ -41,7 +41,7 @@ Public Class DBUtils
 				' parameter object and stays there after the call.
 				If param IsNot Nothing Then
 					' Check for derived output value with no value assigned
-					If ((param.Direction = ParameterDirection.InputOutput) Or (param.Direction = ParameterDirection.Input)) And ((param.Value Is Nothing) Or String.IsNullOrWhiteSpace(param.Value)) Then
+					If ((param.Direction = ParameterDirection.InputOutput) Or (param.Direction = ParameterDirection.Input)) And ((param.Value Is Nothing) OrElse (TypeOf param.Value Is String AndAlso String.IsNullOrWhiteSpace(param.Value))) Then
 						param.Value = DBNull.Value
 					End If
 					command.Parameters.Add(param)
@@ -65,7 +65,7 @@ Public Class DBUtils
                    ' Input or InputOutput values become DBNull in the caller's parameter object.
                    If param IsNot Nothing Then
                        ' Check for derived output value with no value assigned
-                       If ((param.Direction = ParameterDirection.InputOutput) Or (param.Direction = ParameterDirection.Input)) And ((param.Value Is Nothing) Or String.IsNullOrWhiteSpace(param.Value)) Then
+                       If ((param.Direction = ParameterDirection.InputOutput) Or (param.Direction = ParameterDirection.Input)) And ((param.Value Is Nothing) OrElse (TypeOf param.Value Is String AndAlso String.IsNullOrWhiteSpace(param.Value))) Then
                            param.Value = DBNull.Value
                        End If
                        ' A SqlParameter can belong to only one collection at a time, which is why
@@ -480,6 +480,39 @@ Public Class DBUtils
        End Function
 
        ''' <summary>
+       ''' Creates the SQLite database named by the connection string's Data Source from the schema
+       ''' script when that file does not exist yet. |DataDirectory| stands for the AppDomain's
+       ''' DataDirectory, else the application base directory (as System.Data.SQLite reads it). A
+       ''' script that fails leaves no database file behind.
+       ''' </summary>
+       ''' <param name="connectionString">a valid connection string for a <see cref="SQLiteConnection"/></param>
+       ''' <param name="scriptPath">the schema and seed data script</param>
+       ''' <returns>True when the database was created</returns>
+       Public Shared Function CreateSQLiteDatabase(ByVal connectionString As String, ByVal scriptPath As String) As Boolean
+           Dim builder As New Common.DbConnectionStringBuilder()
+           builder.ConnectionString = connectionString
+           Dim fileName As String = builder("Data Source").ToString()
+           Const dataDirectoryToken As String = "|DataDirectory|"
+           If fileName.StartsWith(dataDirectoryToken, StringComparison.OrdinalIgnoreCase) Then
+               Dim dataDirectory As String = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
+               If String.IsNullOrEmpty(dataDirectory) Then dataDirectory = AppDomain.CurrentDomain.BaseDirectory
+               fileName = IO.Path.Combine(dataDirectory, fileName.Substring(dataDirectoryToken.Length).TrimStart("/"c, "\"c))
+           End If
+           If IO.File.Exists(fileName) Then Return False
+
+           Dim script As String = IO.File.ReadAllText(scriptPath)
+           IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.GetFullPath(fileName)))
+           Try
+               ExecuteSQLiteNonQuery(connectionString, script, Nothing)
+           Catch
+               SQLiteConnection.ClearAllPools()
+               IO.File.Delete(fileName)
+               Throw
+           End Try
+           Return True
+       End Function
+
+       ''' <summary>
        ''' execute a SqlCommand that returns a resultset against the database specified in the connection string.
        ''' </summary>
        ''' <param name="connectionString"></param>
@@ -567,7 +600,7 @@ Public Class DBUtils
                    sqlConnectionString = Regex.Replace(sqlConnectionString, "MULTIPLEACTIVERESULTSETS=TRUE", "MULTIPLEACTIVERESULTSETS=FALSE", RegexOptions.IgnoreCase)
                End If
                ' A new connection object is created for each attempt.
-               Dim connection As SqlConnection = New SqlConnection(sqlConnectionString)
+               Dim connection As New Microsoft.Data.SqlClient.SqlConnection(sqlConnectionString)
                Try
                    Dim serverConnection As Microsoft.SqlServer.Management.Common.ServerConnection = New Microsoft.SqlServer.Management.Common.ServerConnection(connection)
 

@@ -8,18 +8,8 @@ Partial Public Class QueryBuilder
     ''' it must already be SQL text that forms a valid format argument. Being Shared, one value
     ''' serves every query built here.
     ''' </summary>
-    Private Shared DecimalString As String
+    Private Shared DecimalString As String = "'%.2f'"
 
-    ''' <summary>
-    ''' Doubles each single quote so the value can sit inside a '...' SQL literal, e.g. O'Neil
-    ''' becomes O''Neil. Nothing is returned unchanged.
-    ''' </summary>
-    Private Shared Function EscapeSqlText(ByVal value As String) As String
-        If value Is Nothing Then
-            Return value
-        End If
-        Return value.Replace("'", "''")
-    End Function
 
     ''' <summary>
     ''' Returns at most one row per filer: wage totals (sw2) joined to coded-benefit totals
@@ -38,10 +28,8 @@ Partial Public Class QueryBuilder
         If statecode.Length = 2 Then
             sql += "'" & EscapeSqlText(statecode) & "' as StateCode, '" & EscapeSqlText(stateid) & "' as StateId, "
         End If
-        ' Each state or local total adds the slot 1 and slot 2 sums. SQL SUM skips NULLs but
-        ' returns NULL when every value is NULL, and NULL plus a number is NULL. So one all-empty
-        ' slot makes the whole total NULL. Under a state filter, a W-2 matched on one slot still
-        ' adds the other slot's amounts.
+        ' Each state or local total adds the slot 1 and slot 2 sums; an all-empty slot counts as
+        ' 0. Under a state filter, a W-2 matched on one slot still adds the other slot's amounts.
         sql += "SUM(w2.Wages) as SumWages, 
                 SUM(w2.FEDTX_WH) as SumFedIncomeTWH, 
                 SUM(w2.SS_WAGES) as SumSSWages, 
@@ -52,10 +40,10 @@ Partial Public Class QueryBuilder
                 SUM(w2.ALLOC_TIPS) as SumAllocatedTips, 
                 SUM(w2.DEP_BENF) as SumDependentCareBenefits, 
                 SUM(w2.NON_PLAN) as SumNonqualifiedPlans, 
-                SUM(w2.AmtStateIncome1) + SUM(w2.AmtStateIncome2) as SumStateIncome, 
-                SUM(w2.AmtStateWages1) + SUM(w2.AmtStateWages2) as SumStateWages, 
-                SUM(w2.AmtLocalWages1) + SUM(w2.AmtLocalWages2) as SumLocalWages, 
-                SUM(w2.AmtLocalIncome1) + SUM(w2.AmtLocalIncome2) as SumLocalincome     
+                IFNULL(SUM(w2.AmtStateIncome1),0) + IFNULL(SUM(w2.AmtStateIncome2),0) as SumStateIncome, 
+                IFNULL(SUM(w2.AmtStateWages1),0) + IFNULL(SUM(w2.AmtStateWages2),0) as SumStateWages, 
+                IFNULL(SUM(w2.AmtLocalWages1),0) + IFNULL(SUM(w2.AmtLocalWages2),0) as SumLocalWages, 
+                IFNULL(SUM(w2.AmtLocalIncome1),0) + IFNULL(SUM(w2.AmtLocalIncome2),0) as SumLocalincome     
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2PerRecipientPerFiler w2 on r.Id = w2.PERSID where f.Id = " & filerId
         ' This filter must match the one in the code subquery, so W2Num and the code totals cover

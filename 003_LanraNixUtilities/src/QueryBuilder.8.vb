@@ -45,8 +45,8 @@ Partial Public Class QueryBuilder
 
         ' The state and local totals add slot 1 and slot 2. Example: state tax sums of 300 and
         ' 50 give SumStateTaxReported = 350. Both slots are added even under a state filter,
-        ' so a statement matching the state in slot 1 also contributes its slot 2 amount. If
-        ' one slot is NULL on every row, its SUM is NULL, and so is the added total.
+        ' so a statement matching the state in slot 1 also contributes its slot 2 amount. A
+        ' slot that is NULL on every row counts as 0.
         query = query & "SUM(w2c.WagesReported) as SumWagesReported, 
                 SUM(w2c.FederalTaxReported) as SumFedTaxTWHReported, 
                 SUM(w2c.SSWagesReported) as SumSSWagesReported, 
@@ -57,10 +57,10 @@ Partial Public Class QueryBuilder
                 SUM(w2c.AllocatedTipsReported) as SumAllocatedTipsReported, 
                 SUM(w2c.DependentCareReported) as SumDependentCareBenefitsReported, 
                 SUM(w2c.NonqualifiedPlansReported) as SumNonqualifiedPlansReported, 
-                SUM(w2c.AmtStateTax1Reported) + SUM(w2c.AmtStateTax2Reported) as SumStateTaxReported, 
-                SUM(w2c.AmtStateWages1Reported) + SUM(w2c.AmtStateWages2Reported) as SumStateWagesReported, 
-                SUM(w2c.AmtLocalWages1Reported) + SUM(w2c.AmtLocalWages2Reported) as SumLocalWagesReported, 
-                SUM(w2c.AmtLocalTax1Reported) + SUM(w2c.AmtLocalTax2Reported) as SumLocalTaxReported,  
+                IFNULL(SUM(w2c.AmtStateTax1Reported),0) + IFNULL(SUM(w2c.AmtStateTax2Reported),0) as SumStateTaxReported, 
+                IFNULL(SUM(w2c.AmtStateWages1Reported),0) + IFNULL(SUM(w2c.AmtStateWages2Reported),0) as SumStateWagesReported, 
+                IFNULL(SUM(w2c.AmtLocalWages1Reported),0) + IFNULL(SUM(w2c.AmtLocalWages2Reported),0) as SumLocalWagesReported, 
+                IFNULL(SUM(w2c.AmtLocalTax1Reported),0) + IFNULL(SUM(w2c.AmtLocalTax2Reported),0) as SumLocalTaxReported,  
                 SUM(w2c.WagesCorrect) as SumWagesCorrect, 
                 SUM(w2c.FederalTaxCorrect) as SumFedTaxTWHCorrect, 
                 SUM(w2c.SSWagesCorrect) as SumSSWagesCorrect, 
@@ -71,10 +71,10 @@ Partial Public Class QueryBuilder
                 SUM(w2c.AllocatedTipsCorrect) as SumAllocatedTipsCorrect, 
                 SUM(w2c.DependentCareCorrect) as SumDependentCareBenefitsCorrect, 
                 SUM(w2c.NonqualifiedPlansCorrect) as SumNonqualifiedPlansCorrect, 
-                SUM(w2c.AmtStateTax1Correct) + SUM(w2c.AmtStateTax2Correct) as SumStateTaxCorrect, 
-                SUM(w2c.AmtStateWages1Correct) + SUM(w2c.AmtStateWages2Correct) as SumStateWagesCorrect, 
-                SUM(w2c.AmtLocalWages1Correct) + SUM(w2c.AmtLocalWages2Correct) as SumLocalWagesCorrect, 
-                SUM(w2c.AmtLocalTax1Correct) + SUM(w2c.AmtLocalTax2Correct) as SumLocalTaxCorrect  
+                IFNULL(SUM(w2c.AmtStateTax1Correct),0) + IFNULL(SUM(w2c.AmtStateTax2Correct),0) as SumStateTaxCorrect, 
+                IFNULL(SUM(w2c.AmtStateWages1Correct),0) + IFNULL(SUM(w2c.AmtStateWages2Correct),0) as SumStateWagesCorrect, 
+                IFNULL(SUM(w2c.AmtLocalWages1Correct),0) + IFNULL(SUM(w2c.AmtLocalWages2Correct),0) as SumLocalWagesCorrect, 
+                IFNULL(SUM(w2c.AmtLocalTax1Correct),0) + IFNULL(SUM(w2c.AmtLocalTax2Correct),0) as SumLocalTaxCorrect  
                 
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2CPerRecipientPerFiler w2c on r.Id = w2c.PERSID 

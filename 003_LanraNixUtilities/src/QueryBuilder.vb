@@ -135,9 +135,8 @@ Partial Public Class QueryBuilder
 	End Function
 
 	''' <summary>
-	''' Existing StateCode rows are discarded, not copied. Neither DROP uses IF EXISTS, so both
-	''' StateCode and sqlitestudio_temp_table must exist, or the batch stops at the failing
-	''' statement.
+	''' Existing StateCode rows are discarded, not copied. StateCode must exist; a
+	''' sqlitestudio_temp_table left behind by an earlier rebuild is dropped.
 	''' </summary>
 	Public Shared Function CreateNewStateIdTable() As String
 		Return "PRAGMA foreign_keys = 0;
@@ -148,109 +147,109 @@ Partial Public Class QueryBuilder
 					StateID   NCHAR (20) COLLATE NOCASE,
 					FilerID   INT,
 					Status   NCHAR (10) COLLATE NOCASE);
-				DROP TABLE sqlitestudio_temp_table;
+				DROP TABLE IF EXISTS sqlitestudio_temp_table;
 				PRAGMA foreign_keys = 1;"
 	End Function
 	''' <summary>
-	''' Fills each form's state ID columns from StateCode, matched on filer and state code, with two
-	''' passes for tables that hold two states. The EXISTS guard leaves a row untouched when nothing
+	''' Fills each form's state ID columns from StateCode, matched on the form's filer (through
+	''' Recipient) and state code, with two passes for tables that hold two states. The EXISTS guard leaves a row untouched when nothing
 	''' matches; without it, the subquery would overwrite the column with NULL. StateCode.StateCode
 	''' is the left operand and carries COLLATE NOCASE, so 'ca' matches 'CA'. If several StateCode
 	''' rows match, the subquery takes whichever one SQLite returns first.
 	''' </summary>
 	Public Shared Function UpdateTaxTableWithStateId() As String
-		Return "UPDATE IrsFormData1099b SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099b.RecipientIrsFormDataId 
+		Return "UPDATE IrsFormData1099b SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099b.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099b.State1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099b.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099b.State1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099b.RecipientId) AND StateCode.StateCode = IrsFormData1099b.State1);
  
-			  UPDATE IrsFormData1099b SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099b.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099b SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099b.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099b.State2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099b.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099b.State2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099b.RecipientId) AND StateCode.StateCode = IrsFormData1099b.State2);
 
 
-			  UPDATE IrsFormData1099Div SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099Div.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099Div SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Div.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099Div.State1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099Div.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099Div.State1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Div.RecipientId) AND StateCode.StateCode = IrsFormData1099Div.State1);
  
-			  UPDATE IrsFormData1099Div SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099Div.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099Div SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Div.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099Div.State2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099Div.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099Div.State2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Div.RecipientId) AND StateCode.StateCode = IrsFormData1099Div.State2);
 
 
-			  UPDATE IrsFormData1099G SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099G.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099G SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099G.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099G.State1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099G.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099G.State1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099G.RecipientId) AND StateCode.StateCode = IrsFormData1099G.State1);
  
-			  UPDATE IrsFormData1099G SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099G.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099G SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099G.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099G.State2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099G.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099G.State2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099G.RecipientId) AND StateCode.StateCode = IrsFormData1099G.State2);
 
 
-			  UPDATE IrsFormData1099INT SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099INT.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099INT SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099INT.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099INT.State1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099INT.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099INT.State1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099INT.RecipientId) AND StateCode.StateCode = IrsFormData1099INT.State1);
  
-			  UPDATE IrsFormData1099INT SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099INT.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099INT SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099INT.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099INT.State2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099INT.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099INT.State2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099INT.RecipientId) AND StateCode.StateCode = IrsFormData1099INT.State2);
 
 
-			  UPDATE IrsFormData1099Misc SET PayerStateCode01 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099Misc.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099Misc SET PayerStateCode01 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Misc.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099Misc.StateCode01)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099Misc.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099Misc.StateCode01);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Misc.RecipientId) AND StateCode.StateCode = IrsFormData1099Misc.StateCode01);
  
-			  UPDATE IrsFormData1099Misc SET PayerStateCode02 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099Misc.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099Misc SET PayerStateCode02 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Misc.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099Misc.StateCode02)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099Misc.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099Misc.StateCode02);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099Misc.RecipientId) AND StateCode.StateCode = IrsFormData1099Misc.StateCode02);
 
 
-			  UPDATE IrsFormData1099OID SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099OID.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099OID SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099OID.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099OID.State1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099OID.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099OID.State1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099OID.RecipientId) AND StateCode.StateCode = IrsFormData1099OID.State1);
  
-			  UPDATE IrsFormData1099OID SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099OID.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099OID SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099OID.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099OID.State2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099OID.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099OID.State2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099OID.RecipientId) AND StateCode.StateCode = IrsFormData1099OID.State2);
 
 
-			  UPDATE IrsFormData1099R SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099R.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099R SET StateIdNo1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099R.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099R.State1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099R.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099R.State1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099R.RecipientId) AND StateCode.StateCode = IrsFormData1099R.State1);
  
-			  UPDATE IrsFormData1099R SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormData1099R.RecipientIrsFormDataId 
+			  UPDATE IrsFormData1099R SET StateIdNo2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099R.RecipientId) 
 				AND StateCode.StateCode = IrsFormData1099R.State2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormData1099R.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormData1099R.State2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormData1099R.RecipientId) AND StateCode.StateCode = IrsFormData1099R.State2);
 
 			   
-			  UPDATE IrsFormDataW2 SET StateId1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormDataW2.RecipientIrsFormDataId 
+			  UPDATE IrsFormDataW2 SET StateId1 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormDataW2.RecipientId) 
 				AND StateCode.StateCode = IrsFormDataW2.StateCode1)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormDataW2.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormDataW2.StateCode1);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormDataW2.RecipientId) AND StateCode.StateCode = IrsFormDataW2.StateCode1);
  
-			  UPDATE IrsFormDataW2 SET StateId2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormDataW2.RecipientIrsFormDataId 
+			  UPDATE IrsFormDataW2 SET StateId2 = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormDataW2.RecipientId) 
 				AND StateCode.StateCode = IrsFormDataW2.StateCode2)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormDataW2.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormDataW2.StateCode2);
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormDataW2.RecipientId) AND StateCode.StateCode = IrsFormDataW2.StateCode2);
 
 
-			  UPDATE IrsFormDataW2g SET StateId = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = IrsFormDataW2g.RecipientIrsFormDataId 
+			  UPDATE IrsFormDataW2g SET StateId = (SELECT StateCode.StateId FROM StateCode WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormDataW2g.RecipientId) 
 				AND StateCode.StateCode = IrsFormDataW2g.StateName)
 				WHERE EXISTS (SELECT * FROM StateCode
-					WHERE StateCode.FilerId = IrsFormDataW2g.RecipientIrsFormDataId AND StateCode.StateCode = IrsFormDataW2g.StateName);"
+					WHERE StateCode.FilerId = (SELECT Recipient.FilerId FROM Recipient WHERE Recipient.Id = IrsFormDataW2g.RecipientId) AND StateCode.StateCode = IrsFormDataW2g.StateName);"
 	End Function
 
 

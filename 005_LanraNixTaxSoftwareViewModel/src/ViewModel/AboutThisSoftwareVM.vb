@@ -1,0 +1,7 @@
+Namespace ViewModel
+
+    Public Class AboutThisSoftwareVM
+        Inherits _BaseVM
+    End Class
+
+End Namespace

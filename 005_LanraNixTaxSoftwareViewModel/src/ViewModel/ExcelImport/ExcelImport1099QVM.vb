@@ -1,0 +1,13 @@
+Namespace ViewModel
+
+    ''' <summary>
+    ''' Excel import of form 1099-Q.
+    ''' </summary>
+    Public Class ExcelImport1099QVM
+        Inherits _BaseExcelImport
+
+        Public Sub New(filer As FilerVm)
+            MyBase.New(filer)
+        End Sub
+    End Class
+End Namespace

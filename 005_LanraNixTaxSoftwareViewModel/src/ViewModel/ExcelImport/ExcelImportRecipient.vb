@@ -1,0 +1,13 @@
+Namespace ViewModel
+
+    ''' <summary>
+    ''' Excel import of the recipients list.
+    ''' </summary>
+    Public Class ExcelImportRecipient
+        Inherits _BaseExcelImport
+
+        Public Sub New(filer As FilerVm)
+            MyBase.New(filer)
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,13 @@
+Namespace ViewModel
+
+    ''' <summary>
+    ''' Excel import of form W-2.
+    ''' </summary>
+    Public Class ExcelImportW2Vm
+        Inherits _BaseExcelImport
+
+        Public Sub New(filer As FilerVm)
+            MyBase.New(filer)
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,112 @@
+' Stand-in for Microsoft ReportViewer's Microsoft.Reporting.WinForms.ReportViewer control (the package is not served here).
+Imports System.Drawing.Printing
+Imports System.IO
+
+''' <summary>Shows the first bound data source in a grid, titled from the report file name, and prints it.</summary>
+Public Class ReportViewer
+    Inherits UserControl
+
+    Private ReadOnly _grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False}
+    Private ReadOnly _title As New Label With {.Dock = DockStyle.Top, .Height = 24, .Font = New Font("Microsoft Sans Serif", 10.0!, FontStyle.Bold)}
+    Private WithEvents _document As New PrintDocument
+    Private _printRow As Integer
+
+    Private _localReport As New LocalReport
+
+    Public ReadOnly Property LocalReport As LocalReport
+        Get
+            Return _localReport
+        End Get
+    End Property
+
+    Public Property ProcessingMode As ProcessingMode = ProcessingMode.Local
+    Public Property ShowCredentialPrompts As Boolean = True
+    Public Property ShowDocumentMapButton As Boolean = True
+    Public Property ShowExportButton As Boolean = True
+    Public Property ShowFindControls As Boolean = True
+    Public Property ShowParameterPrompts As Boolean = True
+    Public Property ShowPromptAreaButton As Boolean = True
+
+    Public Sub New()
+        Dim tools As New ToolStrip
+        tools.Items.Add("Print", Nothing, Sub() Run(Sub() _document.Print()))
+        tools.Items.Add("Print Preview", Nothing, Sub() Run(Sub()
+                                                                Using preview As New PrintPreviewDialog With {.Document = _document}
+                                                                    preview.ShowDialog(Me)
+                                                                End Using
+                                                            End Sub))
+        Controls.Add(_grid)
+        Controls.Add(_title)
+        Controls.Add(tools)
+    End Sub
+
+    ''' <summary>Drops the data sources and report name and empties the grid.</summary>
+    Public Sub Reset()
+        _localReport = New LocalReport
+        ProcessingMode = ProcessingMode.Local
+        _grid.DataSource = Nothing
+        _title.Text = String.Empty
+    End Sub
+
+    ''' <summary>Binds the grid to the first data source with a value and sets the title from the report file name.</summary>
+    Public Sub RefreshReport()
+        Dim source = LocalReport.DataSources.FirstOrDefault(Function(d) d.Value IsNot Nothing)
+        _grid.DataSource = If(source Is Nothing, Nothing, source.Value)
+        If Not String.IsNullOrEmpty(LocalReport.ReportPath) Then
+            _title.Text = Path.GetFileNameWithoutExtension(LocalReport.ReportPath.Replace("\"c, "/"c))
+        ElseIf Not String.IsNullOrEmpty(LocalReport.ReportEmbeddedResource) Then
+            Dim name = Path.GetFileNameWithoutExtension(LocalReport.ReportEmbeddedResource)
+            _title.Text = name.Substring(name.LastIndexOf("."c) + 1)
+        Else
+            _title.Text = String.Empty
+        End If
+        _document.DocumentName = _title.Text
+    End Sub
+
+    Private Sub Run(action As Action)
+        Try
+            action()
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Sub Document_BeginPrint(sender As Object, e As PrintEventArgs) Handles _document.BeginPrint
+        _printRow = 0
+    End Sub
+
+    ''' <summary>Draws the title, the column headers and as many rows as fit, scaled to the page width.</summary>
+    Private Sub Document_PrintPage(sender As Object, e As PrintPageEventArgs) Handles _document.PrintPage
+        Dim g = e.Graphics
+        Dim bounds = e.MarginBounds
+        Dim columns = _grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        Dim rows = _grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+        Dim total = Math.Max(1, columns.Sum(Function(c) c.Width))
+        Dim scale = Math.Min(1.0F, bounds.Width / CSng(total))
+        Using font As New Font(_grid.Font.FontFamily, Math.Max(5.0F, 8.0F * scale)), bold As New Font(font, FontStyle.Bold), titleFont As New Font(_title.Font.FontFamily, 12.0F, FontStyle.Bold)
+            Dim y As Single = bounds.Top
+            g.DrawString(_title.Text, titleFont, Brushes.Black, bounds.Left, y)
+            y += titleFont.GetHeight(g) + 4
+            Dim lineHeight = bold.GetHeight(g) + 2
+            Dim format As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+            Dim x As Single = bounds.Left
+            For Each column In columns
+                g.DrawString(column.HeaderText, bold, Brushes.Black, New RectangleF(x, y, column.Width * scale, lineHeight), format)
+                x += column.Width * scale
+            Next
+            y += lineHeight
+            g.DrawLine(Pens.Black, bounds.Left, y, bounds.Left + total * scale, y)
+            Do While _printRow < rows.Count AndAlso y + lineHeight <= bounds.Bottom
+                x = bounds.Left
+                For Each column In columns
+                    g.DrawString(Convert.ToString(rows(_printRow).Cells(column.Index).FormattedValue), font, Brushes.Black, New RectangleF(x, y, column.Width * scale, lineHeight), format)
+                    x += column.Width * scale
+                Next
+                y += lineHeight
+                _printRow += 1
+            Loop
+        End Using
+        e.HasMorePages = _printRow < rows.Count
+        If Not e.HasMorePages Then _printRow = 0
+    End Sub
+End Class

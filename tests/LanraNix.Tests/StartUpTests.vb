@@ -1,0 +1,132 @@
+Imports System.Configuration
+Imports System.Data.SQLite
+Imports System.IO
+Imports System.Reflection
+Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
+Imports Assert = Xunit.Assert
+
+''' <summary>
+''' Start-up and exit of the program through the main window's view model: a fresh database made by
+''' the program, the edition of the Setting row, the registration gate and compaction on exit.
+''' </summary>
+Public Class StartUpTests
+
+    Private Const OwnKey As String = "QWER 1234 TYUI"
+
+    ''' <summary>
+    ''' A new empty DataDirectory: the program creates the database itself.
+    ''' </summary>
+    Private Shared Function NewDataDirectory() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "LanraNix.Tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        Return folder
+    End Function
+
+    Private Shared Function StartProgram() As MdiHostVM
+        NewDataDirectory()
+        Dim vm As New MdiHostVM
+        vm.UpdateDatabaseBeforeLaunch()
+        Return vm
+    End Function
+
+    Private Shared Sub AddOwnKey(key As String, group As String)
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
+            "INSERT INTO SoftwareProductKey (CodeNumber, PartnerName, PartnerSite, SoftwareTitle) VALUES (@Code, 'Test partner', 'localhost', @Group);",
+            {New SQLiteParameter("@Code", key), New SQLiteParameter("@Group", group)})
+    End Sub
+
+    <Fact>
+    Public Sub FreshDatabaseIsCreatedAtStartAndItsSettingsRead()
+        Dim vm = StartProgram()
+
+        Assert.True(File.Exists(TestDatabase.DataFile()))
+        Assert.Equal("LaserLink for 2018", vm.GetApplicationSettings())
+        Assert.Equal("LaserLink for 2018", _BaseVM.SoftwareTitle)
+        Assert.Equal(ApplicationPermissionEnum.LaserLink, vm.SoftwareVersion)
+        Assert.Equal("False", vm.CheckRegistration())
+        Assert.False(vm.CheckXLversion())
+        Assert.True(vm.CheckOptionToEfile())
+
+        ' A second start finds the database and runs the checks again without harm.
+        vm.UpdateDatabaseBeforeLaunch()
+        Assert.Equal("NoAction", New RolloverDataVM().CheckLastYearDataImport())
+    End Sub
+
+    <Theory>
+    <InlineData(1, "LaserLink for 2018", ApplicationPermissionEnum.eFileLsl)>
+    <InlineData(2, "TFP for 2018", ApplicationPermissionEnum.eFileTwoo)>
+    <InlineData(3, "2018 ACA Software by LanraNix", ApplicationPermissionEnum.ACA)>
+    Public Sub EditionComesFromTheSettingRow(softwareId As Integer, title As String, edition As ApplicationPermissionEnum)
+        StartProgram()
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;",
+            {New SQLiteParameter("@Id", softwareId), New SQLiteParameter("@Title", title)})
+
+        Dim vm As New MdiHostVM
+        Assert.Equal(title, vm.GetApplicationSettings())
+        Assert.Equal(edition, vm.SoftwareVersion)
+        Assert.Equal(title, New RegistrationVM().SoftwareName)
+    End Sub
+
+    <Fact>
+    Public Sub ProductKeyMustBeOneOfTheEditionsGroup()
+        StartProgram()
+        AddOwnKey(OwnKey, "LSL")
+        AddOwnKey("ZXCV 5678 BNMA", "TFP")
+        Dim registration As New RegistrationVM
+
+        Assert.True(registration.ValidateProductKey(OwnKey, "LSL"))
+        Assert.True(registration.ValidateProductKey("qwer1234tyui", "LSL"))
+        Assert.False(registration.ValidateProductKey("ZXCV 5678 BNMA", "LSL"))
+        Assert.False(registration.ValidateProductKey("AAAA BBBB CCCC", "LSL"))
+        Assert.False(registration.ValidateProductKey("", "LSL"))
+        Assert.False(registration.ValidateProductKey(OwnKey, ""))
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationGateOpensOnlyWithAStoredKeyAndRegistration()
+        Dim vm = StartProgram()
+        AddOwnKey(OwnKey, "LSL")
+        Dim registration As New RegistrationVM
+        Assert.False(registration.CheckProductKey())
+
+        registration.UpdateProductKey(OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
+        Assert.True(registration.CheckProductKey())
+        Assert.Equal("False", vm.CheckRegistration())
+
+        registration.HasRegistered()
+        Assert.Equal("True", vm.CheckRegistration())
+        Assert.Equal("localhost", DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetPreparer).Tables(0).Rows(0)("PartnerWebsite").ToString())
+
+        ' A key of another edition's group is refused at the next start.
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE SoftwareProductKey SET SoftwareTitle = 'ACA' WHERE CodeNumber = @Code;", {New SQLiteParameter("@Code", OwnKey)})
+        Assert.Equal("False", vm.CheckRegistration())
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithoutBackupCompactsTheDatabase()
+        Dim vm = StartProgram()
+        Dim cs = TestDatabase.ConnectionString
+        DBUtils.ExecuteSQLiteNonQuery(cs, "CREATE TABLE Filler (Text TEXT);", Nothing)
+        DBUtils.ExecuteSQLiteNonQuery(cs, "WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 2000) INSERT INTO Filler SELECT hex(randomblob(500)) FROM n;", Nothing)
+        DBUtils.ExecuteSQLiteNonQuery(cs, "DROP TABLE Filler;", Nothing)
+        Dim freePages = Function() CLng(DBUtils.ExecuteSQLiteDataset(cs, "PRAGMA freelist_count;").Tables(0).Rows(0)(0))
+        Assert.True(freePages() > 0)
+
+        vm.CompactDB()
+
+        Assert.Equal(0L, freePages())
+    End Sub
+
+    <Fact>
+    Public Sub BackupOnExitIsOneSharedFlag()
+        Dim host As New MdiHostVM
+        host.BExit = True
+        Assert.True(New BackupRestoreVm().BExit)
+        host.BExit = False
+        Assert.False(New BackupRestoreVm().BExit)
+    End Sub
+
+End Class
