@@ -70,6 +70,38 @@ Public Class StartUpTests
         Assert.Equal(title, New RegistrationVM().SoftwareName)
     End Sub
 
+    ''' <summary>
+    ''' The main window, loaded behind a key and registration of the test's own, shows the Tax
+    ''' Forms menu of each edition: LaserLink every form, TFP and ACA their own.
+    ''' </summary>
+    <Fact>
+    Public Sub MainWindowShowsTheMenusOfTheEdition()
+        StartProgram()
+        AddOwnKey(OwnKey, "LSL")
+        Dim registration As New RegistrationVM
+        registration.UpdateProductKey(OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
+        registration.HasRegistered()
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Preparer SET OptionToEfile = 'Denied';", Nothing)
+
+        Dim editions = {(1, "LaserLink for 2018", "1099-PATR", ""),
+                        (2, "TFP for 2018", "1096", "1099-PATR"),
+                        (3, "2018 ACA Software by LanraNix", "1095-B", "1098")}
+        For Each edition In editions
+            DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;",
+                {New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2)})
+            Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
+            host.Show()
+            Dim menu = host.mnuTaxForm.DropDownItems.Cast(Of ToolStripItem)()
+            Assert.Equal(edition.Item2, host.Text)
+            Assert.True(menu.Single(Function(item) item.Text = edition.Item3).Available)
+            Assert.False(menu.Any(Function(item) item.Text = edition.Item4 AndAlso item.Available))
+            Assert.Equal(edition.Item1 = 3, host.FTECalculator.Available)
+            Assert.True(host.mnuTaxForm.Enabled)
+            host.Dispose()
+            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+        Next
+    End Sub
+
     <Fact>
     Public Sub ProductKeyMustBeOneOfTheEditionsGroup()
         StartProgram()
