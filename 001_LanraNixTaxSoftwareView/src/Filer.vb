@@ -87,7 +87,7 @@ Partial Friend Class Filer
         Dim ds = DBUtils.ExecuteSQLiteDataset(connString, QueryBuilder.GetCountryCode)
         ' The ACA country list replaces the general one when the host runs as AcaConsumer or the
         ' form type is an ACA one. The general query above still runs first.
-        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACARecipient") Then
+        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACA") Then
             connString = ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString()
             ds = DBUtils.ExecuteSQLiteDataset(connString, QueryBuilder.GetACACountryCode)
         End If
@@ -134,7 +134,7 @@ Partial Friend Class Filer
             optSSN.Checked = True
         End If
 
-        If GetFormType = "ACARecipient" Then
+        If GetFormType = "ACA" Then
             optEIN.Visible = False
             optSSN.Checked = True
         End If
@@ -255,7 +255,7 @@ Partial Friend Class Filer
 
             Dim dataT = cboCountry.DataSource
             If Not cboCountry.DataSource Is Nothing Then
-                If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACARecipient") Then
+                If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACA") Then
                     Dim param1(1) As System.Data.SQLite.SQLiteParameter
                     ' The lookup translates the stored country code into a list Code. When nothing
                     ' matches, the selection is cleared and the raw stored code is shown as text.
@@ -447,7 +447,9 @@ Partial Friend Class Filer
         CopyViewToVm()
         If _entityType = EntityTypeEnum.Filer Then
             Dim rafValidator = New RecipientAndFilerValidator()
-            changes = rafValidator.PayerValid(_vm, GetFormType)
+            For Each message In rafValidator.PayerValid(_vm, GetFormType)
+                If Not changes.ContainsKey(message.Key) Then changes.Add(message.Key, message.Value)
+            Next
         End If
         If _entityType = EntityTypeEnum.Recipient Then
             Dim W298TFormCount As DataSet
@@ -458,7 +460,7 @@ Partial Friend Class Filer
 
             ' These notes apply only to a recipient whose row count from GetW298TFormByRecipient
             ' is above zero. Any note shown stops the save.
-            If (W298TFormCount.Tables(0).Rows.Count > 0) And (Integer.Parse(W298TFormCount.Tables(0).Rows(0).Item("W298tcount").ToString()) > 0) Then
+            If (W298TFormCount.Tables(0).Rows.Count > 0) AndAlso (Integer.Parse(W298TFormCount.Tables(0).Rows(0).Item("W298tcount").ToString()) > 0) Then
                 If Me.GetFormType = "w2" Or Me.GetFormType = "w2c" Or Me.GetFormType = "ACA" Then
                     If (_vm.TaxId.StartsWith("9") Or _vm.TaxId.StartsWith("000") Or _vm.TaxId.StartsWith("666") Or _vm.TaxId.EndsWith("00-0000")) Then
                         changes.Add("Validation tax id is ssn|rstate", "NOTE: Changing from using an SSN starts with 9/666/000 may impact forms that may have already been created for this user. Some forms cannot be filed using a recipient with an invalid SSN.")
@@ -468,7 +470,7 @@ Partial Friend Class Filer
                     changes.Add("Validation tax is ssn|rstate", "NOTE: Changing from using an SSN to an EIN may impact forms that may have already been created for this user. Some forms cannot be filed using a recipient with an EIN.")
                 End If
                 If String.IsNullOrEmpty(_vm.EntityName2) = False Then
-                    changes.Add("Validation Tax Id invalid|rfin", "NOTE: Changing from adding Alternate Name may impact forms that may have already been created for this user. Some forms cannot be filed using a recipient with an Alternate Name.")
+                    changes.Add("Validation alternate name|rname2", "NOTE: Changing from adding Alternate Name may impact forms that may have already been created for this user. Some forms cannot be filed using a recipient with an Alternate Name.")
                 End If
 
                 If changes.Count > 0 Then
@@ -485,7 +487,9 @@ Partial Friend Class Filer
             End If
             If Me.GetFormType = "w2" Or Me.GetFormType = "w2c" Or Me.GetFormType = "ACA" Then
                 Dim rafValidator = New RecipientAndFilerValidator()
-                changes = rafValidator.RecipientValid(_vm, GetFormType)
+                For Each message In rafValidator.RecipientValid(_vm, GetFormType)
+                    If Not changes.ContainsKey(message.Key) Then changes.Add(message.Key, message.Value)
+                Next
             End If
         End If
         If changes.Count > 0 Then
@@ -585,6 +589,7 @@ Partial Friend Class Filer
             Case Else
                 cancelClosing = False
         End Select
+        eventArgs.Cancel = cancelClosing
     End Sub
     ''' <summary>
     ''' Kind of Employer applies only to EIN payers; with SSN checked, any selection is cleared and
@@ -882,7 +887,7 @@ Partial Friend Class Filer
         ' For the United States, only digits, Backspace and "." are accepted. Once five characters
         ' are present, a dash is added before the next one, so "12345" followed by 6 becomes
         ' "12345-6".
-        If _entityType = EntityTypeEnum.FW2Recipient OrElse cboCountry.Text.ToUpper() = "UNITED STATES" Then
+        If GetFormType = "w2" OrElse cboCountry.Text.ToUpper() = "UNITED STATES" Then
             If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back AndAlso e.KeyChar <> "." Then
                 ' If Not decimal, Not number And not Backspace
                 e.Handled = True
@@ -934,7 +939,7 @@ Partial Friend Class Filer
     Private Sub cboCountry_SelectedIndexChanged(sender As Object, e As EventArgs)
         Dim GetCountriesList As DataSet
         Dim param1(1) As System.Data.SQLite.SQLiteParameter
-        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACARecipient") Then
+        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACA") Then
             If _entityType = EntityTypeEnum.Filer Then
                 If GetIfMsgbox = 0 Then
                     param1(1) = New System.Data.SQLite.SQLiteParameter("@CountryCode", CType(cboCountry.SelectedValue.ToString(), String))
@@ -954,7 +959,7 @@ Partial Friend Class Filer
     ''' the first item and then clearing the value and text.
     ''' </summary>
     Private Sub cboStateOrProvince_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboStateOrProvince.SelectedIndexChanged
-        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACARecipient") Then
+        If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACA") Then
             If cboStateOrProvince.SelectedValue IsNot Nothing Then
                 If cboStateOrProvince.SelectedValue.ToString() = "AS" Or cboStateOrProvince.SelectedValue.ToString() = "GU" Or cboStateOrProvince.SelectedValue.ToString() = "MP" Or cboStateOrProvince.SelectedValue.ToString() = "PR" Or cboStateOrProvince.SelectedValue.ToString() = "VI" Then
                     MsgBox("ACA Forms cannot be filed with these states: AS, GU, MP, PR and VI.", MsgBoxStyle.Information, "Payer Data")

@@ -43,7 +43,8 @@ Partial Public Class FilerUC
       ' Doubling single quotes keeps a country code that contains an apostrophe inside the SQL
       ' string literal, e.g. O'X becomes 'O''X'.
       Dim CountryCodeQueryString As String = "Select Name FROM lkupCountry WHERE Code = '" & Replace(CountryCodeString, "'", "''") & "'"
-      CountryString = CurrentMdiHostVm.GetDetails(CountryCodeQueryString).Rows(0).Item("Name").ToString
+      Dim dtCountry = CurrentMdiHostVm.GetDetails(CountryCodeQueryString)
+      CountryString = If(dtCountry.Rows.Count > 0, dtCountry.Rows(0).Item("Name").ToString, String.Empty)
       lblCityStateZip.Text = lvm.EntityAddress.CityProvincePostal & ", " & CountryString
       'CityProvincePostal would return ", , , " if there is no City, State, and Postal Code
       If lblCityStateZip.Text.Contains(", , ,") Then
@@ -210,7 +211,7 @@ Partial Public Class FilerUC
                               Where searchText = String.Empty _
                                 OrElse
                   r.TaxIdAndEntityName.ToLower().Contains(searchText.ToLower()) _
-                  Or r.AvailableCompanyName.ToLower().Contains(searchText.ToLower())
+                  OrElse r.AvailableCompanyName.ToLower().Contains(searchText.ToLower())
                               Select r).ToList
   End Sub
 

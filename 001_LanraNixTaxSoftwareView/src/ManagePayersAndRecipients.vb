@@ -86,9 +86,9 @@ Friend Class ManagePayersAndRecipients
         f.lbPhone.Font = New System.Drawing.Font(f.lbPhone.Font, FontStyle.Bold)
         f.ShowDialog()
 
-        ' After the dialog closes, no row stays selected. The details pane gets an empty FilerVm
-        ' with the recipient actions disabled until a filer is clicked again.
-        CopyVmToView()
+        ' After the dialog closes, the list is reloaded and no row stays selected. The details pane
+        ' gets an empty FilerVm with the recipient actions disabled until a filer is clicked again.
+        rebind()
         If (dgvFiler.Rows.Count > 0) Then
             dgvFiler.Rows(0).Selected = False
         End If
@@ -221,14 +221,13 @@ Friend Class ManagePayersAndRecipients
     Private Sub dgvFiler_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFiler.CellClick
         Try
 
-            ' Any failure here, such as no selected cell or a value that is not an integer, is
-            ' shown in a message box and leaves the details pane unchanged.
-            Dim sCurrentEin As String = dgvFiler.SelectedCells(0).Value.ToString()
+            ' A header click does nothing; any failure here is shown in a message box and leaves the
+            ' details pane unchanged.
+            If e.RowIndex < 0 Then Exit Sub
+            Dim sCurrentEin As String = dgvFiler.Rows(e.RowIndex).Cells("colFilerId").Value.ToString()
             Dim vm As New FilerVm()
 
             Me.Cursor = Cursors.WaitCursor
-            ' The first selected cell's value is read as the filer Id; the hidden Id column is the
-            ' first one added to the grid.
             vm.GetPayerRecipientData(CInt(sCurrentEin))
             Me.Cursor = Cursors.Default
 

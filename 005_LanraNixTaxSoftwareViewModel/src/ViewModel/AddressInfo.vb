@@ -35,4 +35,16 @@ Namespace ViewModel
             End Get
         End Property
     End Class
+
+    ''' <summary>
+    ''' One lkupStateOrProvince row, an item of MdiHostVM.ListOfStatesOrProvinces.
+    ''' </summary>
+    Public Class StateOrProvinceInfo
+        Public Property CountryCode As String
+        ''' <summary>
+        ''' lkupStateOrProvince.StateOrProvinceCode.
+        ''' </summary>
+        Public Property Code As String
+        Public Property Name As String
+    End Class
 End Namespace

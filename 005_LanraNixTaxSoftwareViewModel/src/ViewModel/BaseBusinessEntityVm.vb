@@ -1,3 +1,4 @@
+Imports System.Data.SQLite
 Imports LanraNix.Utilities
 
 Namespace ViewModel
@@ -6,6 +7,7 @@ Namespace ViewModel
     ''' One BusinessEntity row with its Filer or Recipient row; the base of FilerVm and RecipientVM.
     ''' </summary>
     Public MustInherit Class BaseBusinessEntityVm
+        Inherits _BaseVM
         ''' <summary>
         ''' Filer.Id or Recipient.Id (not the BusinessEntity id); 0 for a new record.
         ''' </summary>
@@ -49,5 +51,43 @@ Namespace ViewModel
         Public MustOverride Function Update() As Dictionary(Of String, String)
 
         Public MustOverride Sub Delete()
+
+        ''' <summary>
+        ''' Reads the BusinessEntity columns shared by payers and recipients; the TIN is decrypted.
+        ''' </summary>
+        Protected Sub LoadEntity(row As DataRow)
+            TaxId = DataEncryption.Decrypt(row("TaxId").ToString())
+            IsTaxIdSsn = IsTrue(row("IsTaxIdSSN"))
+            OfficeLocationCode = row("CompOfficeCode").ToString()
+            EntityName1 = row("EntityName1").ToString()
+            EntityName2 = row("EntityName2").ToString()
+            EntityAddress = New AddressInfo() With {
+                .AddressLine1 = row("AddressStreetLine1").ToString(),
+                .AddressLine2 = row("AddressStreetLine2").ToString(),
+                .City = row("AddressCity").ToString(),
+                .StateOrProvince = row("AddressStateOrProvince").ToString(),
+                .PostalCode = row("AddressPostalCode").ToString(),
+                .CountryCode = row("AddressCountryCode").ToString()}
+            Phone = New PhoneNumberVM() With {.Number = row("Phone").ToString()}
+        End Sub
+
+        ''' <summary>
+        ''' The parameters of the shared BusinessEntity columns (not @Id); the TIN is encrypted.
+        ''' </summary>
+        Protected Function EntityParameters() As List(Of SQLiteParameter)
+            Return New List(Of SQLiteParameter) From {
+                New SQLiteParameter("@EntityName1", EntityName1),
+                New SQLiteParameter("@EntityName2", EntityName2),
+                New SQLiteParameter("@TaxId", DataEncryption.Encrypt(TaxId)),
+                New SQLiteParameter("@IsTaxIdSSN", IsTaxIdSsn),
+                New SQLiteParameter("@CompOfficeCode", OfficeLocationCode),
+                New SQLiteParameter("@AddressStreetLine1", EntityAddress.AddressLine1),
+                New SQLiteParameter("@AddressStreetLine2", EntityAddress.AddressLine2),
+                New SQLiteParameter("@AddressCity", EntityAddress.City),
+                New SQLiteParameter("@AddressStateOrProvince", EntityAddress.StateOrProvince),
+                New SQLiteParameter("@AddressPostalCode", EntityAddress.PostalCode),
+                New SQLiteParameter("@AddressCountryCode", EntityAddress.CountryCode),
+                New SQLiteParameter("@Phone", Phone.Number)}
+        End Function
     End Class
 End Namespace

@@ -1,5 +1,7 @@
 Imports System.ComponentModel
+Imports System.Data.SQLite
 Imports System.Windows.Forms
+Imports LanraNix.Utilities
 
 Namespace ViewModel
 
@@ -54,30 +56,100 @@ Namespace ViewModel
         ''' (Re)loads this payer and its recipients.
         ''' </summary>
         Public Sub GetPayerRecipientData(filerId As Integer)
-            Throw New NotImplementedException("Payers: show a payer's details and its recipients")
+            GetData(filerId)
         End Sub
 
         ''' <summary>
-        ''' Reloads this payer; Nothing when it no longer exists.
+        ''' Reloads this payer and its recipients; Nothing when it no longer exists.
         ''' </summary>
         Public Function GetData(filerId As Integer) As FilerVm
-            Throw New NotImplementedException("Payers: show a payer's details and its recipients")
+            Dim dt = GetTable(QueryBuilder.GetPayerById(), {New SQLiteParameter("@FilerId", filerId)})
+            If dt.Rows.Count = 0 Then Return Nothing
+            LoadPayer(dt.Rows(0))
+            Recipients = New BindingList(Of RecipientVM)()
+            For Each row As DataRow In GetTable(QueryBuilder.GetRecipientsOfPayer(), {New SQLiteParameter("@FilerId", filerId)}).Rows
+                Recipients.Add(New RecipientVM(Me, row))
+            Next
+            Return Me
         End Function
+
+        ''' <summary>
+        ''' A payer from a row of QueryBuilder.GetPayers, without its recipients.
+        ''' </summary>
+        Friend Sub New(row As DataRow)
+            LoadPayer(row)
+        End Sub
+
+        Private Sub LoadPayer(row As DataRow)
+            Id = CInt(row("FilerRowId"))
+            LoadEntity(row)
+            ContactPerson = row("CompContactName").ToString()
+            ContactEmail = row("CompContactEmail").ToString()
+            Fax = row("Fax").ToString()
+            KindOfPayer = row("CompKindOfPayer").ToString()
+            KindOfEmployer = row("CompKindOfEmployer").ToString()
+            LocationAndName = (OfficeLocationCode & " " & EntityName1).Trim()
+        End Sub
 
         Public Overrides Function Update() As Dictionary(Of String, String)
-            Throw New NotImplementedException("Payers: add or edit a payer")
+            Dim parameters = EntityParameters()
+            parameters.AddRange({New SQLiteParameter("@Fax", Fax),
+                                 New SQLiteParameter("@CompContactName", ContactPerson),
+                                 New SQLiteParameter("@CompContactEmail", ContactEmail),
+                                 New SQLiteParameter("@CompKindOfPayer", KindOfPayer),
+                                 New SQLiteParameter("@CompKindOfEmployer", KindOfEmployer)})
+            If Id = 0 Then
+                Id = CInt(GetTable(QueryBuilder.InsertPayer(), parameters.ToArray()).Rows(0)("Id"))
+            Else
+                parameters.Add(New SQLiteParameter("@Id", Id))
+                Execute(QueryBuilder.UpdatePayer(), parameters.ToArray())
+            End If
+            LocationAndName = (OfficeLocationCode & " " & EntityName1).Trim()
+            Return New Dictionary(Of String, String)()
         End Function
 
+        ''' <summary>
+        ''' Deletes the payer with its recipients and all their forms, its state IDs and payer-level forms.
+        ''' </summary>
         Public Overrides Sub Delete()
-            Throw New NotImplementedException("Payers: delete a payer")
+            Execute(String.Join(vbCrLf, QueryBuilder.DeleteAllFormsByFiler(), QueryBuilder.DeleteRecipientNotesOfFiler(),
+                                QueryBuilder.UpdateRecipientEntity(), QueryBuilder.DeletePayer()),
+                    {New SQLiteParameter("@FilerId", Id)})
+            Recipients = New BindingList(Of RecipientVM)()
         End Sub
 
+        ''' <summary>
+        ''' Type-ahead: selects the first item starting with the typed text and highlights the rest.
+        ''' </summary>
         Public Sub AutoCompleteCombo_KeyUp(cbo As ComboBox, e As KeyEventArgs)
-            Throw New NotImplementedException("Payers: add or edit a payer")
+            Select Case e.KeyCode
+                Case Keys.Back, Keys.Delete, Keys.Left, Keys.Right, Keys.Up, Keys.Down, Keys.Home, Keys.End,
+                     Keys.PageUp, Keys.PageDown, Keys.Tab, Keys.Enter, Keys.Escape, Keys.ShiftKey, Keys.ControlKey, Keys.Menu
+                    Return
+            End Select
+            Dim typed = cbo.Text
+            If typed = String.Empty Then Return
+            Dim index = cbo.FindString(typed)
+            If index >= 0 Then
+                cbo.SelectedIndex = index
+                cbo.SelectionStart = typed.Length
+                cbo.SelectionLength = cbo.Text.Length - typed.Length
+            End If
         End Sub
 
+        ''' <summary>
+        ''' Selects the item matching the text (exactly, else by its start); clears the combo otherwise.
+        ''' </summary>
         Public Sub AutoCompleteCombo_Leave(cbo As ComboBox)
-            Throw New NotImplementedException("Payers: add or edit a payer")
+            If cbo.Text = String.Empty Then Return
+            Dim index = cbo.FindStringExact(cbo.Text)
+            If index < 0 Then index = cbo.FindString(cbo.Text)
+            If index >= 0 Then
+                cbo.SelectedIndex = index
+            Else
+                cbo.SelectedIndex = -1
+                cbo.Text = String.Empty
+            End If
         End Sub
     End Class
 End Namespace

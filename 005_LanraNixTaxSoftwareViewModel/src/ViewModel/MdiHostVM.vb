@@ -338,7 +338,8 @@ Namespace ViewModel
         ''' </summary>
         Public ReadOnly Property ListOfStatesOrProvinces As IEnumerable(Of Object)
             Get
-                Throw New NotImplementedException("payers: list of states and provinces")
+                Return GetTable(QueryBuilder.GetStatesOrProvinces(), Nothing).Rows.Cast(Of DataRow)().
+                    Select(Function(r) New StateOrProvinceInfo With {.CountryCode = r("CountryCode").ToString(), .Code = r("Code").ToString(), .Name = r("Name").ToString()}).ToList()
             End Get
         End Property
 

@@ -1,9 +1,13 @@
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
+
 Namespace ViewModel
 
     ''' <summary>
     ''' The state IDs of a payer (table StateCode).
     ''' </summary>
     Public Class StateCodeVM
+        Inherits _BaseVM
         ''' <summary>
         ''' The payer's Filer.Id (spelled with a lower-case L, as the callers use it).
         ''' </summary>
@@ -19,30 +23,34 @@ Namespace ViewModel
         ''' Columns Id, StateCode, StateID, FilerID of the payer's rows.
         ''' </summary>
         Public Function GetStateCode() As DataTable
-            Throw New NotImplementedException("Payers: payer state IDs")
+            Return GetTable(QueryBuilder.GetStateCodesOfFiler(), {New SQLiteParameter("@FilerId", Filerld)})
         End Function
 
         ''' <summary>
         ''' The payer's row for a state (column StateID); an empty table when there is none.
         ''' </summary>
         Public Function GetStateByStateCode(stateCode As String, filerId As Integer) As DataTable
-            Throw New NotImplementedException("Payers: payer state IDs")
+            Return GetTable(QueryBuilder.GetStateByStateCode(), {New SQLiteParameter("@StateCode", stateCode), New SQLiteParameter("@FilerId", filerId)})
         End Function
 
         Public Sub SaveStateCode()
-            Throw New NotImplementedException("Payers: payer state IDs")
+            Execute(QueryBuilder.InsertStateCode(), StateParameters())
         End Sub
 
         Public Sub UpdateStateCode()
-            Throw New NotImplementedException("Payers: payer state IDs")
+            Execute(QueryBuilder.UpdateStateCode(), StateParameters())
         End Sub
 
         Public Sub UpdateStateIdTaxForms()
-            Throw New NotImplementedException("Payers: payer state IDs")
+            Execute(QueryBuilder.UpdateTaxTableWithStateId(), Nothing)
         End Sub
 
         Public Sub Delete()
-            Throw New NotImplementedException("Payers: payer state IDs")
+            Execute(QueryBuilder.DeleteStateCode(), {New SQLiteParameter("@SId", SId)})
         End Sub
+
+        Private Function StateParameters() As SQLiteParameter()
+            Return {New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateID", StateID), New SQLiteParameter("@FilerId", Filerld)}
+        End Function
     End Class
 End Namespace
