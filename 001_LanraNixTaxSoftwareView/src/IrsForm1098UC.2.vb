@@ -84,9 +84,8 @@ Partial Public Class IrsForm1098UC
     End Function
 
     ''' <summary>
-    ''' True for a zero or positive amount, False for empty text or a negative amount. Commas are
-    ''' stripped only for the zero check. Val stops at the first comma, so "1,000" reads as 1, which
-    ''' still passes the sign test.
+    ''' True for a zero or negative amount, False for empty text or a positive amount (as the 1099-MISC
+    ''' copy). Commas are stripped only for the zero check.
     ''' </summary>
     Public Function CheckAmtZero(Num As String) As Boolean
         If String.IsNullOrEmpty(Num) Then
@@ -95,7 +94,7 @@ Partial Public Class IrsForm1098UC
         Or (ValidationList.FormatNumber(Num.Trim().Replace(",", System.String.Empty), True).ToString() = "0.00") Then
             Return True
         Else
-            Return Val(Num) > 0
+            Return Val(Num) <= 0
         End If
 
     End Function

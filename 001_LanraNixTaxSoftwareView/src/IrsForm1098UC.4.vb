@@ -92,8 +92,8 @@ Partial Public Class IrsForm1098UC
             ' SaveData runs after the dialog closes, whatever the dialog returned. An empty error
             ' list means success.
             Inputx.checkSave = "return"
-            Dim ErrorData As List(Of String) = Inputx.SaveData()
-            If ErrorData.Count = 0 Then ' no error exists
+            Dim ErrorData As Dictionary(Of String, String) = Inputx.SaveData()
+            If ErrorData IsNot Nothing AndAlso ErrorData.Count = 0 Then ' no error exists
                 ParentForm.CollectingRecipients()
                 If ParentForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     ParentForm.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True

@@ -51,6 +51,7 @@ Partial Public Class IrsForm1099RUC
     Private _CurrMdiHostVM As MdiHostVM
     Private _CurrentRecipientVM As RecipientVM
     Private changeCode As Integer
+    Private mintCount As Integer
     Private BBEVM As BaseBusinessEntityVm
     Private ReadyFillNum As Integer
     Private FillNum As Integer

@@ -22,6 +22,7 @@ Partial Public Class IrsForm1099miscUC
   Dim selectFiler As FilerVm
   Dim _CurrMdiHostVM As MdiHostVM
   Dim _CurrentRecipientVM As RecipientVM
+  Dim mintCount As Integer
   ''' <summary>
   ''' Each of these fields holds its type's default until assigned. The object fields start as
   ''' Nothing, and the Integer fields start at 0.

@@ -369,7 +369,7 @@ Partial Friend Class MdiHost
 
             ' Only one DataList is looked for. If it already shows the chosen form, it is just
             ' focused.
-            currDataList = CType(MdiChildren.FirstOrDefault(Function(f) f.GetType Is My.Forms.DataList.GetType), DataList)
+            currDataList = CType(MdiChildren.FirstOrDefault(Function(f) f.GetType Is GetType(DataList)), DataList)
 
             ' this next code is happening when the tax form is already open.
             If currDataList IsNot Nothing Then
@@ -378,6 +378,9 @@ Partial Friend Class MdiHost
                     Exit Sub
                 Else
                     RemoveOwnedForm(currDataList)
+                    currDataList.Close()
+                    If Not currDataList.IsDisposed Then Exit Sub
+                    currDataList = Nothing
                 End If
             End If
             If currDataList Is Nothing Then

@@ -1,0 +1,170 @@
+Imports System.Data.SQLite
+Imports System.Reflection
+Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.TaxSoftware.View
+Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
+Imports Assert = Xunit.Assert
+
+''' <summary>
+''' Tax-form entry: the 1098 control with its view model and validator, the DataList lists and the
+''' 1096 summary.
+''' </summary>
+Public Class FormEntryTests
+
+    Private _filerId As Integer
+    Private _recipient1 As Integer
+    Private _recipient2 As Integer
+
+    ''' <summary>
+    ''' A fresh database with one payer and two recipients (the second without a TIN when asked).
+    ''' </summary>
+    Private Sub NewDatabase(Optional secondWithoutTin As Boolean = False)
+        TestDatabase.Create()
+        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Lender Bank", "")
+        _recipient1 = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6781", "", "Ann")
+        _recipient2 = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", If(secondWithoutTin, "", "123-45-6782"), "", "Bob")
+    End Sub
+
+    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
+        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
+                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, @Last, '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
+                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
+        Dim ds = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
+            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
+            New SQLiteParameter("@First", firstName), New SQLiteParameter("@Last", If(firstName = "", "", "Lee"))})
+        Return CInt(ds.Tables(0).Rows(0)(0))
+    End Function
+
+    Private Shared Function Forms1098() As DataTable
+        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1098 ORDER BY Id;").Tables(0)
+    End Function
+
+    Private Shared Function NewControl() As IrsForm1098UC
+        Dim uc As New IrsForm1098UC()
+        uc.CreateControl()
+        Return uc
+    End Function
+
+    <Fact>
+    Public Sub Form1098IsSavedReloadedUpdatedAndVoided()
+        NewDatabase()
+        Dim uc = NewControl()
+        uc.SetNewViewModel(_recipient1, _filerId)
+        Assert.Equal("123-45-6781", uc.txtTaxpayerNo.Text)
+        uc.txtMortage.Text = "1,234.50"
+        uc.txtPointPaid.Text = "100"
+        uc.dtpOrigination.Text = "03/07/2015"
+        uc.txtAccontNum.Text = "LOAN1"
+        Assert.Empty(uc.Save())
+        Dim rows = Forms1098()
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal("A", rows.Rows(0)("ClientId").ToString().Trim())
+        Assert.Equal(1234.5D, CDec(rows.Rows(0)("AmtMortgageInterest")))
+        Assert.Equal(_filerId, CInt(rows.Rows(0)("RecipientIrsFormDataId")))
+        Assert.Equal(2018, CInt(rows.Rows(0)("TaxYear")))
+
+        uc.SetViewModel(_recipient1, _filerId, "A")
+        Assert.Equal("1,234.50", uc.txtMortage.Text)
+        Assert.Equal("03/07/2015", uc.dtpOrigination.Text)
+        Assert.Equal("LOAN1", uc.txtAccontNum.Text)
+        uc.txtMortage.Text = "2000"
+        Assert.Empty(uc.Save())
+        rows = Forms1098()
+        Assert.Equal(1, rows.Rows.Count)
+        Assert.Equal(2000D, CDec(rows.Rows(0)("AmtMortgageInterest")))
+
+        uc.Delete()
+        Assert.Equal(0, Forms1098().Rows.Count)
+        Assert.False(uc.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub SaveReportsBadAmountAndMissingRecipientTin()
+        NewDatabase(secondWithoutTin:=True)
+        Dim uc = NewControl()
+        uc.SetNewViewModel(_recipient2, _filerId)
+        uc.txtMortage.Text = "1.2.3"
+        Dim messages = uc.Save()
+        Assert.Contains("Validation recipient TIN|rfin", messages.Keys)
+        Assert.Contains("Validation amount|mortage", messages.Keys)
+        Assert.Equal(0, Forms1098().Rows.Count)
+        Assert.True(uc.Changes())
+    End Sub
+
+    <Fact>
+    Public Sub SavedRecipientMovesToTheReadyList()
+        NewDatabase()
+        Assert.Equal(2, _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", False).Rows.Count)
+        Assert.Equal(0, _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", True).Rows.Count)
+        Dim uc = NewControl()
+        uc.SetNewViewModel(_recipient2, _filerId)
+        uc.txtMortage.Text = "700"
+        Assert.Empty(uc.Save())
+
+        Dim notReady = _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", False)
+        Dim ready = _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", True)
+        Assert.Equal(_recipient1, CInt(notReady.Rows.Cast(Of DataRow).Single()("RecipientId")))
+        Assert.Equal(_recipient2, CInt(ready.Rows(0)("RecipientId")))
+        Assert.Equal("123-45-6782-Bob Lee", ready.Rows(0)("TaxIdAndEntityName"))
+        Assert.Equal("A", ready.Rows(0)("ClientId"))
+        ' A form type without entry keeps every recipient not ready.
+        Assert.Equal(2, _BaseIrsFormVM.GetFormRecipients(_filerId, "1099-MISC", False).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Summary1096TotalsTwo1098Forms()
+        NewDatabase()
+        Dim uc = NewControl()
+        uc.SetNewViewModel(_recipient1, _filerId)
+        uc.txtMortage.Text = "1000"
+        uc.txtPointPaid.Text = "50.25"
+        Assert.Empty(uc.Save())
+        uc.SetNewViewModel(_recipient2, _filerId)
+        uc.txtMortage.Text = "600"
+        Assert.Empty(uc.Save())
+
+        Dim row = _BaseIrsFormVM.Get1096Summary(_filerId, "1098").Rows(0)
+        Assert.Equal(2L, CLng(row("TotalFormCount")))
+        Assert.Equal(1650.25D, CDec(row("TotalReportedAmount")))
+        Assert.Equal(0, _BaseIrsFormVM.GetW3Summary(_filerId).Rows.Count)
+
+        ' The W-3 totals of one W-2 (the W-2 entry control is not in the build yet).
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
+            "INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay,
+             IsVoid, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished) VALUES (" & _recipient1 & ", 5000, 500, 0, 0, 0, 0, 2018, 0, 'A', 0, 1);", Nothing)
+        Dim w3 = _BaseIrsFormVM.GetW3Summary(_filerId).Rows(0)
+        Assert.Equal(1L, CLng(w3("W2number")))
+        Assert.Equal(5000D, CDec(w3("SumWages")))
+    End Sub
+
+    <Fact>
+    Public Sub DataListSavesA1098ThroughTheControl()
+        NewDatabase()
+        Dim host As New MdiHostVM
+        host.GetFilers()
+        Using list As New DataList(host, IrsFormType.Form1098)
+            list.Show()
+            Application.DoEvents()
+            Assert.Equal(_filerId, list.SelectedFiler.Id)
+            Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
+            Assert.False(list.btnSave.Enabled)
+
+            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            Assert.True(list.btnSave.Enabled)
+            list.IrsForm1098UC1.txtMortage.Text = "900"
+            Assert.True(list.IrsForm1098UC1.Changes())
+            list.btnSave.PerformClick()
+
+            Assert.Equal(1, Forms1098().Rows.Count)
+            Assert.Equal(1, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
+            Assert.Equal(1, list.dgvRecipFormsReadyForFiling.Rows.Count)
+            Assert.Equal("A", list.IrsForm1098UC1._VM.TransId)
+            Assert.False(list.IrsForm1098UC1.Changes())
+            list.Close()
+            Assert.True(list.IsDisposed)
+        End Using
+    End Sub
+
+End Class
