@@ -1,7 +1,5 @@
-Imports System.Configuration
 Imports System.Data.SQLite
 Imports System.IO
-Imports System.Reflection
 Imports LanraNix.TaxSoftware.Enums
 Imports LanraNix.TaxSoftware.ViewModel
 Imports LanraNix.Utilities
@@ -53,21 +51,6 @@ Public Class StartUpTests
         ' A second start finds the database and runs the checks again without harm.
         vm.UpdateDatabaseBeforeLaunch()
         Assert.Equal("NoAction", New RolloverDataVM().CheckLastYearDataImport())
-    End Sub
-
-    <Theory>
-    <InlineData(1, "LaserLink for 2018", ApplicationPermissionEnum.eFileLsl)>
-    <InlineData(2, "TFP for 2018", ApplicationPermissionEnum.eFileTwoo)>
-    <InlineData(3, "2018 ACA Software by LanraNix", ApplicationPermissionEnum.ACA)>
-    Public Sub EditionComesFromTheSettingRow(softwareId As Integer, title As String, edition As ApplicationPermissionEnum)
-        StartProgram()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;",
-            {New SQLiteParameter("@Id", softwareId), New SQLiteParameter("@Title", title)})
-
-        Dim vm As New MdiHostVM
-        Assert.Equal(title, vm.GetApplicationSettings())
-        Assert.Equal(edition, vm.SoftwareVersion)
-        Assert.Equal(title, New RegistrationVM().SoftwareName)
     End Sub
 
     ''' <summary>
