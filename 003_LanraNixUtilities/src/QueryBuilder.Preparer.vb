@@ -78,13 +78,7 @@ Partial Public Class QueryBuilder
     ''' Deletes every recipient form of the recipients of payer @FilerId.
     ''' </summary>
     Public Shared Function DeleteAllFormsByFiler() As String
-        Dim tables As String() = {"IrsFormData1095B", "IrsFormData1095C", "IrsFormData1098", "IrsFormData1098E",
-            "IrsFormData1098t", "IrsFormData1099A", "IrsFormData1099b", "IrsFormData1099c", "IrsFormData1099Cap",
-            "IrsFormData1099Div", "IrsFormData1099G", "IrsFormData1099Int", "IrsFormData1099Ltc", "IrsFormData1099Misc",
-            "IrsFormData1099Oid", "IrsFormData1099Patr", "IrsFormData1099Q", "IrsFormData1099R", "IrsFormData1099S",
-            "IrsFormData1099Sa", "IrsFormData3921", "IrsFormData3922", "IrsFormData5498", "IrsFormData5498Esa",
-            "IrsFormData5498Sa", "IrsFormDataW2", "IrsFormDataW2c", "IrsFormDataW2g"}
-        Return String.Join(vbCrLf, tables.Select(Function(t) "DELETE FROM " & t & " WHERE RecipientId IN (SELECT Id FROM Recipient WHERE FilerId = @FilerId);"))
+        Return String.Join(vbCrLf, RecipientFormTables.Select(Function(t) "DELETE FROM " & t & " WHERE RecipientId IN (SELECT Id FROM Recipient WHERE FilerId = @FilerId);"))
     End Function
 
     ''' <summary>
