@@ -5,7 +5,7 @@ Imports LanraNix.Utilities
 ''' <summary>
 ''' Payer and recipient list of one form type, beside the form's entry control. The left grid lists
 ''' recipients whose forms are not ready to file, the right one those that are; column 0 of both is
-''' the recipient Id. For the 1096 and the W-3 it shows the payer's summary instead.
+''' the recipient Id. For the 1096, the W-3 and the 1094-B it shows the payer's summary instead.
 ''' </summary>
 Public Class DataList
     Private ReadOnly _currMdiHostVm As MdiHostVM
@@ -42,6 +42,10 @@ Public Class DataList
             IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1098UC1)
         End If
+        If formType = IrsFormType.Form1095B Then
+            IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
+            pnlForm.Controls.Add(IrsForm1095BUC1)
+        End If
         pnlForm.Visible = FormUC IsNot Nothing
         If IsSummary Then
             gbxRecipients.Visible = False
@@ -62,13 +66,14 @@ Public Class DataList
     ''' </summary>
     Private ReadOnly Property FormUC As Object
         Get
+            If IrsForm1095BUC1 IsNot Nothing Then Return IrsForm1095BUC1
             Return IrsForm1098UC1
         End Get
     End Property
 
     Private ReadOnly Property IsSummary As Boolean
         Get
-            Return SelectedIrsForm = IrsFormType.Form1096 OrElse SelectedIrsForm = IrsFormType.FormW3
+            Return SelectedIrsForm = IrsFormType.Form1096 OrElse SelectedIrsForm = IrsFormType.FormW3 OrElse SelectedIrsForm = IrsFormType.Form1094B
         End Get
     End Property
 
@@ -173,7 +178,7 @@ Public Class DataList
     End Function
 
     ''' <summary>
-    ''' The 1096 totals of the picked form, or the W-3 totals, of SelectedFiler.
+    ''' The 1096 totals of the picked form, the 1094-B transmittal or the W-3 totals, of SelectedFiler.
     ''' </summary>
     Private Sub ShowSummary()
         If SelectedFiler Is Nothing Then Return
@@ -186,6 +191,14 @@ Public Class DataList
             summary.Rows.Add("Total number of forms", row("TotalFormCount").ToString())
             summary.Rows.Add("Federal income tax withheld", Money(row("FederalTaxWithheld")))
             summary.Rows.Add("Total amount reported with Form 1096", Money(row("TotalReportedAmount")))
+        ElseIf SelectedIrsForm = IrsFormType.Form1094B Then
+            For Each row As DataRow In IrsForm1095BVM.Get1094BSummary(SelectedFiler.Id).Rows
+                summary.Rows.Add("1 Filer's name", row("P_NAME").ToString())
+                summary.Rows.Add("2 Employer identification number (EIN)", DataEncryption.Decrypt(row("FEDERALID").ToString()))
+                summary.Rows.Add("3 Name of person to contact", row("CompContactName").ToString())
+                summary.Rows.Add("4 Contact telephone number", row("Phone").ToString())
+                summary.Rows.Add("9 Total number of Forms 1095-B", row("TotalFormCount").ToString())
+            Next
         Else
             Dim dt = _BaseIrsFormVM.GetW3Summary(SelectedFiler.Id)
             If dt.Rows.Count = 0 Then
