@@ -283,6 +283,9 @@ Partial Class MdiHost
             msg.pnlEfileACAmsg.Left = 2
             msg.cmdOK.Visible = True
 
+            ' Under Mono a form that becomes an MDI child only in its own Load still gets messages
+            ' once closed, which ends the program; its Load sets the same parent again.
+            msg.MdiParent = Me
             msg.Show()
             ' This centers the message across the main window, for example (1000 - 480) / 2 = 260.
             ' The position is set after Show.

@@ -68,29 +68,31 @@ Partial Friend Class RollOverMsg
 	Private Sub frmRollOverMsg_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MdiHost
         Me.BringToFront()
-        ' The e-file notice needs the larger 540 by 300 size. The other notices use the smaller
-        ' size and load the saved choices.
+        ' The saved choices are loaded whichever notice shows, since closing saves the test-print
+        ' box back.
+        Dim objPopup As New PopupMessage
+        If objPopup.CheckTestPrint = True Then
+            chkDoNotShow.CheckState = 0
+        Else
+            chkDoNotShow.CheckState = 1
+            chkDoNotShow.Font = New Font(chkDoNotShow.Font, FontStyle.Bold)
+            chkDoNotShow.ForeColor = Color.Red
+        End If
+        If objPopup.CheckCorrection = True Then
+            chkCorrNotice.CheckState = 0
+        Else
+            chkCorrNotice.CheckState = 1
+            chkCorrNotice.Font = New Font(chkDoNotShow.Font, FontStyle.Bold)
+            chkCorrNotice.ForeColor = Color.Red
+        End If
+        ' The e-file notice needs the larger 540 by 300 size; the ACA one keeps the size its caller
+        ' gave. The other notices use the smaller size.
         If picEfileMsg.Visible = True Then
             Me.Size = New Size(540, 300)
             Me.StartPosition = FormStartPosition.CenterParent
-        Else
+        ElseIf pnlEfileACAmsg.Visible = False Then
             Me.Size = New Size(460, 260)
             Me.Top = 0
-            Dim objPopup As New PopupMessage
-            If objPopup.CheckTestPrint = True Then
-                chkDoNotShow.CheckState = 0
-            Else
-                chkDoNotShow.CheckState = 1
-                chkDoNotShow.Font = New Font(chkDoNotShow.Font, FontStyle.Bold)
-                chkDoNotShow.ForeColor = Color.Red
-            End If
-            If objPopup.CheckCorrection = True Then
-                chkCorrNotice.CheckState = 0
-            Else
-                chkCorrNotice.CheckState = 1
-                chkCorrNotice.Font = New Font(chkDoNotShow.Font, FontStyle.Bold)
-                chkCorrNotice.ForeColor = Color.Red
-            End If
             DisplayMessageCorrection()
         End If
     End Sub

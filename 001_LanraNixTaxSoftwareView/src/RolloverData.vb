@@ -14,10 +14,10 @@ Friend Class RollOverData
     Private Sub cmdBrowse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowse.Click
 
         Dim _rollOverVM As New RolloverDataVM
-        MainCommonDialogOpen.Title = String.Format("Open {0} File (TaxSoftware_2017.mdf)", _rollOverVM.GetPriorYearVersion())
-        Me.MainCommonDialogOpen.DefaultExt = ".mdf"
+        MainCommonDialogOpen.Title = String.Format("Open {0} File ({1})", _rollOverVM.GetPriorYearVersion(), _rollOverVM.PriorDB)
+        Me.MainCommonDialogOpen.DefaultExt = ".db"
         MainCommonDialogOpen.InitialDirectory = _rollOverVM.LocalDirectory
-        MainCommonDialogOpen.Filter = "Data File (*.mdf) |*.mdf"
+        MainCommonDialogOpen.Filter = "Data File (*.db;*.mdf) |*.db;*.mdf"
         MainCommonDialogOpen.FilterIndex = 1
         ' Cancelling leaves FileName empty, so txtPath keeps its previous value and cmdOpen_Click
         ' reloads that path.
@@ -69,7 +69,7 @@ L0:
         If txtPath.Text <> "" Then
             ClearCompanyList()
 
-            lblMessage.Text = "Connect 2017 Data..."
+            lblMessage.Text = "Connect " & _lastYearDb & " Data..."
             lblMessage.Refresh()
 
             _vmPopup = New RolloverDataVM
@@ -466,6 +466,11 @@ L0:
 
     End Sub
 
+    Private Sub _vmPopup_RegistrationNeeded(sender As Object, e As EventArgs) Handles _vmPopup.RegistrationNeeded
+        Dim registration As New frmRegistration
+        registration.ShowDialog()
+    End Sub
+
     Private Sub RollOverData_Leave(sender As Object, e As EventArgs) Handles Me.Leave
     End Sub
 
@@ -474,7 +479,7 @@ L0:
     End Sub
     Dim _strSingleMsg As String
     Private _bPayerExists As Boolean
-    Private _vmPopup As BaseFormPopup
+    Private WithEvents _vmPopup As BaseFormPopup
     Private ReadOnly _currMdiHostVm As ViewModel.MdiHostVM
     Private _lastYearDb As String
     Dim strFiler As String

@@ -40,6 +40,22 @@ Public NotInheritable Class TestDatabase
     End Function
 
     ''' <summary>
+    ''' Create, then a key and registration of the test's own and e-filing declined, so that the main
+    ''' window starts without the registration and e-file dialogs.
+    ''' </summary>
+    Public Shared Function CreateRegistered() As String
+        Create()
+        Const key As String = "QWER 1234 TYUI"
+        DBUtils.ExecuteSQLiteNonQuery(ConnectionString, "INSERT INTO SoftwareProductKey (CodeNumber, PartnerName, PartnerSite, SoftwareTitle) VALUES (@Code, 'Test partner', 'localhost', 'LSL');",
+            {New SQLite.SQLiteParameter("@Code", key)})
+        Dim registration As New LanraNix.TaxSoftware.ViewModel.RegistrationVM
+        registration.UpdateProductKey(key, "LaserLink for 2018", "LSL", "tester@example.test")
+        registration.HasRegistered()
+        DBUtils.ExecuteSQLiteNonQuery(ConnectionString, "UPDATE Preparer SET OptionToEfile = 'Denied';", Nothing)
+        Return ConnectionString
+    End Function
+
+    ''' <summary>
     ''' The database file the connection string names in the current DataDirectory.
     ''' </summary>
     Public Shared Function DataFile() As String

@@ -1,5 +1,3 @@
-Imports System.Configuration
-Imports System.IO
 Imports LanraNix.Utilities
 
 Namespace ViewModel
@@ -16,16 +14,11 @@ Namespace ViewModel
         ''' PriorVersion_DirectoryName, else the one last year's program recorded on exit.
         ''' </summary>
         Public Function CheckLastYearDataImport() As String
-            Dim connectionString = ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ConnectionString
-            Dim dt = DBUtils.ExecuteSQLiteDataset(connectionString, QueryBuilder.GetApplicationSettings()).Tables(0)
+            Dim dt = GetTable(QueryBuilder.GetApplicationSettings(), Nothing)
             If dt.Rows.Count = 0 OrElse dt.Rows(0)("Status").ToString().Trim() <> String.Empty Then Return "NoAction"
-            Dim priorYear = CStr(_BaseVM.SoftwareTaxYear - 1)
-            Dim folder = dt.Rows(0)("PriorVersion_DirectoryName").ToString()
-            If folder = String.Empty Then folder = GetSetting("LanraNix", "DataPath", priorYear, "")
-            If folder = String.Empty Then Return "NoAction"
-            Dim file = Path.Combine(folder, "TaxSoftware_" & priorYear & ".db")
-            If IO.File.Exists(file) Then Return file
-            Return "NoAction"
+            Dim file = FindPriorYearFile()
+            If file = String.Empty Then Return "NoAction"
+            Return file
         End Function
 
     End Class

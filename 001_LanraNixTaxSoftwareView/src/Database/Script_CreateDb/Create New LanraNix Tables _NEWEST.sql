@@ -4336,7 +4336,7 @@ CREATE VIEW vwExcelErrors AS
 -- ----------------------------------------------------------------------
 INSERT INTO Preparer (Id, PreparerEntityId, ProductKey, SoftwareTitle, ProductName, IsAccountCreated, hasTutorials, IsEfileGuide,
                       IsTestPrint, showEFileMessage, isCorrectMessage, IsEfilePromoted, IsRegistered, IsUsed, IsEfilePopUp, OptionToEfile)
-VALUES (1, NULL, '', NULL, NULL, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 'NotNow');
+VALUES (1, NULL, '', NULL, NULL, 0, 0, 0, 1, 0, 1, 0, 0, 0, 0, 'NotNow');
 
 INSERT INTO Setting (Id, SoftwareId, SoftwareTitle, PriorVersion_DirectoryName, Status) VALUES (1, 1, 'LaserLink for 2018', NULL, NULL);
 
