@@ -61,6 +61,12 @@ Partial Friend Class MdiHost
 
             Me.Cursor = Cursors.Default
 
+            ' An older database is brought up to date in the progress window.
+            If New ViewModel.Forms.Popups.DbUpdateVm().IsNeeded() Then
+                Dim dbUpdateWindow As New DbUpdate
+                dbUpdateWindow.ShowDialog()
+            End If
+
             Dim result As String = CurrMdiHostVm.CheckRegistration()
 
             ' Only the exact string "False" opens registration. Any other result is treated as

@@ -116,9 +116,6 @@ Namespace ViewModel
             Execute(QueryBuilder.UpdateCountryList(), Nothing)
             Execute(QueryBuilder.UpdateFedIdList(), Nothing)
             Execute(QueryBuilder.ResetBusinessEntityExport(), Nothing)
-
-            Dim update As New DbUpdateVm
-            If update.IsNeeded() Then update.Update()
         End Sub
 
         ''' <summary>
