@@ -364,6 +364,9 @@ Public Class CreateAcount
                     userlogin.lblLogin.Text = "In order to export your payers and recipients you must log in to your e-file account."
                     userlogin.ShowDialog()
                 End If
+                ' Closed as well as hidden: under Mono only closing gives the main window back from
+                ' ShowDialog.
+                Me.Close()
             End If
 
         Catch timeout As TimeoutException

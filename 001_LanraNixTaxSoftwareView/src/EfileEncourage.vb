@@ -50,6 +50,8 @@ Public Class EfileEncourage
         ' Runs after the modal dialog returns, and also on Not Now, so the choice is saved either
         ' way.
         Call checkPopUp()
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Close()
         Dispose()
     End Sub
     ''' <summary>
@@ -64,6 +66,7 @@ Public Class EfileEncourage
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
         Call checkPopUp()
+        Close()
         Dispose()
     End Sub
 

@@ -187,10 +187,11 @@ Public Class EfileForms
 
             ' Mode 2 fills the payer combo. Modes 0 and 1 are used for the not-yet-exported and
             ' exported lists.
+            ' The members are set before the DataSource, as in cboForm_SelectedValueChanged.
             Dim vTable = _VM.GetPayersToExport(2)
-            cboPayer.DataSource = vTable
             cboPayer.DisplayMember = "EntityName1"
             cboPayer.ValueMember = "Id"
+            cboPayer.DataSource = vTable
             ' With no payers nothing gets selected, so SelectedValueChanged will not reload the
             ' lists. They are cleared here directly, along with the prompt text.
             If vTable.Rows.Count = 0 Then
@@ -303,12 +304,13 @@ Public Class EfileForms
         If SinglePayer.Checked Then
             If cboForm.SelectedItem IsNot Nothing Then
                 ' Assigning this DataSource raises cboPayer_SelectedValueChanged, which loads the
-                ' recipient lists for the first payer.
+                ' recipient lists for the first payer. The members are set first: Mono raises no
+                ' SelectedValueChanged when ValueMember is set after the DataSource.
                 Dim table As DataTable = _VM.GetFilerByFormType(cboForm.SelectedItem.ToString(), 2)
 
-                cboPayer.DataSource = table
                 cboPayer.DisplayMember = "EntityName1"
                 cboPayer.ValueMember = "Id"
+                cboPayer.DataSource = table
 
                 If table.Rows.Count = 0 Then
 
@@ -856,8 +858,8 @@ Public Class EfileForms
 
     ''' <summary>
     ''' Re-sorts only in Single mode; cboSort is disabled in Multiple mode. The cboSort text ("TIN",
-    ''' "First Name", "Last Name", "Company Name") is passed to the view model as the sort key.
-    ''' Export always uses "TIN".
+    ''' "First Name", "Last Name", "Company Name") is passed to the view model as the sort key, in
+    ''' both modes.
     ''' </summary>
     Private Sub cboSort_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboSort.SelectedIndexChanged
 
@@ -878,11 +880,11 @@ Public Class EfileForms
                 If Not String.IsNullOrEmpty(cboPayer.Text.ToString) Then
                     RecipientsToEfile.DisplayMember = "TaxIdAndEntityName"
                     RecipientsToEfile.ValueMember = "fid"
-                    RecipientsToEfile.DataSource = _VM.GetEmployeeToExport(0, cboPayer.SelectedValue.ToString(), "TIN")
+                    RecipientsToEfile.DataSource = _VM.GetEmployeeToExport(0, cboPayer.SelectedValue.ToString(), cboSort.SelectedItem.ToString())
 
                     RecipientsEfiled.DisplayMember = "TaxIdAndEntityName"
                     RecipientsEfiled.ValueMember = "fid"
-                    RecipientsEfiled.DataSource = _VM.GetEmployeeToExport(1, cboPayer.SelectedValue.ToString(), "TIN")
+                    RecipientsEfiled.DataSource = _VM.GetEmployeeToExport(1, cboPayer.SelectedValue.ToString(), cboSort.SelectedItem.ToString())
                 End If
             End If
 
@@ -923,9 +925,31 @@ Public Class EfileForms
     End Sub
 
     ''' <summary>
+    ''' Reloads both lists once EfileProgress has marked what it sent: Single mode through the payer
+    ''' handler, Multiple mode as the form or mode switch binds them, without its notice.
+    ''' </summary>
+    Public Sub RefreshLists()
+        If SinglePayer.Checked Then
+            cboPayer_SelectedValueChanged(cboPayer, EventArgs.Empty)
+        ElseIf Not Text.Contains("Export") Then
+            cboForm_SelectedValueChanged(cboForm, EventArgs.Empty)
+        Else
+            RemoveHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
+            RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
+            RecipientsToEfile.DataSource = _VM.GetPayersToExport(0)
+            RecipientsEfiled.DataSource = _VM.GetPayersToExport(1)
+            RecipientsToEfile.SelectedIndex = -1
+            RecipientsEfiled.SelectedIndex = -1
+            AddHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
+            AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
+            labChange(2)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Single mode counts one recipient per table in TableList. Multiple mode sums rows across
     ''' tables; for example, tables of 4, 2 and 5 rows give 11. The payer count in Multiple mode is
-    ''' every row in RecipientsEfiled.
+    ''' one per table, the payers of this run.
     ''' </summary>
     Public Sub ExportedMessage()
         Dim payerCount As Integer = 0
@@ -935,7 +959,7 @@ Public Class EfileForms
             recipientCount = _VM.TableList.Count
         Else
             If MultiplePayer.Checked Then
-                payerCount = RecipientsEfiled.Items.Count
+                payerCount = _VM.TableList.Count
                 For Each table As DataTable In _VM.TableList
                     recipientCount = recipientCount + table.Rows.Count
                 Next

@@ -25,8 +25,8 @@ Public Class EfileMsg
         Dim ConnectionString As String = System.Configuration.ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString()
         Dim dsUpEfin = Utilities.DBUtils.ExecuteSQLiteDataset(ConnectionString, Utilities.QueryBuilder.GetPreparer)
         ' Only the first row of the preparer query is read, and an empty result throws here.
-        ' IsUsed "1" leads to sign-in; any other value leads to account creation.
-        If dsUpEfin.Tables(0).Rows(0)("IsUsed").ToString() = "1" Then
+        ' IsUsed "True" leads to sign-in; any other value leads to account creation.
+        If dsUpEfin.Tables(0).Rows(0)("IsUsed").ToString() = "True" Then
             If Not String.IsNullOrEmpty(dsUpEfin.Tables(0).Rows(0)("IsUsed").ToString()) Then
                 Dim dlg = New LoginIn(CurrMdiHostVm, MdiHost, String.Empty) With {
                     .StartPosition = FormStartPosition.CenterScreen}

@@ -69,6 +69,8 @@ Public Class EfileReport
     End Sub
 
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Me.Close()
         Me.Dispose()
     End Sub
 

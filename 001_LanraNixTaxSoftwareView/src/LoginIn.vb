@@ -352,7 +352,9 @@ Public Class LoginIn
                     End Select
 
                     ' Reached after every branch, including those that caught an error, so the
-                    ' dialog never stays open after a correct login.
+                    ' dialog never stays open after a correct login. Closed first: under Mono only
+                    ' closing gives the main window back from ShowDialog.
+                    Close()
                     Dispose()
                 Else
                     ' The dialog stays open so the user can retry or use Forgot Password.
@@ -366,6 +368,7 @@ Public Class LoginIn
                 frm.CreateAccountStep11.txtEmail.Text = txtEmail.Text.Trim()
                 ' Other open forms are closed before the modal account-creation dialog is shown.
                 MDIHOST.CloseForms()
+                Close()
                 Dispose()
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()

@@ -111,6 +111,13 @@ Partial Class MdiHost
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub mnuTaxPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTaxPrint.Click
+        ' While the preparer keeps the e-file pop-up on, it offers e-filing before printing; its
+        ' E-File leads to the e-file window instead.
+        If New EfileEncourageVm().CheckEfilePopUp() Then
+            Dim encourage As New EfileEncourage With {.CurrMdiHostVm = CurrMdiHostVm}
+            encourage.ShowDialog()
+            If MdiChildren.Any(Function(f) TypeOf f Is EfileForms) Then Exit Sub
+        End If
         ' Cancel does not stop the print form from opening below; only OK runs the updater.
         If CheckUpdater() = UpdaterStatus.Downloaded Then
             If MsgBox(GetProductName() & " has new update ready to install. Click " & Chr(34) & "OK" & Chr(34) & " to close the application and install the update. " & vbCrLf & "Note: The application needs to be updated to print/view the forms.", MsgBoxStyle.OkCancel, "New version found") = MsgBoxResult.Ok Then

@@ -58,6 +58,9 @@ Public Class OptionToEfile
 
             frm.ShowDialog()
         End If
+        ' Closed as well as hidden: under Mono only closing gives the main window back from
+        ' ShowDialog.
+        Close()
     End Sub
 
     Private Sub btnNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNo.Click

@@ -283,6 +283,9 @@ Partial Public Class QueryBuilder
         If FormType = "1095-C" Then
             tblName = "IrsFormData1095C "
         End If
+        If FormType = "1094-C" Then
+            tblName = "IrsFormData1094C "
+        End If
 
         strSQL = "Update " & tblName & " SET IsEfile = " & IsEfile & " WHERE Id = " & Id
 

@@ -1,10 +1,10 @@
-' Stand-in for the partner e-file WCF client EfileServiceClient: accounts are kept in a local XML store.
+' Stand-in for the partner e-file WCF client EfileServiceClient: accounts are kept in a local XML store, uploads go to an outbox folder.
 Imports System.Configuration
 Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Text
 
-''' <summary>Signs in to or creates an e-file account of the partner site at the given service URL.
+''' <summary>Signs in to or creates an e-file account of the partner site at the given service URL, and takes uploads.
 ''' The accounts live in accounts.xml under the folder of appSetting "EfileServiceStore", else "E-file" beside the exe.</summary>
 Public Class EfileServiceClient
     Private ReadOnly _site As String
@@ -68,6 +68,24 @@ Public Class EfileServiceClient
         response.AccountCreated = True
         response.Successful = True
         Return response
+    End Function
+
+    ''' <summary>Receives the tables of an upload (forms of one type, or "Payers_Recipients") for the account
+    ''' userId of this site: they are written to the outbox folder beside the store, and the answer
+    ''' counts their rows. An unknown account is refused.</summary>
+    Public Function UploadForms(productKey As String, productName As String, installGuid As String, userId As String, formType As String, forms As DataSet) As UploadFormsResponse
+        Dim storeFile = StorePath()
+        Dim doc = If(File.Exists(storeFile), XDocument.Load(storeFile), New XDocument(New XElement("Accounts")))
+        If Not doc.Root.Elements("Account").Any(Function(a) String.Equals(a.@Site, _site, StringComparison.OrdinalIgnoreCase) AndAlso a.@UserId = userId) Then
+            Return New UploadFormsResponse With {.Message = "There is no e-file account " & userId & " at " & _site & "."}
+        End If
+
+        Dim outbox = Path.Combine(Path.GetDirectoryName(storeFile), "outbox")
+        Directory.CreateDirectory(outbox)
+        forms.WriteXml(Path.Combine(outbox, Date.Now.ToString("yyyyMMddHHmmssfff") & "_" & userId & "_" & formType & ".xml"), XmlWriteMode.WriteSchema)
+        Dim count = forms.Tables.Cast(Of DataTable)().Sum(Function(t) t.Rows.Count)
+        Return New UploadFormsResponse With {.Successful = True, .FormCount = count,
+            .Message = count & If(formType = "Payers_Recipients", " payer/recipient record(s)", " " & formType & " form(s)") & " received by " & _site & "."}
     End Function
 
     Private Shared Function StorePath() As String

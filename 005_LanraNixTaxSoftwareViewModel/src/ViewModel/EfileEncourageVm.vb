@@ -1,15 +1,25 @@
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
+
 Namespace ViewModel
 
     ''' <summary>
-    ''' The "E-File Here!" pop-up's "do not show again" choice.
+    ''' The e-file pop-up (EfileEncourage) and its "do not show again" choice, kept in
+    ''' Preparer.IsEfilePopUp (1 keeps showing it, 0 turns it off).
     ''' </summary>
     Public Class EfileEncourageVm
+        Inherits _BaseVM
 
         Public Sub New()
         End Sub
 
+        Public Function CheckEfilePopUp() As Boolean
+            Dim row = GetPreparerRow()
+            Return row IsNot Nothing AndAlso IsTrue(row("IsEfilePopUp"))
+        End Function
+
         Public Sub UpdateEfilePopUp()
-            Throw New NotImplementedException("E-file: send forms")
+            Execute(QueryBuilder.UpdateEfilePopUp(), {New SQLiteParameter("@IsEfilePopUp", 0)})
         End Sub
 
     End Class

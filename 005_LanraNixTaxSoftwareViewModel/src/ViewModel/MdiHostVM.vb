@@ -193,13 +193,15 @@ Namespace ViewModel
         End Sub
 
         ''' <summary>
-        ''' Makes sure Preparer has its OptionToEfile column; True unless the user declined e-filing.
+        ''' Makes sure Preparer has its OptionToEfile column; True while the user has neither declined
+        ''' the offer ("Denied") nor exported after it ("Showed").
         ''' </summary>
         Public Function CheckOptionToEfile() As Boolean
             Probe(QueryBuilder.isExistedOptionToEfile(), QueryBuilder.CreateOptionToEfilePreparer())
             Dim row = GetPreparerRow()
             If row Is Nothing Then Return False
-            Return Not row("OptionToEfile").ToString().Equals("Denied", StringComparison.OrdinalIgnoreCase)
+            Dim value = row("OptionToEfile").ToString()
+            Return value = String.Empty OrElse value.Equals("NotNow", StringComparison.OrdinalIgnoreCase)
         End Function
 
         Public Sub GoldeMasterMessage()
@@ -358,19 +360,39 @@ Namespace ViewModel
         End Sub
 
         ''' <summary>
-        ''' Rebuilds the empty export list of payers and recipients.
+        ''' Creates the export list of payers and recipients when it is missing, and marks the
+        ''' business entities without an export flag as not exported.
         ''' </summary>
         Public Sub CreateExportPayerTable()
-            Execute(QueryBuilder.DeleteExportPayer(), Nothing)
             Execute(QueryBuilder.CreateExportPayer(), Nothing)
+            Execute(QueryBuilder.ResetBusinessEntityExport(), Nothing)
         End Sub
 
+        ''' <summary>
+        ''' Writes the signed-in e-file account of the Preparer row (email, user id, e-file site) to
+        ''' the account file at efileInfoPath.
+        ''' </summary>
         Public Sub CheckEfileInfoExist()
-            Throw New NotImplementedException("e-file: account information file")
+            Dim row = GetPreparerRow()
+            If row Is Nothing Then Return
+            Dim site = GetEFile1Site(row("ProductKey").ToString())
+            If site = String.Empty Then site = "https://" & row("PartnerSite").ToString()
+            Directory.CreateDirectory(Path.GetDirectoryName(efileInfoPath))
+            Dim account As New XElement("EfileAccount",
+                New XElement("Email", row("PreparerEmail").ToString()),
+                New XElement("UserId", row("UserId").ToString()),
+                New XElement("Site", site))
+            account.Save(efileInfoPath)
         End Sub
 
+        ''' <summary>
+        ''' The account file's text for About Your E-file Account.
+        ''' </summary>
         Public Function RetrieveEfileAccount() As String
-            Throw New NotImplementedException("e-file: account information file")
+            Dim account = XElement.Load(efileInfoPath)
+            Return "E-file account: " & account.<Email>.Value & vbNewLine &
+                   "User ID: " & account.<UserId>.Value & vbNewLine &
+                   "E-file site: " & account.<Site>.Value
         End Function
 
 #End Region

@@ -1909,7 +1909,8 @@ CREATE TABLE IrsFormData1094C (
     IsCorrected                   BIT          NOT NULL,
     FILING                        VARCHAR (1)  NOT NULL  COLLATE NOCASE,
     IsReserved                    BIT,
-    ProviderReserved              NCHAR (40)   COLLATE NOCASE);
+    ProviderReserved              NCHAR (40)   COLLATE NOCASE,
+    IsEFile                       BIT          DEFAULT 0);
 
 CREATE TABLE IrsFormData1096 (
     Id                            INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,
@@ -4336,7 +4337,7 @@ CREATE VIEW vwExcelErrors AS
 -- ----------------------------------------------------------------------
 INSERT INTO Preparer (Id, PreparerEntityId, ProductKey, SoftwareTitle, ProductName, IsAccountCreated, hasTutorials, IsEfileGuide,
                       IsTestPrint, showEFileMessage, isCorrectMessage, IsEfilePromoted, IsRegistered, IsUsed, IsEfilePopUp, OptionToEfile)
-VALUES (1, NULL, '', NULL, NULL, 0, 0, 0, 1, 0, 1, 0, 0, 0, 0, 'NotNow');
+VALUES (1, NULL, '', NULL, NULL, 0, 0, 0, 1, 0, 1, 0, 0, 0, 1, 'NotNow');
 
 INSERT INTO Setting (Id, SoftwareId, SoftwareTitle, PriorVersion_DirectoryName, Status) VALUES (1, 1, 'LaserLink for 2018', NULL, NULL);
 
