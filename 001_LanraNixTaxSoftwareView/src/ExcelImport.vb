@@ -58,6 +58,7 @@ Friend Class ExcelImport
 
         _currFilerVm = currentFiler
 
+        _currMdiHostVm.GetFilers()
         cboFiler.DataSource = _currMdiHostVm.Filers
         cboFiler.DisplayMember = "LocationAndName"
         cboFiler.ValueMember = "Id"
@@ -276,6 +277,8 @@ Friend Class ExcelImport
                         cboTaxForm.SelectedValue = 0
                         cboTaxForm.Text = String.Empty
                         cboTaxForm.SelectedIndex = -1
+                        _vm = Nothing
+                        Exit Sub
                     End If
                 End If
 
@@ -318,10 +321,10 @@ Friend Class ExcelImport
             Exit Sub
         End If
 
-        _vm.CleanUpTempFolder()
+        If _vm IsNot Nothing Then _vm.CleanUpTempFolder()
 
         Dim CurrentTaxYear As Object = _BaseVM.SoftwareTaxYear
-        If templateName = "W2C" Then
+        If templateName = "W2C" AndAlso _vm IsNot Nothing Then
             _vm.CorrectedYear = txtYear.Text
             ' The placeholder "Year" counts as empty. A valid year lies between 1900 and the
             ' software tax year, inclusive.

@@ -41,7 +41,7 @@ namespace LanraNix.Utilities.View.WinForms
         {
             System.Windows.Forms.OpenFileDialog dlg = new System.Windows.Forms.OpenFileDialog();
 
-            dlg.Filter = "All Files (*.*)|*.*|" + "Excel files (*.xlsx)|*.xlsx|" + "XLS Files (*.xls)|*xls";
+            dlg.Filter = "All Files (*.*)|*.*|" + "Excel files (*.xlsx)|*.xlsx|" + "XLS Files (*.xls)|*.xls";
 
             if (dlg.ShowDialog() == System.Windows.Forms.DialogResult.OK)
             {
@@ -95,17 +95,16 @@ namespace LanraNix.Utilities.View.WinForms
             if (dlg.ShowDialog() == System.Windows.Forms.DialogResult.OK)
             {
                 string selectedToSaveFullName = dlg.FileName;
-                // Strips the default name to get the folder; this only works if the user kept the
-                // name taxform + ".xlsx".
-                string selectedDirectory = selectedToSaveFullName.Replace(taxform + ".xlsx", "");
+                string selectedDirectory = System.IO.Path.GetDirectoryName(selectedToSaveFullName);
+                string selectedName = System.IO.Path.GetFileNameWithoutExtension(selectedToSaveFullName);
                 short i = 0;
 
-                // Tries "taxform(1).xlsx", "taxform(2).xlsx" and so on until a name is free; the
+                // Tries "name(1).xlsx", "name(2).xlsx" and so on until a name is free; the
                 // checked cast throws past 32767.
                 while (My.MyProject.Computer.FileSystem.FileExists(selectedToSaveFullName))
                 {
                     i = checked((short)(i + 1));
-                    selectedToSaveFullName = selectedDirectory + taxform + "(" + i.ToString() + ").xlsx";
+                    selectedToSaveFullName = System.IO.Path.Combine(selectedDirectory, selectedName + "(" + i.ToString() + ").xlsx");
                 }
 
                 My.MyProject.Computer.FileSystem.CopyFile(originalTemplateFullName, selectedToSaveFullName);

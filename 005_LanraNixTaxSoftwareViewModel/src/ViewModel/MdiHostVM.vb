@@ -262,7 +262,7 @@ Namespace ViewModel
         ''' <summary>
         ''' Empties the Temp folder beside the program: files first, then subfolders.
         ''' </summary>
-        Public Sub CleanUpTempFolder()
+        Public Shared Sub CleanUpTempFolder()
             Dim info As New DirectoryInfo(Path.Combine(ProgramDirectory, "Temp"))
             If Not info.Exists Then
                 info.Create()
@@ -310,16 +310,13 @@ Namespace ViewModel
         End Sub
 
         ''' <summary>
-        ''' Loads Filers from vwFilers and returns their count.
+        ''' Loads Filers (with their details, which the import's checks read) and returns their count.
         ''' </summary>
         Public Function GetFilers() As Integer
-            Dim dt = GetTable(QueryBuilder.GetFilerList(), Nothing)
+            Dim dt = GetTable(QueryBuilder.GetPayers(), Nothing)
             Filers = New List(Of FilerVm)
             For Each row As DataRow In dt.Rows
-                Dim filer As New FilerVm()
-                filer.Id = CInt(row("Id"))
-                filer.LocationAndName = (row("location").ToString() & " " & row("name1").ToString()).Trim()
-                Filers.Add(filer)
+                Filers.Add(New FilerVm(row))
             Next
             BRollover = False
             Return Filers.Count

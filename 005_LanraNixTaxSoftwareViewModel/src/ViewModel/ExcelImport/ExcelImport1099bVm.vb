@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer)
+            MyBase.New(filer, "1099-B", "IrsFormData1099b")
         End Sub
     End Class
 End Namespace

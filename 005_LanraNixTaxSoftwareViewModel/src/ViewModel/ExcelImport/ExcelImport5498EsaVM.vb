@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer)
+            MyBase.New(filer, "5498-ESA", "IrsFormData5498Esa")
         End Sub
     End Class
 End Namespace

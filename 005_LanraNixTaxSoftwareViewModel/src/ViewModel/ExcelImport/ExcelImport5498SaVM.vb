@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer)
+            MyBase.New(filer, "5498-SA", "IrsFormData5498Sa")
         End Sub
     End Class
 End Namespace
