@@ -674,8 +674,8 @@ Friend Class ExcelImport
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdClose.Click
-        ' The host view model reloads its data after the dialog is disposed.
-        Me.Dispose()
+        ' The host view model reloads its data after the dialog is closed.
+        Close()
         _currMdiHostVm.GetData()
     End Sub
 

@@ -55,7 +55,6 @@ Partial Class PayeesErr
         Me.dgvErrors.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.dgvErrors.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvErrors.Location = New System.Drawing.Point(12, 44)
         Me.dgvErrors.Name = "dgvErrors"
         Me.dgvErrors.ReadOnly = True

@@ -24,6 +24,7 @@ Public Class PayeesErr
     Private Sub cboErrorList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboErrorList.SelectedIndexChanged
         Dim list = _errorLists.Rows(cboErrorList.SelectedIndex)
         dgvErrors.DataSource = _BaseExcelImport.GetErrors(CInt(list("FilerId")), list("FormType").ToString())
+        dgvErrors.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click

@@ -9,10 +9,10 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' The columns of a table (name, type, notnull, dflt_value).
+    ''' No row of the form table of a form type (menu text): its columns for the import.
     ''' </summary>
-    Public Shared Function GetTableColumns(ByVal tableName As String) As String
-        Return "PRAGMA table_info([" & tableName & "]);"
+    Public Shared Function GetEmptyForm(ByVal formType As String) As String
+        Return "SELECT * FROM [" & FormTableNames(formType) & "] WHERE 0"
     End Function
 
     ''' <summary>
@@ -24,10 +24,10 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @FilerId. Deletes the forms of one table of the payer's recipients.
+    ''' Parameter @FilerId. Deletes the payer's forms of a form type (menu text).
     ''' </summary>
-    Public Shared Function DeleteFormsOfFiler(ByVal tableName As String) As String
-        Return "DELETE FROM [" & tableName & "] WHERE RecipientId IN (SELECT Id FROM Recipient WHERE FilerId = @FilerId);"
+    Public Shared Function DeleteFormsOfFiler(ByVal formType As String) As String
+        Return "DELETE FROM [" & FormTableNames(formType) & "] WHERE RecipientId IN (SELECT Id FROM Recipient WHERE FilerId = @FilerId);"
     End Function
 
     ''' <summary>
@@ -44,18 +44,10 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds of the recipient's forms in one table.
+    ''' Parameter @RecipientId. The ClientIds of the recipient's forms of a form type (menu text).
     ''' </summary>
-    Public Shared Function GetClientIdsOfTable(ByVal tableName As String) As String
-        Return "SELECT ClientId FROM [" & tableName & "] WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
-    ''' Inserts one form row; each column takes parameter @column.
-    ''' </summary>
-    Public Shared Function InsertImportedForm(ByVal tableName As String, ByVal columns As IEnumerable(Of String)) As String
-        Return "INSERT INTO [" & tableName & "] (" & String.Join(", ", columns) & ") VALUES (" &
-               String.Join(", ", columns.Select(Function(c) "@" & c)) & ");"
+    Public Shared Function GetClientIdsOfForm(ByVal formType As String) As String
+        Return "SELECT ClientId FROM [" & FormTableNames(formType) & "] WHERE RecipientId = @RecipientId;"
     End Function
 
     ''' <summary>

@@ -12,7 +12,9 @@ Partial Public Class QueryBuilder
         {"1099-LTC", "IrsFormData1099Ltc"}, {"1099-MISC", "IrsFormData1099Misc"}, {"1099-R", "IrsFormData1099R"},
         {"1099-S", "IrsFormData1099S"}, {"3922", "IrsFormData3922"}, {"5498", "IrsFormData5498"},
         {"5498-ESA", "IrsFormData5498Esa"}, {"5498-SA", "IrsFormData5498Sa"}, {"W-2", "IrsFormDataW2"},
-        {"W-2C", "IrsFormDataW2c"}, {"W-2G", "IrsFormDataW2G"}}
+        {"W-2C", "IrsFormDataW2c"}, {"W-2G", "IrsFormDataW2G"}, {"1099-OID", "IrsFormData1099Oid"},
+        {"1099-PATR", "IrsFormData1099Patr"}, {"1099-Q", "IrsFormData1099Q"}, {"1099-SA", "IrsFormData1099Sa"},
+        {"3921", "IrsFormData3921"}}
 
     ''' <summary>
     ''' Parameter @FilerId. The recipients of the payer in entry order for a form type (menu text).

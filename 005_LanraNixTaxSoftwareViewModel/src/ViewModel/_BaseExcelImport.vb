@@ -9,9 +9,10 @@ Namespace ViewModel
 
     ''' <summary>
     ''' The Excel import of recipients or of one tax form for a payer; one subclass per form names the
-    ''' form and its table. The workbook's columns are the TemplateRelation rows of "Recipients List"
-    ''' (the recipient block every template starts with), then those of the form: ExcelName is the
-    ''' header, FormDBName the BusinessEntity or form column it fills.
+    ''' form, whose table QueryBuilder.FormTableNames gives. The workbook's columns are the
+    ''' TemplateRelation rows of "Recipients List" (the recipient block every template starts with),
+    ''' then those of the form: ExcelName is the header, FormDBName the BusinessEntity or form column
+    ''' it fills.
     ''' </summary>
     Public MustInherit Class _BaseExcelImport
         Inherits _BaseVM
@@ -26,15 +27,18 @@ Namespace ViewModel
         Protected ReadOnly CurrentFilerVm As FilerVm
         Private _recipientColumns As Dictionary(Of String, String)
         Private _formColumns As Dictionary(Of String, String)
-        Private _tableColumns As DataTable
+        ''' <summary>
+        ''' No row of the form table: its columns with their types and NOT NULL flags (AllowDBNull).
+        ''' </summary>
+        Private _formTable As DataTable
         Private _rows As DataTable
         Private _errors As DataTable
         Private ReadOnly _formKeys As New Dictionary(Of DataRow, KeyValuePair(Of Integer, String))
 
-        Protected Sub New(filer As FilerVm, formType As String, tableName As String)
+        Protected Sub New(filer As FilerVm, formType As String)
             CurrentFilerVm = filer
             Me.FormType = formType
-            Me.TableName = tableName
+            If formType <> RecipientsList Then TableName = QueryBuilder.FormTableNames(formType)
         End Sub
 
         ''' <summary>
@@ -65,7 +69,11 @@ Namespace ViewModel
             If _recipientColumns IsNot Nothing Then Return
             _recipientColumns = TemplateColumns(RecipientsList)
             _formColumns = If(TableName Is Nothing, New Dictionary(Of String, String), TemplateColumns(FormType))
-            If TableName IsNot Nothing Then _tableColumns = GetTable(QueryBuilder.GetTableColumns(TableName), Nothing)
+            If TableName Is Nothing Then Return
+            _formTable = New DataTable(TableName)
+            Using adapter As New SQLiteDataAdapter(QueryBuilder.GetEmptyForm(FormType), ConnectionString)
+                adapter.FillSchema(_formTable, SchemaType.Source)
+            End Using
         End Sub
 
         Private Shared Function TemplateColumns(form As String) As Dictionary(Of String, String)
@@ -129,7 +137,7 @@ Namespace ViewModel
         ''' recipients that have no form.
         ''' </summary>
         Public Sub DeleteData()
-            Execute(If(TableName Is Nothing, QueryBuilder.DeleteRecipientsWithoutForms(), QueryBuilder.DeleteFormsOfFiler(TableName)),
+            Execute(If(TableName Is Nothing, QueryBuilder.DeleteRecipientsWithoutForms(), QueryBuilder.DeleteFormsOfFiler(FormType)),
                     {New SQLiteParameter("@FilerId", CurrentFilerVm.Id)})
         End Sub
 
@@ -232,26 +240,27 @@ Namespace ViewModel
         Private Shared ReadOnly InvalidValue As New Object
 
         Private Function ColumnKind(dbName As String) As String
-            Dim type = _tableColumns.Rows.Cast(Of DataRow).First(Function(r) r("name").ToString() = dbName)("type").ToString().ToUpper()
-            If type.StartsWith("DECIMAL") Then Return "amount"
-            If type.StartsWith("INT") Then Return "number"
-            If type.StartsWith("BIT") Then Return "yes/no value"
-            If type.StartsWith("DATE") Then Return "date"
+            Select Case Type.GetTypeCode(_formTable.Columns(dbName).DataType)
+                Case TypeCode.Decimal, TypeCode.Double, TypeCode.Single : Return "amount"
+                Case TypeCode.Int16, TypeCode.Int32, TypeCode.Int64 : Return "number"
+                Case TypeCode.Boolean : Return "yes/no value"
+                Case TypeCode.DateTime : Return "date"
+            End Select
             Return "text"
         End Function
 
         ''' <summary>
-        ''' The value stored for the text of form column dbName: a Decimal, Integer, 0/1 (Y, N, X,
-        ''' Yes, No, True, False, 1, 0), an ISO date or the text; Nothing when blank; InvalidValue when
-        ''' the text does not fit the column.
+        ''' The value stored for the text of form column dbName: a Decimal, Integer, Boolean (Y, N, X,
+        ''' Yes, No, True, False, 1, 0; blank is No), a Date or the text; Nothing when blank;
+        ''' InvalidValue when the text does not fit the column.
         ''' </summary>
         Private Function FormValue(text As String, dbName As String) As Object
             text = text.Trim()
             Dim kind = ColumnKind(dbName)
             If kind = "yes/no value" Then
                 Select Case text.ToUpper()
-                    Case "", "0", "N", "NO", "FALSE" : Return 0
-                    Case "1", "X", "Y", "YES", "TRUE" : Return 1
+                    Case "", "0", "N", "NO", "FALSE" : Return False
+                    Case "1", "X", "Y", "YES", "TRUE" : Return True
                     Case Else : Return InvalidValue
                 End Select
             End If
@@ -265,7 +274,7 @@ Namespace ViewModel
                     Return If(Integer.TryParse(text, NumberStyles.Integer, CultureInfo.InvariantCulture, number), CObj(number), InvalidValue)
                 Case "date"
                     Dim day As Date
-                    Return If(Date.TryParse(text, CultureInfo.GetCultureInfo("en-US"), DateTimeStyles.None, day), CObj(day.ToString("yyyy-MM-dd")), InvalidValue)
+                    Return If(Date.TryParse(text, CultureInfo.GetCultureInfo("en-US"), DateTimeStyles.None, day), CObj(day), InvalidValue)
             End Select
             Return text
         End Function
@@ -360,7 +369,7 @@ Namespace ViewModel
             For Each row As DataRow In _rows.Rows
                 Dim id = RecipientId(Value(row, "TaxId"))
                 If Not used.ContainsKey(id) Then
-                    used(id) = GetTable(QueryBuilder.GetClientIdsOfTable(TableName), {New SQLiteParameter("@RecipientId", id)}).
+                    used(id) = GetTable(QueryBuilder.GetClientIdsOfForm(FormType), {New SQLiteParameter("@RecipientId", id)}).
                         Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
                 End If
                 Dim i = 0
@@ -379,28 +388,35 @@ Namespace ViewModel
         ''' </summary>
         Public Sub UpdateTaxForm(dt As DataTable)
             If TableName Is Nothing Then Return
+            Dim forms = _formTable.Clone()
             For Each row As DataRow In dt.Rows
-                Dim values As New Dictionary(Of String, Object)
-                For Each column As DataRow In _tableColumns.Rows
-                    Dim name = column("name").ToString()
-                    Select Case name
-                        Case "Id"
-                        Case "RecipientId" : values(name) = _formKeys(row).Key
-                        Case "ClientId" : values(name) = _formKeys(row).Value
-                        Case "RecipientIrsFormDataId" : values(name) = CurrentFilerVm.Id
-                        Case "TaxYear" : values(name) = SoftwareTaxYear
-                        Case "YearCorrected" : values(name) = CInt(Val(CorrectedYear))
-                        Case "IsFinished" : values(name) = 1
-                        Case Else
-                            If IsTrue(column("notnull")) AndAlso IsDBNull(column("dflt_value")) Then values(name) = 0
-                    End Select
+                Dim form = forms.NewRow()
+                For Each column As DataColumn In forms.Columns
+                    If Not column.AllowDBNull AndAlso Not column.AutoIncrement Then form(column) = If(column.DataType Is GetType(Boolean), CObj(False), 0)
                 Next
                 For Each column In _formColumns
-                    values(column.Value) = FormValue(row(column.Key).ToString(), column.Value)
+                    form(column.Value) = If(FormValue(row(column.Key).ToString(), column.Value), DBNull.Value)
                 Next
-                Execute(QueryBuilder.InsertImportedForm(TableName, values.Keys),
-                        values.Select(Function(v) New SQLiteParameter("@" & v.Key, v.Value)).ToArray())
+                Dim values As New Dictionary(Of String, Object) From {
+                    {"RecipientId", _formKeys(row).Key}, {"ClientId", _formKeys(row).Value}, {"RecipientIrsFormDataId", CurrentFilerVm.Id},
+                    {"TaxYear", SoftwareTaxYear}, {"YearCorrected", CInt(Val(CorrectedYear))}, {"IsFinished", True}}
+                For Each pair In values.Where(Function(v) forms.Columns.Contains(v.Key))
+                    form(pair.Key) = pair.Value
+                Next
+                forms.Rows.Add(form)
             Next
+            ' The command builder writes the INSERT of the form table, with the values as parameters.
+            Using connection As New SQLiteConnection(ConnectionString)
+                connection.Open()
+                Using adapter As New SQLiteDataAdapter(QueryBuilder.GetEmptyForm(FormType), connection), builder As New SQLiteCommandBuilder(adapter)
+                    adapter.InsertCommand = builder.GetInsertCommand()
+                    Using transaction = connection.BeginTransaction()
+                        adapter.InsertCommand.Transaction = transaction
+                        adapter.Update(forms)
+                        transaction.Commit()
+                    End Using
+                End Using
+            End Using
         End Sub
 
         ''' <summary>

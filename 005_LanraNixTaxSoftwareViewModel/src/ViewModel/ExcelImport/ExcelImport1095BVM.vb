@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1095-B", "IrsFormData1095B")
+            MyBase.New(filer, "1095-B")
         End Sub
     End Class
 End Namespace

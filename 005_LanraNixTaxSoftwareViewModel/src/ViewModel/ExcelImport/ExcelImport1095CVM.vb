@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1095-C", "IrsFormData1095C")
+            MyBase.New(filer, "1095-C")
         End Sub
     End Class
 End Namespace

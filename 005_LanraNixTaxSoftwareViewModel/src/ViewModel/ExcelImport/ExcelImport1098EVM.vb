@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1098-E", "IrsFormData1098E")
+            MyBase.New(filer, "1098-E")
         End Sub
     End Class
 End Namespace

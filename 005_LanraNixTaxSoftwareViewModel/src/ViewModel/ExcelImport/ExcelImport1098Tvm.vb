@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1098-T", "IrsFormData1098t")
+            MyBase.New(filer, "1098-T")
         End Sub
     End Class
 End Namespace

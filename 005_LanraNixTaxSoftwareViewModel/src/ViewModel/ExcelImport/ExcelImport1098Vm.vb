@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1098", "IrsFormData1098")
+            MyBase.New(filer, "1098")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-A", "IrsFormData1099A")
+            MyBase.New(filer, "1099-A")
         End Sub
     End Class
 End Namespace

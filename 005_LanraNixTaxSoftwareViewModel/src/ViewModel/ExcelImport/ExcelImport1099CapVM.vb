@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-CAP", "IrsFormData1099Cap")
+            MyBase.New(filer, "1099-CAP")
         End Sub
     End Class
 End Namespace

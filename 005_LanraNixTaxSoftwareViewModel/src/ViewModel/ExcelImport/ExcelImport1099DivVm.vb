@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-DIV", "IrsFormData1099Div")
+            MyBase.New(filer, "1099-DIV")
         End Sub
     End Class
 End Namespace

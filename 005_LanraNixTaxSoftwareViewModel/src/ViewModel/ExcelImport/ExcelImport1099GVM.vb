@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-G", "IrsFormData1099G")
+            MyBase.New(filer, "1099-G")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-INT", "IrsFormData1099Int")
+            MyBase.New(filer, "1099-INT")
         End Sub
     End Class
 End Namespace

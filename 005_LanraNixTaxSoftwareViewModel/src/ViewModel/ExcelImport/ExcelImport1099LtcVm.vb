@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-LTC", "IrsFormData1099Ltc")
+            MyBase.New(filer, "1099-LTC")
         End Sub
     End Class
 End Namespace

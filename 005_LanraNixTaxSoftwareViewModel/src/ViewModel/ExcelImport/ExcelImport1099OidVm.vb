@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-OID", "IrsFormData1099Oid")
+            MyBase.New(filer, "1099-OID")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-PATR", "IrsFormData1099Patr")
+            MyBase.New(filer, "1099-PATR")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-Q", "IrsFormData1099Q")
+            MyBase.New(filer, "1099-Q")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-R", "IrsFormData1099R")
+            MyBase.New(filer, "1099-R")
         End Sub
     End Class
 End Namespace

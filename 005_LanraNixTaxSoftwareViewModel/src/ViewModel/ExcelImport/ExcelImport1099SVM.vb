@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-S", "IrsFormData1099S")
+            MyBase.New(filer, "1099-S")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-SA", "IrsFormData1099Sa")
+            MyBase.New(filer, "1099-SA")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-B", "IrsFormData1099b")
+            MyBase.New(filer, "1099-B")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-C", "IrsFormData1099c")
+            MyBase.New(filer, "1099-C")
         End Sub
     End Class
 End Namespace

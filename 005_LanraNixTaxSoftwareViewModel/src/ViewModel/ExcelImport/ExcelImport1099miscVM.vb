@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "1099-MISC", "IrsFormData1099Misc")
+            MyBase.New(filer, "1099-MISC")
         End Sub
     End Class
 End Namespace

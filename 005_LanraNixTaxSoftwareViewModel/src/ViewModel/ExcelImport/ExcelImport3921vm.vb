@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "3921", "IrsFormData3921")
+            MyBase.New(filer, "3921")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "3922", "IrsFormData3922")
+            MyBase.New(filer, "3922")
         End Sub
     End Class
 End Namespace

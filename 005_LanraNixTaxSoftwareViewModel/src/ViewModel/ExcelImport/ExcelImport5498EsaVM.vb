@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "5498-ESA", "IrsFormData5498Esa")
+            MyBase.New(filer, "5498-ESA")
         End Sub
     End Class
 End Namespace

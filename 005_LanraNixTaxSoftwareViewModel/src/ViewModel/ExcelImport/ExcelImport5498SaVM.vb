@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "5498-SA", "IrsFormData5498Sa")
+            MyBase.New(filer, "5498-SA")
         End Sub
     End Class
 End Namespace

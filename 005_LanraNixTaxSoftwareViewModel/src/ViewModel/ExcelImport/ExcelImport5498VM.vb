@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "5498", "IrsFormData5498")
+            MyBase.New(filer, "5498")
         End Sub
     End Class
 End Namespace

@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "Recipients List", Nothing)
+            MyBase.New(filer, "Recipients List")
         End Sub
     End Class
 End Namespace

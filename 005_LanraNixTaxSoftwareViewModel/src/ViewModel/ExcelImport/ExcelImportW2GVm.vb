@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "W-2G", "IrsFormDataW2g")
+            MyBase.New(filer, "W-2G")
         End Sub
     End Class
 End Namespace

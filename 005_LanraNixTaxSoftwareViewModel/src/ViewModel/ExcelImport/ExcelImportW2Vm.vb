@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "W-2", "IrsFormDataW2")
+            MyBase.New(filer, "W-2")
         End Sub
     End Class
 End Namespace

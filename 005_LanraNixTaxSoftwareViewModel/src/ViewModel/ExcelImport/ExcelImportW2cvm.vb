@@ -7,7 +7,7 @@ Namespace ViewModel
         Inherits _BaseExcelImport
 
         Public Sub New(filer As FilerVm)
-            MyBase.New(filer, "W-2C", "IrsFormDataW2c")
+            MyBase.New(filer, "W-2C")
         End Sub
     End Class
 End Namespace
