@@ -42,6 +42,10 @@ Public Class DataList
             IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1098UC1)
         End If
+        If formType = IrsFormType.Form1099R Then
+            IrsForm1099RUC1 = New IrsForm1099RUC With {.Name = "IrsForm1099RUC1", .CurrentMdiHostVM = currentMdiHostVm}
+            pnlForm.Controls.Add(IrsForm1099RUC1)
+        End If
         pnlForm.Visible = FormUC IsNot Nothing
         If IsSummary Then
             gbxRecipients.Visible = False
@@ -62,6 +66,7 @@ Public Class DataList
     ''' </summary>
     Private ReadOnly Property FormUC As Object
         Get
+            If IrsForm1099RUC1 IsNot Nothing Then Return IrsForm1099RUC1
             Return IrsForm1098UC1
         End Get
     End Property
