@@ -119,8 +119,10 @@ Partial Public Class IrsForm1099RUC
 
         'Allow user to save correction even data is blank or zero 
         If chkIsCorrected.Checked AndAlso CheckAmtZero(txtAmtGrossDistribution.Text) Then
-            ' This skips the validator and the under-$10 notice, and leaves bChange as it was.
-            Return _VM.UpdateTaxData
+            ' This skips the validator and the under-$10 notice.
+            Dim saved As Dictionary(Of String, String) = _VM.UpdateTaxData
+            bChange = False
+            Return saved
         End If
 
 
@@ -144,8 +146,7 @@ Partial Public Class IrsForm1099RUC
             'Copy from view model to db
             If response.Count = 0 Then
                 response = _VM.UpdateTaxData()
-                ' The change flag is cleared only on the path that calls UpdateTaxData after
-                ' validation passes.
+                ' The change flag is cleared once UpdateTaxData has saved.
                 bChange = False
             End If
         End If

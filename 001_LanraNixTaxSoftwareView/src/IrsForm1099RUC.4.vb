@@ -169,7 +169,7 @@ Partial Public Class IrsForm1099RUC
         AddHandler txtStateDistribution1.Leave, AddressOf AmtBox_Leave
         AddHandler txtStateDistribution2.Leave, AddressOf AmtBox_Leave
     End Sub
-    Private Sub IrsForm1099RUC_KeyPressletter(sender As Object, e As KeyPressEventArgs)
+    Private Sub IrsForm1099RUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles txtState1.KeyPress, txtState2.KeyPress
         'Only letters and set length to 2
         Dim txtBox = TryCast(sender, TextBox)
         ' Only lower-case a to z and Backspace get through, so a typed capital is rejected.
@@ -181,6 +181,8 @@ Partial Public Class IrsForm1099RUC
         ' This runs before the pressed key is inserted, so the newest letter stays lower-case
         ' until the next key press or until StateBox_Leave.
         txtBox.Text = UCase(txtBox.Text)
+        ' Setting Text puts the caret at the start; the key goes in after the letters already typed.
+        txtBox.SelectionStart = txtBox.Text.Length
     End Sub
     ''' <summary>
     ''' Char.IsNumber also accepts non-ASCII numeric characters, not only 0 to 9.
