@@ -304,4 +304,5 @@ Partial Class DataList
     Friend WithEvents pnlForm As System.Windows.Forms.Panel
     Friend WithEvents IrsForm1098UC1 As IrsForm1098UC
     Friend WithEvents IrsForm1095BUC1 As IrsForm1095BUC
+    Friend WithEvents IrsForm1099RUC1 As IrsForm1099RUC
 End Class

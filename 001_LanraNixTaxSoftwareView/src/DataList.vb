@@ -46,6 +46,10 @@ Public Class DataList
             IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1095BUC1)
         End If
+        If formType = IrsFormType.Form1099R Then
+            IrsForm1099RUC1 = New IrsForm1099RUC With {.Name = "IrsForm1099RUC1", .CurrentMdiHostVM = currentMdiHostVm}
+            pnlForm.Controls.Add(IrsForm1099RUC1)
+        End If
         pnlForm.Visible = FormUC IsNot Nothing
         If IsSummary Then
             gbxRecipients.Visible = False
@@ -67,6 +71,7 @@ Public Class DataList
     Private ReadOnly Property FormUC As Object
         Get
             If IrsForm1095BUC1 IsNot Nothing Then Return IrsForm1095BUC1
+            If IrsForm1099RUC1 IsNot Nothing Then Return IrsForm1099RUC1
             Return IrsForm1098UC1
         End Get
     End Property
