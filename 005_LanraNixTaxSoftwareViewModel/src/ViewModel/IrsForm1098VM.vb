@@ -49,15 +49,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then
-                Dim used = GetTable(QueryBuilder.GetClientIds1098(), {New SQLiteParameter("@RecipientId", RecipientId)}).
-                    Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-                Dim i = 0
-                While used.Contains(GetLetter(i))
-                    i += 1
-                End While
-                TransId = GetLetter(i)
-            End If
+            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1098())
             Execute(If(isNew, QueryBuilder.Insert1098(), QueryBuilder.Update1098()), {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),
@@ -90,15 +82,6 @@ Namespace ViewModel
             Execute(QueryBuilder.Delete1098(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
             TransId = String.Empty
         End Sub
-
-        ''' <summary>
-        ''' The amount as a Decimal without commas; Nothing (NULL) when blank.
-        ''' </summary>
-        Private Shared Function Amount(ByVal text As String) As Object
-            Dim value = ValidationList.CheckAmtField(text)
-            If value = String.Empty Then Return Nothing
-            Return Decimal.Parse(value, NumberStyles.Number, CultureInfo.InvariantCulture)
-        End Function
 
         Private Shared Function IsoDate(ByVal text As String) As String
             If String.IsNullOrWhiteSpace(text) Then Return Nothing

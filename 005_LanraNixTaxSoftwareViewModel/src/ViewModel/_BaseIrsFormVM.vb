@@ -1,4 +1,5 @@
 Imports System.Data.SQLite
+Imports System.Globalization
 Imports LanraNix.Utilities
 
 Namespace ViewModel
@@ -40,6 +41,29 @@ Namespace ViewModel
         Public Function GetCountry(ByVal code As String) As String
             Dim dt = GetTable(QueryBuilder.GetCountryName(), {New SQLiteParameter("@CountryCode", code)})
             Return If(dt.Rows.Count = 0, code, dt.Rows(0)("Name").ToString())
+        End Function
+
+        ''' <summary>
+        ''' The first letter code (GetLetter) that none of the recipient's forms in usedSql (ClientId,
+        ''' parameter @RecipientId) uses yet.
+        ''' </summary>
+        Protected Function NewClientId(ByVal usedSql As String) As String
+            Dim used = GetTable(usedSql, {New SQLiteParameter("@RecipientId", RecipientId)}).
+                Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
+            Dim i = 0
+            While used.Contains(GetLetter(i))
+                i += 1
+            End While
+            Return GetLetter(i)
+        End Function
+
+        ''' <summary>
+        ''' The amount as a Decimal without commas; Nothing (NULL) when blank.
+        ''' </summary>
+        Protected Shared Function Amount(ByVal text As String) As Object
+            Dim value = ValidationList.CheckAmtField(text)
+            If value = String.Empty Then Return Nothing
+            Return Decimal.Parse(value, NumberStyles.Number, CultureInfo.InvariantCulture)
         End Function
 
         ''' <summary>
