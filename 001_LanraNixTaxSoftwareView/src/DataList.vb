@@ -42,6 +42,10 @@ Public Class DataList
             IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1098UC1)
         End If
+        If formType = IrsFormType.Form1099Misc Then
+            ucIrsForm1099misc = New IrsForm1099miscUC With {.Name = "ucIrsForm1099misc", .CurrentMdiHostVM = currentMdiHostVm}
+            pnlForm.Controls.Add(ucIrsForm1099misc)
+        End If
         pnlForm.Visible = FormUC IsNot Nothing
         If IsSummary Then
             gbxRecipients.Visible = False
@@ -62,6 +66,7 @@ Public Class DataList
     ''' </summary>
     Private ReadOnly Property FormUC As Object
         Get
+            If ucIrsForm1099misc IsNot Nothing Then Return ucIrsForm1099misc
             Return IrsForm1098UC1
         End Get
     End Property

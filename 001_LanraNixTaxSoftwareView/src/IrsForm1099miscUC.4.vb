@@ -350,9 +350,9 @@ Partial Public Class IrsForm1099miscUC
 
             Dim recipientList = myFiler.SaveData()
 
-            ' When SaveData returns nothing, the lists are refreshed and the first not-ready
+            ' When SaveData returns no messages, the lists are refreshed and the first not-ready
             ' recipient is loaded. If that grid is empty, nothing is loaded.
-            If recipientList.Count = 0 Then
+            If recipientList IsNot Nothing AndAlso recipientList.Count = 0 Then
 
                 tForm.CollectingRecipients()
 
