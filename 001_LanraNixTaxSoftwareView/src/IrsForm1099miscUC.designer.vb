@@ -2406,7 +2406,7 @@ Partial Class IrsForm1099miscUC
         ' 
         ' IrsForm1099miscUC
         ' 
-        AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
+        AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         AutoSize = True
         AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         BackColor = System.Drawing.Color.Silver
