@@ -304,4 +304,5 @@ Partial Class DataList
     Friend WithEvents pnlForm As System.Windows.Forms.Panel
     Friend WithEvents IrsForm1098UC1 As IrsForm1098UC
     Friend WithEvents ucIrsForm1099misc As IrsForm1099miscUC
+    Friend WithEvents IrsForm1095BUC1 As IrsForm1095BUC
 End Class
