@@ -112,15 +112,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then
-                Dim used = GetTable(QueryBuilder.GetClientIds1095B(), {New SQLiteParameter("@RecipientId", RecipientId)}).
-                    Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-                Dim i = 0
-                While used.Contains(GetLetter(i))
-                    i += 1
-                End While
-                TransId = GetLetter(i)
-            End If
+            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1095B())
             Dim payer = GetTable(QueryBuilder.GetFilerForForm(), {New SQLiteParameter("@FilerId", currFilerId)}).Rows(0)
             Dim values As New Dictionary(Of String, Object) From {
                 {"RecipientDob", IsoDate(RecipientDob)}, {"OriginCoverage", OriginCoverage}, {"IRSBox9", IRSBox9},
