@@ -42,6 +42,10 @@ Public Class DataList
             IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1098UC1)
         End If
+        If formType = IrsFormType.Form1099Misc Then
+            ucIrsForm1099misc = New IrsForm1099miscUC With {.Name = "ucIrsForm1099misc", .CurrentMdiHostVM = currentMdiHostVm}
+            pnlForm.Controls.Add(ucIrsForm1099misc)
+        End If
         If formType = IrsFormType.Form1095B Then
             IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1095BUC1)
@@ -70,6 +74,7 @@ Public Class DataList
     ''' </summary>
     Private ReadOnly Property FormUC As Object
         Get
+            If ucIrsForm1099misc IsNot Nothing Then Return ucIrsForm1099misc
             If IrsForm1095BUC1 IsNot Nothing Then Return IrsForm1095BUC1
             If IrsForm1099RUC1 IsNot Nothing Then Return IrsForm1099RUC1
             Return IrsForm1098UC1
