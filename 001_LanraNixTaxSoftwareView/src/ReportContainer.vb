@@ -48,7 +48,7 @@ Public Class ReportContainer
             ReportViewer1.Reset()
             ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
             ReportViewer1.LocalReport.DataSources.Clear()
-            Me.ReportBindingSource.DataSource = vbNull
+            Me.ReportBindingSource.DataSource = Nothing
 
             ' Earlier copies must be removed first, because the Add calls below fail if a table
             ' with the same name is already in the DataSet.
@@ -71,11 +71,10 @@ Public Class ReportContainer
 
             If ReportContainerVM.Dt2 IsNot Nothing Then
                 If dt2.Rows.Count > 0 Then
-                    ' AndAlso binds tighter than OrElse, so Table2 is used for a 1095-B2 or
-                    ' 1095-C2 form, or when the caption is "View Payer List". That caption is set
-                    ' after the payee list has been chosen, so it means the payee list is the one
-                    ' showing.
-                    If btReport.Visible = True AndAlso btReport.Text = "View Payer List" OrElse Form = "1095-B2" OrElse Form = "1095-C2" Then
+                    ' Table2 is used for a 1095-B2 or 1095-C2 form, or when the caption is "View
+                    ' Payer List" or "View Main ...". Those captions are set after the payee list
+                    ' or the continuation page has been chosen, so they mean that one is showing.
+                    If btReport.Visible = True AndAlso (btReport.Text = "View Payer List" OrElse btReport.Text.StartsWith("View Main")) OrElse Form = "1095-B2" OrElse Form = "1095-C2" Then
                         Me.ReportBindingSource.DataMember = "Table2"
                     Else
                         Me.ReportBindingSource.DataMember = "Table1"

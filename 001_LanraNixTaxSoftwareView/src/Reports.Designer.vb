@@ -25,6 +25,7 @@ Partial Class Reports
         Me.lblReports = New System.Windows.Forms.Label()
         Me.cboReports = New System.Windows.Forms.ComboBox()
         Me.pnlPayer = New System.Windows.Forms.Panel()
+        Me.cboPayer = New System.Windows.Forms.ComboBox()
         Me.lblPayer = New System.Windows.Forms.Label()
         Me.pnlRecipient = New System.Windows.Forms.Panel()
         Me.cboRecipient = New System.Windows.Forms.ComboBox()
@@ -61,11 +62,21 @@ Partial Class Reports
         '
         'pnlPayer
         '
+        Me.pnlPayer.Controls.Add(Me.cboPayer)
         Me.pnlPayer.Controls.Add(Me.lblPayer)
         Me.pnlPayer.Location = New System.Drawing.Point(12, 45)
         Me.pnlPayer.Name = "pnlPayer"
         Me.pnlPayer.Size = New System.Drawing.Size(356, 30)
         Me.pnlPayer.TabIndex = 2
+        '
+        'cboPayer
+        '
+        Me.cboPayer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboPayer.FormattingEnabled = True
+        Me.cboPayer.Location = New System.Drawing.Point(106, 3)
+        Me.cboPayer.Name = "cboPayer"
+        Me.cboPayer.Size = New System.Drawing.Size(250, 21)
+        Me.cboPayer.TabIndex = 1
         '
         'lblPayer
         '
@@ -139,6 +150,7 @@ Partial Class Reports
         '
         Me.cboSort.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSort.FormattingEnabled = True
+        Me.cboSort.Items.AddRange(New Object() {"TIN", "First Name", "Last Name", "Company Name"})
         Me.cboSort.Location = New System.Drawing.Point(118, 155)
         Me.cboSort.Name = "cboSort"
         Me.cboSort.Size = New System.Drawing.Size(250, 21)
@@ -194,6 +206,7 @@ Partial Class Reports
     Friend WithEvents lblReports As System.Windows.Forms.Label
     Friend WithEvents cboReports As System.Windows.Forms.ComboBox
     Friend WithEvents pnlPayer As System.Windows.Forms.Panel
+    Friend WithEvents cboPayer As System.Windows.Forms.ComboBox
     Friend WithEvents lblPayer As System.Windows.Forms.Label
     Friend WithEvents pnlRecipient As System.Windows.Forms.Panel
     Friend WithEvents cboRecipient As System.Windows.Forms.ComboBox

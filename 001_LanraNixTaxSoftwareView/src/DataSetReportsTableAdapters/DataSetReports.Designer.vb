@@ -190,12 +190,12 @@ Namespace DataSetReportsTableAdapters
                 " FilerEntity.CompOfficeCode AS Location,                          FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressSt"& _ 
                 "reetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2, FilerEntity"& _ 
                 ".AddressCity AS FilerCity, FilerEntity.AddressStateOrProvince AS FilerState, Fil"& _ 
-                "erEntity.AddressCountryCode + ',  ' + FilerEntity.AddressPostalCode A"& _ 
+                "erEntity.AddressCountryCode || ',  ' || FilerEntity.AddressPostalCode A"& _ 
                 "S FilerZip, FilerEntity.Phone,                          RecipientEntity.PersNameLa"& _ 
                 "st AS R_LNAME, Recipient.Id AS PERSID, RecipientEntity.AddressStreetLine1 AS Rec"& _ 
                 "Address1, RecipientEntity.AddressStreetLine2 AS RecAddress2, RecipientEntity.Add"& _ 
                 "ressCity AS RecCity, RecipientEntity.AddressStateOrProvince AS RecState, Recipie"& _ 
-                "ntEntity.AddressCountryCode + ',  ' + RecipientEntity.AddressPostalCod"& _ 
+                "ntEntity.AddressCountryCode || ',  ' || RecipientEntity.AddressPostalCod"& _ 
                 "e AS RecZip, RecipientEntity.PersNameMiddle AS R_MNAME,                          Recipi"& _ 
                 "entEntity.PersNameSuffix AS R_SUFFIX, p99.ClientId AS ID_CLIENT, p99.AccountNumb"& _ 
                 "er AS ACCT_NO, p99.IsSecondTaxIdNoticed AS IsSecondNoticed, p99.AmtPatronage AS "& _ 
