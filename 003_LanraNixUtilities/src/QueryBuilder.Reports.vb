@@ -34,9 +34,9 @@ Partial Public Class QueryBuilder
             Case Else
                 order = "PERSID"
         End Select
-        Return "SELECT f.Id AS COMPFEDID, f.name1 AS P_NAME, f.name2 AS P_NAME2, f.location AS Location, f.TaxId AS FEDERALID,
-                f.address1 AS P_ADDRLN1, f.address2 AS P_ADDRLN2, f.city AS FilerCity, f.state AS FilerState,
-                f.CountryCode || ',  ' || f.zip AS FilerZip, f.Phone, f.contactname AS ContactName, r.Id AS PERSID, " & RecipientReportColumns & "
+        Return "SELECT f.Id AS COMPFEDID, f.name1 AS P_NAME, r.Id AS PERSID, " & RecipientReportColumns & ",
+                f.name2 AS P_NAME2, f.location AS Location, f.TaxId AS FEDERALID, f.address1 AS P_ADDRLN1, f.address2 AS P_ADDRLN2,
+                f.city AS FilerCity, f.state AS FilerState, f.CountryCode || ',  ' || f.zip AS FilerZip, f.Phone, f.contactname AS ContactName
                 FROM vwFilers f LEFT OUTER JOIN vwRecipients r ON r.FilerId = f.Id
                 WHERE f.Id = @FilerId ORDER BY " & order & ";"
     End Function
@@ -57,12 +57,13 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Same parameters as GetSummaryReport. The continuation page of a 1095-B (Part IV lines 29-40)
-    ''' or 1095-C (Part III lines 23-34): the forms whose first continuation line is filled, with
-    ''' the continuation lines only.
+    ''' Same parameters as GetSummaryReport. The continuation page of a 1095-B (Part IV lines 29-40),
+    ''' else of a 1095-C (Part III lines 23-34), the only forms with one: the forms whose first
+    ''' continuation line is filled, with the continuation lines only.
     ''' </summary>
     Public Shared Function GetSummaryContinuationReport(ByVal formType As String) As String
-        Dim first As Integer = If(formType = "1095-B", 29, 23)
+        Dim form1095B As Boolean = formType = "1095-B"
+        Dim first As Integer = If(form1095B, 29, 23)
         Dim columns As New List(Of String)
         For line As Integer = first To first + 11
             Dim l As String = "L" & line
@@ -70,7 +71,7 @@ Partial Public Class QueryBuilder
                         String.Join(", ", {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}.Select(Function(m) "Is" & line & m)))
         Next
         Return "SELECT COMPFEDID, P_NAME, FEDERALID, PERSID, R_SSN, R_FNAME, R_LNAME, R_NAME2, " & String.Join(", ", columns) & "
-                FROM viewForm" & formType.Replace("-", "") & "PerRecipientPerFiler
+                FROM viewForm" & If(form1095B, "1095B", "1095C") & "PerRecipientPerFiler
                 WHERE COMPFEDID = @FilerId AND (@RecipientId = 0 OR PERSID = @RecipientId) AND IFNULL(IsVoid, 0) = 0
                 AND (IFNULL(L" & first & "_FirstName, '') <> '' OR IFNULL(L" & first & "_LastName, '') <> '' OR IFNULL(L" & first & "_TIN, '') <> '');"
     End Function
@@ -78,8 +79,10 @@ Partial Public Class QueryBuilder
     ''' <summary>
     ''' Parameter @FilerId. Totals Report of a form type other than W-2 (whose totals are the W-3's,
     ''' GetW3DataForPrint): the payer's row of IrsForm&lt;form&gt;Totals, sums of its finished forms.
+    ''' The 1095 forms have no totals (their edition has no Totals Report): no row.
     ''' </summary>
     Public Shared Function GetTotalsReport(ByVal formType As String) As String
+        If formType.StartsWith("1095") Then Return "SELECT * FROM vwFilers WHERE 0;"
         Return "SELECT * FROM IrsForm" & formType.Replace("-", "") & "Totals WHERE Id = @FilerId;"
     End Function
 

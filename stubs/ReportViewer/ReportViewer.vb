@@ -10,6 +10,7 @@ Public Class ReportViewer
     Private ReadOnly _title As New Label With {.Dock = DockStyle.Top, .Height = 24, .Font = New Font("Microsoft Sans Serif", 10.0!, FontStyle.Bold)}
     Private WithEvents _document As New PrintDocument
     Private _printRow As Integer
+    Private _printBand As Integer
 
     Private _localReport As New LocalReport
 
@@ -73,29 +74,37 @@ Public Class ReportViewer
 
     Private Sub Document_BeginPrint(sender As Object, e As PrintEventArgs) Handles _document.BeginPrint
         _printRow = 0
+        _printBand = 0
     End Sub
 
-    ''' <summary>Draws the title, the column headers and as many rows as fit, scaled to the page width.</summary>
+    ''' <summary>
+    ''' Draws the title, then the rows of one band of columns (as many as fit the page width at
+    ''' three quarters of their width on screen) under their headers; the next band follows on the
+    ''' next page once every row is printed. Heights are taken at 100 dpi, the page's unit.
+    ''' </summary>
     Private Sub Document_PrintPage(sender As Object, e As PrintPageEventArgs) Handles _document.PrintPage
+        Const scale As Single = 0.75F
         Dim g = e.Graphics
         Dim bounds = e.MarginBounds
-        Dim columns = _grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        Dim bands As New List(Of List(Of DataGridViewColumn))
+        For Each column In _grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex)
+            If bands.Count = 0 OrElse (bands.Last().Sum(Function(c) c.Width) + column.Width) * scale > bounds.Width Then bands.Add(New List(Of DataGridViewColumn))
+            bands.Last().Add(column)
+        Next
         Dim rows = _grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
-        Dim total = Math.Max(1, columns.Sum(Function(c) c.Width))
-        Dim scale = Math.Min(1.0F, bounds.Width / CSng(total))
-        Using font As New Font(_grid.Font.FontFamily, Math.Max(5.0F, 8.0F * scale)), bold As New Font(font, FontStyle.Bold), titleFont As New Font(_title.Font.FontFamily, 12.0F, FontStyle.Bold)
+        Using font As New Font(_grid.Font.FontFamily, 6.0F), bold As New Font(font, FontStyle.Bold), titleFont As New Font(_title.Font.FontFamily, 12.0F, FontStyle.Bold)
             Dim y As Single = bounds.Top
             g.DrawString(_title.Text, titleFont, Brushes.Black, bounds.Left, y)
-            y += titleFont.GetHeight(g) + 4
-            Dim lineHeight = bold.GetHeight(g) + 2
-            Dim format As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+            y += titleFont.GetHeight(100.0F) + 4
+            Dim lineHeight = bold.GetHeight(100.0F) + 2
+            Dim format As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap Or StringFormatFlags.NoClip}
+            Dim columns = If(bands.Count = 0, New List(Of DataGridViewColumn), bands(_printBand))
             Dim x As Single = bounds.Left
             For Each column In columns
                 g.DrawString(column.HeaderText, bold, Brushes.Black, New RectangleF(x, y, column.Width * scale, lineHeight), format)
                 x += column.Width * scale
             Next
             y += lineHeight
-            g.DrawLine(Pens.Black, bounds.Left, y, bounds.Left + total * scale, y)
             Do While _printRow < rows.Count AndAlso y + lineHeight <= bounds.Bottom
                 x = bounds.Left
                 For Each column In columns
@@ -106,7 +115,11 @@ Public Class ReportViewer
                 _printRow += 1
             Loop
         End Using
-        e.HasMorePages = _printRow < rows.Count
-        If Not e.HasMorePages Then _printRow = 0
+        If _printRow >= rows.Count Then
+            _printRow = 0
+            _printBand += 1
+        End If
+        e.HasMorePages = _printBand < bands.Count
+        If Not e.HasMorePages Then _printBand = 0
     End Sub
 End Class
