@@ -303,4 +303,5 @@ Partial Class DataList
     Friend WithEvents lblNoEntry As System.Windows.Forms.Label
     Friend WithEvents pnlForm As System.Windows.Forms.Panel
     Friend WithEvents IrsForm1098UC1 As IrsForm1098UC
+    Friend WithEvents ucIrsFormw2 As IrsFormw2UC
 End Class

@@ -42,6 +42,10 @@ Public Class DataList
             IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
             pnlForm.Controls.Add(IrsForm1098UC1)
         End If
+        If formType = IrsFormType.FormW2 Then
+            ucIrsFormw2 = New IrsFormw2UC With {.Name = "ucIrsFormw2", .CurrentMdiHostVm = currentMdiHostVm}
+            pnlForm.Controls.Add(ucIrsFormw2)
+        End If
         pnlForm.Visible = FormUC IsNot Nothing
         If IsSummary Then
             gbxRecipients.Visible = False
@@ -62,6 +66,7 @@ Public Class DataList
     ''' </summary>
     Private ReadOnly Property FormUC As Object
         Get
+            If ucIrsFormw2 IsNot Nothing Then Return ucIrsFormw2
             Return IrsForm1098UC1
         End Get
     End Property

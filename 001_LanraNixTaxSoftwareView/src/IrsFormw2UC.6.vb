@@ -42,8 +42,8 @@ Partial Public Class IrsFormw2UC
             ' The dialog's result is not checked here, so this save runs even after a cancel. The
             ' first not-ready row is reloaded only when SaveData returns an empty error list.
             frm.checkSave = "return"
-            Dim errList As List(Of String) = frm.SaveData()
-            If errList.Count = 0 Then
+            Dim errList As Dictionary(Of String, String) = frm.SaveData()
+            If errList IsNot Nothing AndAlso errList.Count = 0 Then
                 parenForm.CollectingRecipients()
                 If parenForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     parenForm.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True

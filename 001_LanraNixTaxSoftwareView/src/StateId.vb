@@ -58,7 +58,7 @@ Public Class StateId
 
     Private Sub btClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btClose.Click
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
     'Save State ID
