@@ -425,9 +425,9 @@ Partial Friend Class Filer
     End Sub
 
     Private Sub btnCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCancel.Click
-        ' Cancel leaves reload at 0 and disposes the form directly.
+        ' Cancel leaves reload at 0 and closes the form.
         _vm.reload = 0
-        Me.Dispose()
+        Me.Close()
     End Sub
     ''' <summary>
     ''' This returns Nothing when the recipient warning dialog below has already been shown. It
