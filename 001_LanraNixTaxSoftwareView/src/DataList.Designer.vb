@@ -306,4 +306,5 @@ Partial Class DataList
     Friend WithEvents ucIrsForm1099misc As IrsForm1099miscUC
     Friend WithEvents IrsForm1095BUC1 As IrsForm1095BUC
     Friend WithEvents IrsForm1099RUC1 As IrsForm1099RUC
+    Friend WithEvents ucIrsFormw2 As IrsFormw2UC
 End Class
