@@ -188,11 +188,6 @@ Namespace ViewModel
             Return CDate(stored).ToString("MM/dd/yyyy", CultureInfo.InvariantCulture)
         End Function
 
-        Private Shared Function IsoDate(ByVal text As String) As String
-            If String.IsNullOrWhiteSpace(text) Then Return Nothing
-            Return Date.ParseExact(text.Trim(), "MM/dd/yyyy", CultureInfo.InvariantCulture).ToString("yyyy-MM-dd")
-        End Function
-
     End Class
 
 End Namespace

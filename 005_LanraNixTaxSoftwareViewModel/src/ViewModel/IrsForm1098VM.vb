@@ -83,11 +83,6 @@ Namespace ViewModel
             TransId = String.Empty
         End Sub
 
-        Private Shared Function IsoDate(ByVal text As String) As String
-            If String.IsNullOrWhiteSpace(text) Then Return Nothing
-            Return Date.ParseExact(text.Trim(), "MM/dd/yyyy", CultureInfo.InvariantCulture).ToString("yyyy-MM-dd")
-        End Function
-
     End Class
 
 End Namespace

@@ -68,15 +68,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then
-                Dim used = GetTable(QueryBuilder.GetClientIds1099R(), {New SQLiteParameter("@RecipientId", RecipientId)}).
-                    Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-                Dim i = 0
-                While used.Contains(GetLetter(i))
-                    i += 1
-                End While
-                TransId = GetLetter(i)
-            End If
+            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1099R())
             Dim parameters As New List(Of SQLiteParameter) From {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),
@@ -128,15 +120,6 @@ Namespace ViewModel
             Execute(QueryBuilder.Delete1099R(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
             TransId = String.Empty
         End Sub
-
-        ''' <summary>
-        ''' The amount as a Decimal without commas; Nothing (NULL) when blank.
-        ''' </summary>
-        Private Shared Function Amount(ByVal text As String) As Object
-            Dim value = ValidationList.CheckAmtField(text)
-            If value = String.Empty Then Return Nothing
-            Return Decimal.Parse(value, NumberStyles.Number, CultureInfo.InvariantCulture)
-        End Function
 
         Private Shared Function WholeNumber(ByVal text As String) As Object
             If String.IsNullOrWhiteSpace(text) Then Return Nothing

@@ -102,11 +102,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then
-                Dim used = GetTable(QueryBuilder.GetClientIdsW2(), {New SQLiteParameter("@RecipientId", RecipientId)}).
-                    Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-                TransId = Enumerable.Range(0, 208).Select(Function(i) GetLetter(i)).First(Function(letter) Not used.Contains(letter))
-            End If
+            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIdsW2())
             Dim values As Object() = {ControlNo, Amount(Wages), Amount(FedIncomeTWH), Amount(SSWages), Amount(SSTWH),
                 Amount(MedicareWagesTips), Amount(MedicareTWH), Amount(SSTips), Amount(AllocatedTips), VerificationCode,
                 Amount(DependentCareBenefits), Amount(NonqualifiedPlans), CodeA, CodeB, CodeC, CodeD, Amount(AmtA),
@@ -131,15 +127,6 @@ Namespace ViewModel
             Execute(QueryBuilder.DeleteW2(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
             TransId = String.Empty
         End Sub
-
-        ''' <summary>
-        ''' The amount as a Decimal; Nothing (NULL) when blank.
-        ''' </summary>
-        Private Shared Function Amount(ByVal text As String) As Object
-            Dim value = ValidationList.CheckAmtField(text)
-            If value = String.Empty Then Return Nothing
-            Return Decimal.Parse(value, NumberStyles.Number, CultureInfo.InvariantCulture)
-        End Function
 
     End Class
 

@@ -67,6 +67,14 @@ Namespace ViewModel
         End Function
 
         ''' <summary>
+        ''' A "MM/DD/YYYY" date as "yyyy-MM-dd"; Nothing (NULL) when blank.
+        ''' </summary>
+        Protected Shared Function IsoDate(ByVal text As String) As String
+            If String.IsNullOrWhiteSpace(text) Then Return Nothing
+            Return Date.ParseExact(text.Trim(), "MM/dd/yyyy", CultureInfo.InvariantCulture).ToString("yyyy-MM-dd")
+        End Function
+
+        ''' <summary>
         ''' The payer's recipients for a form type (menu text): RecipientId, TaxIdAndEntityName
         ''' ("TIN-name") and ClientId; ready gives the saved forms, else the recipients without one.
         ''' </summary>
