@@ -252,6 +252,8 @@ Public Class EfileForms
 
             AddHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
             AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
+            ' As in the e-file branch: the counters, and Export only with a selection.
+            labChange(2)
 
         Else
             If MultiplePayer.Checked Then
@@ -785,6 +787,10 @@ Public Class EfileForms
                         _VM.GetSinglePayerToExport(DirectCast(RecipientsEfiled.SelectedItems(i), DataRowView).Row("Id").ToString, 1)
                     Next
                     _VM.ResetExport(_VM.TableList)
+                    ' Detached while rebinding, as in MultiplePayer_CheckedChanged: a selection in
+                    ' RecipientsEfiled would open the report dialog.
+                    RemoveHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
+                    RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                     RecipientsEfiled.DisplayMember = "EntityName1"
                     RecipientsEfiled.ValueMember = "id"
 
@@ -796,6 +802,8 @@ Public Class EfileForms
 
                     RecipientsToEfile.SelectedIndex = -1
                     RecipientsEfiled.SelectedIndex = -1
+                    AddHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
+                    AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
 
                 End If
             End If
@@ -836,6 +844,8 @@ Public Class EfileForms
 
                     If cboForm.SelectedItem IsNot Nothing Then
 
+                        RemoveHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
+                        RemoveHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                         RecipientsEfiled.DisplayMember = "EntityName1"
                         RecipientsEfiled.ValueMember = "id"
 
@@ -846,6 +856,8 @@ Public Class EfileForms
 
                         RecipientsToEfile.SelectedIndex = -1
                         RecipientsEfiled.SelectedIndex = -1
+                        AddHandler RecipientsToEfile.SelectedIndexChanged, AddressOf RecipientsToEfile_SelectedIndexChanged
+                        AddHandler RecipientsEfiled.SelectedIndexChanged, AddressOf RecipientsEfiled_SelectedIndexChanged
                     End If
 
                 End If
