@@ -368,10 +368,13 @@ Public Class LoginIn
                 frm.CreateAccountStep11.txtEmail.Text = txtEmail.Text.Trim()
                 ' Other open forms are closed before the modal account-creation dialog is shown.
                 MDIHOST.CloseForms()
-                Close()
-                Dispose()
+                ' Hidden while the account dialog is open, then closed and disposed: under Mono a
+                ' dialog disposed before another one opens never returns from its ShowDialog.
+                Hide()
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                Close()
+                Dispose()
             End If
         Catch generatedExceptionName As TimeoutException
             MsgBox("Your forms are in import queue. Visit " & partnerSite & " to check their status.", MsgBoxStyle.OkOnly, "Time Out")
