@@ -53,6 +53,8 @@ Friend Class AboutSoftware
     End Sub
 
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Close()
         Dispose()
     End Sub
     Private Property CurrMdiHostVm As New MdiHostVM

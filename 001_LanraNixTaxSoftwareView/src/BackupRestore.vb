@@ -11,6 +11,13 @@ Friend Class BackupRestore
 
 	Private _vm As BackupRestoreVm
 
+	Public Sub New()
+		InitializeComponent()
+		' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+		' out of the client area; setting the client size again keeps the designed one.
+		ClientSize = ClientSize
+	End Sub
+
 	Private Sub cmdBackup_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBackup.Click
 		Dim backupVm As New BackupRestoreVm
 		Dim sDate As String
@@ -54,6 +61,8 @@ Friend Class BackupRestore
 		' form then stays open.
 		If sMsg <> String.Empty Then
 			MsgBox(sMsg, MsgBoxStyle.Information, "Backup Database")
+			' Closed first: under Mono only closing gives the main window back from ShowDialog.
+			Close()
 			Dispose()
 			' BExit decides whether the whole program ends after a backup, not just this dialog.
 			If backupVm.BExit Then
@@ -63,6 +72,7 @@ Friend Class BackupRestore
 	End Sub
 
 	Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
+		Close()
 		Dispose()
 	End Sub
 
@@ -98,10 +108,11 @@ Friend Class BackupRestore
 		Cursor = Cursors.Default
 
 		' Any non-empty result is taken as success, and the program closes by disposing the MDI
-		' host.
+		' host. Under Mono that alone leaves this dialog and the process running, so End follows.
 		If sMsg <> String.Empty Then
 			MsgBox("Database of " & restoreVm.SoftwareName & " has been restored." & vbCrLf & "The software will now close.", MsgBoxStyle.Information, "Restore Database")
 			MdiHost.Dispose()
+			End
 		End If
 	End Sub
 

@@ -21,6 +21,8 @@ Public Class DeadLines
     ''' <param name="sender">The source of the event.</param>
     ''' <param name="e">The <see cref="EventArgs"/> instance containing the event data.</param>
     Private Sub cmdClose_Click(sender As Object, e As EventArgs) Handles cmdClose.Click
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Me.Close()
         Me.Dispose()
     End Sub
 

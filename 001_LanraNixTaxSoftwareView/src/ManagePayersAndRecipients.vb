@@ -31,6 +31,9 @@ Friend Class ManagePayersAndRecipients
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
+        ' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+        ' out of the client area; setting the client size again keeps the designed one.
+        ClientSize = ClientSize
         _currMdiHostVm = currentMdiHostVm
         _vm = New MasterPayersVm(currentMdiHostVm)
         ' This is an exact string match. Any other edition keeps the payer and recipient wording.

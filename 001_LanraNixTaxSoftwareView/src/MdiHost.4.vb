@@ -197,7 +197,10 @@ Partial Friend Class MdiHost
             If Not frm Is Nothing Then
                 frm.Show()
             Else
-                Dim frmMPR As New ManagePayersAndRecipients(Me.CurrMdiHostVm)
+                ' The window is made an MDI child before it is shown, as the DataList is. Made one
+                ' only in its own Load, it keeps under Mono the paint of a top-level window, which then
+                ' reaches it after CloseForms has disposed it.
+                Dim frmMPR As New ManagePayersAndRecipients(Me.CurrMdiHostVm) With {.MdiParent = Me}
                 frmMPR.Show()
 
             End If

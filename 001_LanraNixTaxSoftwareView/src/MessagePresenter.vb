@@ -10,6 +10,9 @@ Public Class MessagePresenter
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+        ' out of the client area; setting the client size again keeps the designed one.
+        ClientSize = ClientSize
 
     End Sub
     Public Sub New(Messages As Dictionary(Of String, String))
@@ -18,6 +21,8 @@ Public Class MessagePresenter
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' As in New() above.
+        ClientSize = ClientSize
 
         _Messages = Messages
 

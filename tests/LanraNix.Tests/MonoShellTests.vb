@@ -1,0 +1,64 @@
+Imports System.Data.SQLite
+Imports System.Threading
+Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.TaxSoftware.View
+Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
+Imports Assert = Xunit.Assert
+
+''' <summary>
+''' The main window under Mono: going from one window to the next through its menus.
+''' </summary>
+Public Class MonoShellTests
+
+    Private Const OwnKey As String = "ZXCV 9876 ASDF"
+
+    ''' <summary>
+    ''' Manage Payers &amp; Recipients is open and has a paint pending, as when the Tax Forms menu
+    ''' closes over it; choosing 1098 through the main window's own handler disposes it and opens
+    ''' the 1098 list, and the main window goes on running.
+    ''' </summary>
+    <Fact>
+    Public Sub TaxFormChosenWhileManageIsOpenOpensItsListAndKeepsTheMainWindow()
+        TestDatabase.Create()
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
+            "INSERT INTO SoftwareProductKey (CodeNumber, PartnerName, PartnerSite, SoftwareTitle) VALUES (@Code, 'Test partner', 'localhost', 'LSL'); UPDATE Preparer SET OptionToEfile = 'Denied';",
+            {New SQLiteParameter("@Code", OwnKey)})
+        Dim registration As New RegistrationVM
+        registration.UpdateProductKey(OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
+        registration.HasRegistered()
+        Dim payer As New FilerVm(New MdiHostVM, 0) With {.TaxId = "12-3456789", .EntityName1 = "Acme Corp", .OfficeLocationCode = "0001", .ContactPerson = "Pat Contact", .KindOfPayer = "941",
+            .EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Springfield", .StateOrProvince = "IL", .PostalCode = "62701", .CountryCode = "US"}}
+        payer.Phone.Number = "(555) 123-4567"
+        Assert.Empty(payer.Update())
+
+        ' A fault in the message loop is thrown on into the test, which it then fails.
+        Dim onFault As ThreadExceptionEventHandler = Sub(sender, e) Throw e.Exception
+        AddHandler Application.ThreadException, onFault
+        Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
+        Dim closing = False
+        AddHandler host.FormClosing, Sub() closing = True
+        Try
+            host.Show()
+            host.mnuManageFilersAndRecipients.PerformClick()
+            Dim manage = host.MdiChildren.OfType(Of ManagePayersAndRecipients)().Single()
+            Application.DoEvents()
+            manage.Invalidate()
+
+            host.mnu1098.PerformClick()
+            For i = 1 To 10
+                Application.DoEvents()
+                Thread.Sleep(20)
+            Next
+
+            Assert.True(manage.IsDisposed)
+            Assert.Equal(IrsFormType.Form1098, host.MdiChildren.OfType(Of DataList)().Single().SelectedIrsForm)
+            Assert.False(closing)
+        Finally
+            RemoveHandler Application.ThreadException, onFault
+            host.Dispose()
+            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+        End Try
+    End Sub
+
+End Class
