@@ -65,8 +65,10 @@ Friend Class BackupRestore
 			Close()
 			Dispose()
 			' BExit decides whether the whole program ends after a backup, not just this dialog.
+			' Under Mono Application.Exit leaves the process running without windows, so End follows.
 			If backupVm.BExit Then
 				Application.Exit()
+				End
 			End If
 		End If
 	End Sub
