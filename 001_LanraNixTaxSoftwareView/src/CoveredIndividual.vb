@@ -14,6 +14,9 @@ Public Class CoveredIndividual
         ' Add any initialization after the InitializeComponent() call.
         _currMdiHostVm = currentMdiHostVm
         Me.Text = "Form" & Formtype
+        ' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+        ' out of the client area; setting the client size again keeps the designed one.
+        ClientSize = ClientSize
         lbLine.Text = "Line: " & LineNum
     End Sub
     Private Sub txtFirstName_TextChanged(sender As Object, e As EventArgs) Handles txtLastName.TextChanged,

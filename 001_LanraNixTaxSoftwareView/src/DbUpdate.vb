@@ -8,6 +8,13 @@ Public Class DbUpdate
     Private _update As DbUpdateVm
     Private _finished As Boolean = False
 
+    Public Sub New()
+        InitializeComponent()
+        ' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+        ' out of the client area; setting the client size again keeps the designed one.
+        ClientSize = ClientSize
+    End Sub
+
     Private Sub DbUpdate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         _update = New DbUpdateVm
         AddHandler _update.ValueChanged, AddressOf ProgressBar_ValueChanged

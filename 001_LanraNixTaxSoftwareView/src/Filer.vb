@@ -691,6 +691,8 @@ Partial Friend Class Filer
         End If
 
         ' The form is disposed whether or not the deletion was confirmed.
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -6,10 +6,19 @@ Friend Class Instructions
   ''' </summary>
   Public Property SelectedIrsForm As IrsFormType
 
+  Public Sub New()
+    InitializeComponent()
+    ' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+    ' out of the client area; setting the client size again keeps the designed one.
+    ClientSize = ClientSize
+  End Sub
+
 #Region "Events..."
 
   Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
     ' After Dispose this instance cannot be shown again; callers need a new one.
+    ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+    Me.Close()
     Me.Dispose()
 
   End Sub

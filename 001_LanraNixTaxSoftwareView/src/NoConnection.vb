@@ -3,6 +3,14 @@ Option Explicit On
 
 Friend Class NoConnection
 	Inherits System.Windows.Forms.Form
+
+	Public Sub New()
+		InitializeComponent()
+		' ControlBox is off before Text gives the window its caption, and Mono then takes the caption
+		' out of the client area; setting the client size again keeps the designed one.
+		ClientSize = ClientSize
+	End Sub
+
 	Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
 		Me.Close()
 	End Sub

@@ -40,6 +40,8 @@ L0:
     Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
         Dim _rollOverVM As New RolloverDataVM
         _rollOverVM.UpdatePriorYearImportWhenExit(Me.txtPath.Text)
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Me.Close()
         Me.Dispose()
     End Sub
     ''' <summary>
@@ -49,6 +51,8 @@ L0:
         Dim _rollOverVM As New RolloverDataVM
         _rollOverVM.UpdatePriorYearImportWhenExit(Me.txtPath.Text)
         _vmPopup.CheckIsRegistration()
+        ' Closed first: under Mono only closing gives the main window back from ShowDialog.
+        Me.Close()
         Me.Dispose()
     End Sub
 
