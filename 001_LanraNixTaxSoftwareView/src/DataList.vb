@@ -14,7 +14,7 @@ Public Class DataList
     ''' <summary>
     ''' The forms a 1096 summarizes (their menu texts).
     ''' </summary>
-    Private Shared ReadOnly Forms1096 As String() = {"1098", "1098-E", "1098-T", "1099-A", "1099-B", "1099-C", "1099-CAP",
+    Friend Shared ReadOnly Forms1096 As String() = {"1098", "1098-E", "1098-T", "1099-A", "1099-B", "1099-C", "1099-CAP",
         "1099-DIV", "1099-G", "1099-INT", "1099-LTC", "1099-MISC", "1099-R", "1099-S", "3922", "5498", "5498-ESA", "5498-SA", "W-2G"}
 
     Public Property SelectedIrsForm As IrsFormType

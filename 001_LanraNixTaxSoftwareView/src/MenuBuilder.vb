@@ -4,8 +4,8 @@
 ''' </summary>
 Friend Class MenuBuilder
 
-    Private Shared ReadOnly TfpForms As String() = {"1096", "1098", "1098-T", "1099-B", "1099-C", "1099-DIV", "1099-INT", "1099-MISC", "1099-R", "1099-S", "W-2", "W-3"}
-    Private Shared ReadOnly AcaForms As String() = {"1094-B", "1094-C", "1095-B", "1095-C"}
+    Friend Shared ReadOnly TfpForms As String() = {"1096", "1098", "1098-T", "1099-B", "1099-C", "1099-DIV", "1099-INT", "1099-MISC", "1099-R", "1099-S", "W-2", "W-3"}
+    Friend Shared ReadOnly AcaForms As String() = {"1094-B", "1094-C", "1095-B", "1095-C"}
 
     ''' <summary>
     ''' LaserLink: every form, and the printer setup for the LaserLink program.

@@ -54,6 +54,7 @@ Friend Class Print1094Cmsg
 
     Public Sub New(currentMdiHostVm As MdiHostVM, Optional currentFiler As FilerVm = Nothing)
         CurrMdiHostVm = currentMdiHostVm
+        SelectedFiler = currentFiler
 
         InitializeComponent()
 
@@ -88,7 +89,7 @@ Friend Class Print1094Cmsg
         MdiHost.CloseForms()
         CurrMdiHostVm.GetData()
         CurrMdiHostVm.GetFilers()
-        Dim existingForm = DirectCast(MdiChildren.FirstOrDefault(Function(f) f.[GetType]() Is DataList.GetType()), DataList)
+        Dim existingForm = DirectCast(MdiHost.MdiChildren.FirstOrDefault(Function(f) f.[GetType]() Is DataList.GetType()), DataList)
 
         If existingForm IsNot Nothing Then
             ' An open 1095-B list gets focus instead of a second copy.
@@ -96,7 +97,7 @@ Friend Class Print1094Cmsg
                 existingForm.Focus()
                 Exit Sub
             Else
-                RemoveOwnedForm(existingForm)
+                MdiHost.RemoveOwnedForm(existingForm)
             End If
         End If
 

@@ -1,3 +1,6 @@
+Imports System.Data.SQLite
+Imports LanraNix.Utilities
+
 Namespace ViewModel
 
     ''' <summary>
@@ -5,26 +8,27 @@ Namespace ViewModel
     ''' "0" hides it).
     ''' </summary>
     Public Class PopupMessage
-
-        Private Const Job As String = "Printing: tax forms"
+        Inherits _BaseVM
 
         Public Sub New()
         End Sub
 
         Public Function CheckTestPrint() As Boolean
-            Throw New NotImplementedException(Job)
+            Dim row = GetPreparerRow()
+            Return row IsNot Nothing AndAlso IsTrue(row("IsTestPrint"))
         End Function
 
         Public Function CheckCorrection() As Boolean
-            Throw New NotImplementedException(Job)
+            Dim row = GetPreparerRow()
+            Return row IsNot Nothing AndAlso IsTrue(row("isCorrectMessage"))
         End Function
 
         Public Sub UpdateTestPrintMsg(ByVal value As String)
-            Throw New NotImplementedException(Job)
+            Execute(QueryBuilder.UpdateTestPrintMsg(), {New SQLiteParameter("@Value", value)})
         End Sub
 
         Public Sub UpdateCorrectMsg(ByVal value As String)
-            Throw New NotImplementedException(Job)
+            Execute(QueryBuilder.UpdateCorrectMsg(), {New SQLiteParameter("@Value", value)})
         End Sub
 
     End Class

@@ -1,0 +1,168 @@
+Imports System.Data.SQLite
+Imports LanraNix.TaxSoftware.Enums
+Imports LanraNix.TaxSoftware.View
+Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
+Imports Assert = Xunit.Assert
+
+''' <summary>
+''' Print Tax Forms: the pages TaxPrint draws from the forms' data, the 1094-C notice before
+''' printing, and the printer setup.
+''' </summary>
+Public Class TaxPrintTests
+
+    Private _filerId As Integer
+    Private _recipientId As Integer
+
+    ''' <summary>
+    ''' A fresh database with one payer and one recipient.
+    ''' </summary>
+    Private Sub NewDatabase()
+        TestDatabase.Create()
+        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());", "12-3456789", "Lender Bank", "")
+        _recipientId = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (last_insert_rowid(), " & _filerId & ");", "123-45-6781", "", "Ann")
+    End Sub
+
+    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
+        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
+                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, 'Lee', '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
+                   linkSql & " SELECT last_insert_rowid();"
+        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
+            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)), New SQLiteParameter("@First", firstName)}).Tables(0).Rows(0)(0))
+    End Function
+
+    Private Sub Execute(sql As String)
+        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, sql.Replace("@R", _recipientId.ToString()).Replace("@F", _filerId.ToString()), Nothing)
+    End Sub
+
+    Private Shared Function OpenTaxPrint(formType As String) As TaxPrint
+        Dim window As New TaxPrint(New MdiHostVM, Nothing, Nothing)
+        window.Show()
+        Application.DoEvents()
+        window.cboTaxForm.SelectedItem = formType
+        Return window
+    End Function
+
+    ''' <summary>
+    ''' Draws the pages of the checked forms into a bitmap through the print code; the texts of each page.
+    ''' </summary>
+    Private Shared Function PrintPages(window As TaxPrint, height As Integer) As List(Of List(Of String))
+        Dim pages As New List(Of List(Of String))
+        window.StartPrinting()
+        Using page As New Bitmap(850, 1100), g = Graphics.FromImage(page)
+            Dim more As Boolean
+            Do
+                g.Clear(Color.White)
+                more = window.PrintNextPage(g, New Rectangle(50, 50, 750, height))
+                pages.Add(window.PageTexts.ToList())
+            Loop While more
+        End Using
+        Return pages
+    End Function
+
+    <Fact>
+    Public Sub Form1098AndW2PagesHoldTheEnteredValues()
+        NewDatabase()
+        Execute("INSERT INTO IrsFormData1098 (RecipientId, RecipientIrsFormDataId, AccountNumber, AmtMortgageInterest, AmtPointPaid, OriginationDate, IsSameAddress,
+                 IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished) VALUES (@R, @F, 'LOAN1', 1234.5, 100, '03/07/2015', 1, 0, 0, 2018, 0, 'A', 0, 1);
+                 INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, CodeA, AmtA, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay,
+                 IsVoid, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished, StateCode1, AmtStateWages1) VALUES (@R, 52000, 6100.25, 'D', 1500, 0, 1, 0, 0, 2018, 0, 'A', 0, 1, 'TX', 52000);")
+
+        Using window = OpenTaxPrint("1098")
+            Assert.Equal({"123-45-6781-Ann Lee (A)"}, window.lstRecipients.CheckedItems.Cast(Of String))
+            Assert.Equal({"Copy A", "Copy 1", "Copy B", "Copy 2", "Copy C"}, window.cboCopy.Items.Cast(Of String))
+            window.cboCopy.SelectedItem = "Copy B"
+            Dim page = PrintPages(window, 1000).Single()
+            Assert.Equal("Form 1098   Copy B   Tax year 2018", page(0))
+            For Each expected In {"12-3456789", "123-45-6781", "Ann Lee", "LOAN1", "1 Mortgage interest received from payer(s)/borrower(s)", "1,234.50",
+                              "03/07/2015", "6 Points paid on purchase of principal residence", "100.00"}
+                Assert.Contains(expected, page)
+            Next
+            Assert.Contains("Lender Bank 1 Main St Austin TX US,  78701 5125550100", page)
+
+            ' On a short page the boxes go on over a continued page, none drawn twice.
+            Dim pages = PrintPages(window, 300)
+            Assert.True(pages.Count > 1)
+            Assert.EndsWith("(continued)", pages(1)(0))
+            Assert.Equal(page.Skip(1), pages.SelectMany(Function(p) p.Skip(1)))
+
+            window.cboTaxForm.SelectedItem = "W-2"
+            Assert.Equal("Copy D", window.cboCopy.Items.Cast(Of String).Last())
+            page = PrintPages(window, 1000).Single()
+            For Each expected In {"a Employee's social security number", "123-45-6781", "1 Wages, tips, other compensation", "52,000.00",
+                              "2 Federal income tax withheld", "6,100.25", "D 1,500.00", "13 Retirement plan", "X", "TX", "Ann Lee"}
+                Assert.Contains(expected, page)
+            Next
+
+            ' The W-3 sums the W-2 of the payer.
+            window.cboTaxForm.SelectedItem = "W-3"
+            Assert.False(window.cboCopy.Enabled)
+            page = PrintPages(window, 1000).Single()
+            Assert.Contains("52,000.00", page)
+            Assert.Contains("1", page)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Form1094CNoticeContinuesOrReopensTheList()
+        NewDatabase()
+        Execute("INSERT INTO IrsFormData1094C (FilerId, TotalFormCount, IsAuthoritative, IsQualifyingOffer, IsSection4980h, Is98percent, IsCorrected, FILING) VALUES (@F, 3, 1, 0, 0, 0, 0, 'P');")
+        Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
+        Try
+            Using window = OpenTaxPrint("1094-C")
+                Assert.Equal(1, window.lstRecipients.CheckedItems.Count)
+                Assert.True(AnswerNotice(window, "Continue to Print"))
+                Assert.Contains("18 Total number of Forms 1095-C submitted with this transmittal", PrintPages(window, 1000).First())
+
+                Assert.False(AnswerNotice(window, "Update Form"))
+                Dim list = host.MdiChildren.OfType(Of DataList)().Single()
+                Assert.Equal(IrsFormType.ALE1095BForm, list.SelectedIrsForm)
+            End Using
+        Finally
+            host.Dispose()
+            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Asks TaxPrint to print and clicks the button of that text on the 1094-C notice.
+    ''' </summary>
+    Private Shared Function AnswerNotice(window As TaxPrint, answer As String) As Boolean
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       Dim notice = Application.OpenForms.OfType(Of Print1094Cmsg)().FirstOrDefault()
+                                       If notice Is Nothing Then Return
+                                       timer.Stop()
+                                       notice.picALE1094C.Controls.OfType(Of Button)().Single(Function(b) b.Text = answer).PerformClick()
+                                   End Sub
+            timer.Start()
+            Return window.ConfirmPrint()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PrinterSetupStoresTheChoiceAndMakesItTheDefault()
+        NewDatabase()
+        Dim host As New MdiHostVM
+        host.GetApplicationSettings()
+        Dim printer = Printing.PrinterSettings.InstalledPrinters.Cast(Of String)().First()
+        Try
+            Using dialog As New Printers()
+                dialog.Show()
+                Application.DoEvents()
+                Assert.Contains(printer, dialog.cboPrinters.Items.Cast(Of String))
+                dialog.cboPrinters.Text = printer
+                dialog.cmdOK.PerformClick()
+                Assert.True(dialog.IsDisposed)
+            End Using
+            Assert.Equal(printer, GetSetting(_BaseVM.SoftwareTitle, "Settings", "Tax Form Printer"))
+            Dim lpstat As New ProcessStartInfo("lpstat", "-d") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Using p = Process.Start(lpstat)
+                Assert.EndsWith(": " & printer, p.StandardOutput.ReadToEnd().Trim())
+            End Using
+        Finally
+            DeleteSetting(_BaseVM.SoftwareTitle)
+        End Try
+    End Sub
+
+End Class
