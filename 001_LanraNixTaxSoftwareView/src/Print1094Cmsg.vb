@@ -119,6 +119,8 @@ Friend Class Print1094Cmsg
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         ' True tells the caller to go ahead and print.
         msgResult = True
+        ' Closed first: under Mono only closing gives the other windows back from ShowDialog.
+        Close()
         Dispose()
     End Sub
 

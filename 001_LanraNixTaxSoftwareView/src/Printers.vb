@@ -13,6 +13,8 @@ Friend Class Printers
 
 #Region "Cancel Button Code"
 	Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
+		' Closed first: under Mono only closing gives the main window back from ShowDialog.
+		Me.Close()
 		Me.Dispose()
 	End Sub
 #End Region
@@ -30,12 +32,14 @@ Friend Class Printers
 					.SetDefaultPrinter(cboPrinters.Text)
 				End With
 			End If
+			Me.Close()
 			Me.Dispose()
 		Catch ex As Exception
 			' Only the missing-printer error warns and closes the dialog; any other error is
 			' ignored and leaves it open.
 			If ex.Message.Contains("There is no printer") Then
 				MsgBox("Please check if your selected printer is connected.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Printer")
+				Me.Close()
 				Me.Dispose()
 			End If
 		End Try

@@ -31,10 +31,10 @@ Public Class TaxPrint
         _currMdiHostVm = currentMdiHostVm
         _currentFiler = currentFiler
         _currentRecipient = currentRecipient
+        MdiParent = Application.OpenForms.OfType(Of MdiHost)().FirstOrDefault()
     End Sub
 
     Private Sub TaxPrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If MdiParent Is Nothing Then MdiParent = Application.OpenForms.OfType(Of MdiHost)().FirstOrDefault()
         Top = 0
         Left = 0
         ' The edition's forms, as its Tax Forms menu shows them.
@@ -51,10 +51,14 @@ Public Class TaxPrint
         AddHandler cboTaxForm.SelectedIndexChanged, AddressOf FormOrPayerChanged
         AddHandler cboPayer.SelectedIndexChanged, AddressOf FormOrPayerChanged
         FormOrPayerChanged(Nothing, EventArgs.Empty)
+    End Sub
 
-        ' The test-print steps, until the user turns them off.
+    ''' <summary>
+    ''' The test-print steps, over this window, until the user turns them off.
+    ''' </summary>
+    Private Sub TaxPrint_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         If New PopupMessage().CheckTestPrint() Then
-            Dim notice As New RollOverMsg(_currMdiHostVm) With {.Text = "Test Print"}
+            Dim notice As New RollOverMsg(_currMdiHostVm) With {.Text = "Test Print", .MdiParent = MdiParent}
             notice.picEfileMsg.Visible = False
             notice.pnlEfileACAmsg.Visible = False
             notice.Show()
@@ -100,16 +104,20 @@ Public Class TaxPrint
         Return True
     End Function
 
-    Private Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click
+    Private Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click, btnPrint.Click
         If Not ConfirmPrint() Then Return
-        pdTaxForms.DefaultPageSettings.Landscape = optLandscape.Checked
-        ppdTaxForms.ShowDialog()
-    End Sub
-
-    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
-        If Not ConfirmPrint() Then Return
-        pdTaxForms.DefaultPageSettings.Landscape = optLandscape.Checked
-        pdTaxForms.Print()
+        Try
+            pdTaxForms.DefaultPageSettings.Landscape = optLandscape.Checked
+            If sender Is btnPreview Then
+                ppdTaxForms.ShowDialog()
+            Else
+                ' A preview leaves its own controller on the document under Mono.
+                pdTaxForms.PrintController = New StandardPrintController()
+                pdTaxForms.Print()
+            End If
+        Catch ex As InvalidPrinterException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
+        End Try
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
@@ -141,6 +149,7 @@ Public Class TaxPrint
         PageTexts.Clear()
         If _formIndex >= _printRows.Count Then Return False
         Dim boxes = _vm.Boxes(_printRows(_formIndex))
+        g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         Using titleFont As New Font("Arial", 12, FontStyle.Bold), labelFont As New Font("Arial", 6.5!), valueFont As New Font("Arial", 9)
             Dim title = "Form " & _vm.FormType & "   " & cboCopy.Text & "   Tax year " & _BaseVM.SoftwareTaxYear & If(_boxIndex > 0, "   (continued)", "")
             DrawText(g, title, titleFont, New RectangleF(bounds.Left, bounds.Top, bounds.Width, 24))
@@ -152,15 +161,15 @@ Public Class TaxPrint
                 Dim box = boxes(_boxIndex)
                 If box.Wide AndAlso column > 0 Then
                     column = 0
-                    y += 40
+                    y += 46
                 End If
                 Dim width = If(box.Wide, bounds.Width, cellWidth)
-                Dim height = If(box.Wide, Math.Max(40, g.MeasureString(box.Value, valueFont, CInt(width) - 6).Height + 18), 40)
+                Dim height = If(box.Wide, Math.Max(46, g.MeasureString(box.Value, valueFont, CInt(width) - 6).Height + 26), 46)
                 If y + height > bounds.Bottom AndAlso _boxIndex > first Then Return True
                 Dim cell As New RectangleF(bounds.Left + column * cellWidth, y, width, height)
                 g.DrawRectangle(Pens.Black, cell.X, cell.Y, cell.Width, cell.Height)
-                DrawText(g, box.Label, labelFont, New RectangleF(cell.X + 3, cell.Y + 2, cell.Width - 6, 12))
-                DrawText(g, box.Value, valueFont, New RectangleF(cell.X + 3, cell.Y + 15, cell.Width - 6, cell.Height - 16))
+                DrawText(g, box.Label, labelFont, New RectangleF(cell.X + 3, cell.Y + 2, cell.Width - 6, 22))
+                DrawText(g, box.Value, valueFont, New RectangleF(cell.X + 3, cell.Y + 24, cell.Width - 6, cell.Height - 25))
                 If box.Wide OrElse column = 2 Then
                     column = 0
                     y += height
@@ -175,8 +184,15 @@ Public Class TaxPrint
         Return _formIndex < _printRows.Count
     End Function
 
+    ''' <summary>
+    ''' Draws text as a path, in points at 100 page units an inch: Mono's printer places plain text
+    ''' at another scale than lines.
+    ''' </summary>
     Private Sub DrawText(ByVal g As Graphics, ByVal text As String, ByVal font As Font, ByVal area As RectangleF)
         PageTexts.Add(text)
-        g.DrawString(text, font, Brushes.Black, area)
+        Using path As New Drawing2D.GraphicsPath()
+            path.AddString(text, font.FontFamily, CInt(font.Style), font.SizeInPoints * 100 / 72, area, StringFormat.GenericDefault)
+            g.FillPath(Brushes.Black, path)
+        End Using
     End Sub
 End Class
