@@ -303,5 +303,8 @@ Partial Class DataList
     Friend WithEvents lblNoEntry As System.Windows.Forms.Label
     Friend WithEvents pnlForm As System.Windows.Forms.Panel
     Friend WithEvents IrsForm1098UC1 As IrsForm1098UC
+    Friend WithEvents ucIrsForm1099misc As IrsForm1099miscUC
     Friend WithEvents IrsForm1095BUC1 As IrsForm1095BUC
+    Friend WithEvents IrsForm1099RUC1 As IrsForm1099RUC
+    Friend WithEvents ucIrsFormw2 As IrsFormw2UC
 End Class

@@ -38,14 +38,19 @@ Public Class DataList
         dgvRecipFormsReadyForFiling.AutoGenerateColumns = False
         dgvSummary.AutoGenerateColumns = False
         Text = Text & " - " & EnumUtil.GetEnumDescription(formType)
-        If formType = IrsFormType.Form1098 Then
-            IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
-            pnlForm.Controls.Add(IrsForm1098UC1)
-        End If
-        If formType = IrsFormType.Form1095B Then
-            IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
-            pnlForm.Controls.Add(IrsForm1095BUC1)
-        End If
+        Select Case formType
+            Case IrsFormType.Form1098
+                IrsForm1098UC1 = New IrsForm1098UC With {.Name = "IrsForm1098UC1", .CurrentMdiHostVM = currentMdiHostVm}
+            Case IrsFormType.Form1099Misc
+                ucIrsForm1099misc = New IrsForm1099miscUC With {.Name = "ucIrsForm1099misc", .CurrentMdiHostVM = currentMdiHostVm}
+            Case IrsFormType.Form1099R
+                IrsForm1099RUC1 = New IrsForm1099RUC With {.Name = "IrsForm1099RUC1", .CurrentMdiHostVM = currentMdiHostVm}
+            Case IrsFormType.FormW2
+                ucIrsFormw2 = New IrsFormw2UC With {.Name = "ucIrsFormw2", .CurrentMdiHostVm = currentMdiHostVm}
+            Case IrsFormType.Form1095B
+                IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
+        End Select
+        If FormUC IsNot Nothing Then pnlForm.Controls.Add(FormUC)
         pnlForm.Visible = FormUC IsNot Nothing
         If IsSummary Then
             gbxRecipients.Visible = False
@@ -66,7 +71,10 @@ Public Class DataList
     ''' </summary>
     Private ReadOnly Property FormUC As Object
         Get
+            If ucIrsForm1099misc IsNot Nothing Then Return ucIrsForm1099misc
             If IrsForm1095BUC1 IsNot Nothing Then Return IrsForm1095BUC1
+            If IrsForm1099RUC1 IsNot Nothing Then Return IrsForm1099RUC1
+            If ucIrsFormw2 IsNot Nothing Then Return ucIrsFormw2
             Return IrsForm1098UC1
         End Get
     End Property

@@ -61,6 +61,12 @@ Partial Friend Class MdiHost
 
             Me.Cursor = Cursors.Default
 
+            ' An older database is brought up to date in the progress window.
+            If New ViewModel.Forms.Popups.DbUpdateVm().IsNeeded() Then
+                Dim dbUpdateWindow As New DbUpdate
+                dbUpdateWindow.ShowDialog()
+            End If
+
             Dim result As String = CurrMdiHostVm.CheckRegistration()
 
             ' Only the exact string "False" opens registration. Any other result is treated as
@@ -197,7 +203,10 @@ Partial Friend Class MdiHost
             If Not frm Is Nothing Then
                 frm.Show()
             Else
-                Dim frmMPR As New ManagePayersAndRecipients(Me.CurrMdiHostVm)
+                ' The window is made an MDI child before it is shown, as the DataList is. Made one
+                ' only in its own Load, it keeps under Mono the paint of a top-level window, which then
+                ' reaches it after CloseForms has disposed it.
+                Dim frmMPR As New ManagePayersAndRecipients(Me.CurrMdiHostVm) With {.MdiParent = Me}
                 frmMPR.Show()
 
             End If

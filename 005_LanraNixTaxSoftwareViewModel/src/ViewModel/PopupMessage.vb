@@ -24,11 +24,11 @@ Namespace ViewModel
         End Function
 
         Public Sub UpdateTestPrintMsg(ByVal value As String)
-            Execute(QueryBuilder.UpdateTestPrintMsg(), {New SQLiteParameter("@Value", value)})
+            Execute(QueryBuilder.UpdateTestPrintMessage(), {New SQLiteParameter("@Value", CInt(value))})
         End Sub
 
         Public Sub UpdateCorrectMsg(ByVal value As String)
-            Execute(QueryBuilder.UpdateCorrectMsg(), {New SQLiteParameter("@Value", value)})
+            Execute(QueryBuilder.UpdateCorrectionMessage(), {New SQLiteParameter("@Value", CInt(value))})
         End Sub
 
     End Class
