@@ -30,7 +30,11 @@ Public Class ReportViewer
 
     Public Sub New()
         Dim tools As New ToolStrip
-        tools.Items.Add("Print", Nothing, Sub() Run(Sub() _document.Print()))
+        ' A preview leaves its own controller on the document under Mono, so Print sets the standard one.
+        tools.Items.Add("Print", Nothing, Sub() Run(Sub()
+                                                        _document.PrintController = New StandardPrintController()
+                                                        _document.Print()
+                                                    End Sub))
         tools.Items.Add("Print Preview", Nothing, Sub() Run(Sub()
                                                                 Using preview As New PrintPreviewDialog With {.Document = _document}
                                                                     preview.ShowDialog(Me)
