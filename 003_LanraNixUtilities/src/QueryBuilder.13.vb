@@ -197,12 +197,13 @@ Partial Public Class QueryBuilder
         If formType = "1095-C" Then
             Stmt += "INNER JOIN IrsFormData1095C frm ON r.Id = frm.RecipientId "
         End If
+        If formType = "W-2C" Then Stmt += "INNER JOIN IrsFormDataW2c frm ON r.Id = frm.RecipientId "
         ' IsVoid and IsEfile are not qualified with a table name. Each must exist in only one of
         ' the joined tables, or SQLite rejects the name as ambiguous.
         Stmt += " INNER JOIN BusinessEntity bus ON bus.Id=f.FilerEntityId WHERE IsVoid = 0 "
-        If formType <> "W-2" Then
+        If formType <> "W-2" AndAlso formType <> "W-2C" Then
             Stmt += " and frm.IsCorrected = 0 "
-        Else
+        ElseIf formType = "W-2" Then
             ' W-2 rows are filtered on AmtWages instead of IsCorrected, so corrected W-2 forms
             ' still count toward a payer.
             Stmt += " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
@@ -277,10 +278,11 @@ Partial Public Class QueryBuilder
             If formType = "1095-C" Then
                 Stmt += "INNER JOIN IrsFormData1095C frm On r.Id = frm.RecipientId "
             End If
+            If formType = "W-2C" Then Stmt += "INNER JOIN IrsFormDataW2c frm On r.Id = frm.RecipientId "
             ' Both the W-2 query and this one keep only forms with IsEfile = 1.
             Stmt += " INNER JOIN BusinessEntity bus ON bus.Id = r.RecipientEntityId 
                     INNER JOIN BusinessEntity bus2 ON  bus2.Id = f.FilerEntityId 
-                    WHERE f.id = " & FilterId & " And frm.IsCorrected = 0 and frm.IsEfile = 1;"
+                    WHERE f.id = " & FilterId & If(formType = "W-2C", "", " And frm.IsCorrected = 0") & " and frm.IsEfile = 1;"
         End If
         Return Stmt
     End Function
@@ -334,11 +336,12 @@ Partial Public Class QueryBuilder
         If formType = "1095-C" Then
             Stmt += "INNER JOIN IrsFormData1095C frm ON r.Id = frm.RecipientId "
         End If
+        If formType = "W-2C" Then Stmt += "INNER JOIN IrsFormDataW2c frm ON r.Id = frm.RecipientId "
         ' filerId is an Integer, so only a number is added to the SQL text.
         Stmt += " INNER JOIN BusinessEntity bus ON bus.Id = r.RecipientEntityId WHERE IsVoid = 0 and f.id = " & filerId
-        If formType <> "W-2" Then
+        If formType <> "W-2" AndAlso formType <> "W-2C" Then
             Stmt += " and frm.IsCorrected = 0 "
-        Else
+        ElseIf formType = "W-2" Then
             Stmt += " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
         End If
         If isEfile = 0 Then

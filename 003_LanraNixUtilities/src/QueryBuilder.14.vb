@@ -73,6 +73,7 @@ Partial Public Class QueryBuilder
         If formType = "1095-C" Then
             strSQL = strSQL & "IrsFormData1095C "
         End If
+        If formType = "W-2C" Then strSQL = strSQL & "IrsFormDataW2c "
         If formType = "1094-C" Then
             strSQL = strSQL & "IrsFormData1094C "
         End If
@@ -81,10 +82,10 @@ Partial Public Class QueryBuilder
         ' inner joins. The payer entity is a left join, so a filer with no entity row still
         ' returns its forms with NULL payer columns.
         strSQL = strSQL & " irs INNER JOIN Recipient r on r.Id=irs.RecipientId INNer join BusinessEntity rbus on rbus.id=r.RecipientEntityId INNER JOIN Filer f on f.id=r.FilerId Left join BusinessEntity pbus on pbus.id=f.FilerEntityId where "
-        ' W-2 rows are returned whatever their IsCorrected value. Every other type returns only
+        ' W-2 and W-2C rows are returned whatever their IsCorrected value. Every other type returns only
         ' rows with IsCorrected = 0. The trailing "And" is completed by the filer condition
         ' appended next.
-        If formType <> "W-2" Then
+        If formType <> "W-2" AndAlso formType <> "W-2C" Then
             strSQL = strSQL & "irs.IsCorrected = 0 And  "
         End If
 
@@ -166,15 +167,16 @@ Partial Public Class QueryBuilder
         If formType = "1095-C" Then
             strSQL = strSQL & "IrsFormData1095C "
         End If
+        If formType = "W-2C" Then strSQL = strSQL & "IrsFormDataW2c "
 
         If formType = "1094-C" Then
             strSQL = strSQL & "IrsFormData1094C "
         End If
 
         strSQL = strSQL & " irs INNER JOIN Recipient r on r.Id=irs.RecipientId INNer join BusinessEntity rbus on rbus.id=r.RecipientEntityId INNER JOIN Filer f on f.id=r.FilerId Left join BusinessEntity pbus on pbus.id=f.FilerEntityId where "
-        ' As in GetTaxDataByFiler, the IsCorrected test is skipped for W-2 only, so a corrected
+        ' As in GetTaxDataByFiler, the IsCorrected test is skipped for W-2 and W-2C, so a corrected
         ' W-2 can still be fetched by Id.
-        If formType <> "W-2" Then
+        If formType <> "W-2" AndAlso formType <> "W-2C" Then
             strSQL = strSQL & "irs.IsCorrected = 0 And  "
         End If
 
@@ -283,6 +285,7 @@ Partial Public Class QueryBuilder
         If FormType = "1095-C" Then
             tblName = "IrsFormData1095C "
         End If
+        If FormType = "W-2C" Then tblName = "IrsFormDataW2c "
 
         strSQL = "Update " & tblName & " SET IsEfile = " & IsEfile & " WHERE Id = " & Id
 

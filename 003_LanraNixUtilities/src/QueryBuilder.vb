@@ -254,7 +254,7 @@ Partial Public Class QueryBuilder
 
 
 	''' <summary>
-	''' Only these six formType values map to a table. Any other value leaves sTable empty and
+	''' Only these seven formType values map to a table. Any other value leaves sTable empty and
 	''' yields "select * FROM  WHERE RecipientId = 5", which SQLite rejects. recipientId is an
 	''' Integer, so only a number is placed in the text. For example, 42 with "1099-G" gives "select
 	''' * FROM IrsFormData1099G WHERE RecipientId = 42". Neither ByRef argument is changed.
@@ -272,6 +272,7 @@ Partial Public Class QueryBuilder
 			Case "5498-Sa" : sTable = "IrsFormData5498Sa"
 			Case "1095-B" : sTable = "IrsFormData1095B"
 			Case "1095-C" : sTable = "IrsFormData1095C"
+			Case "W-2C" : sTable = "IrsFormDataW2c"
 		End Select
 
 		sReturnQuery = "select * FROM " & sTable & " WHERE RecipientId = " & recipientId
