@@ -307,4 +307,5 @@ Partial Class DataList
     Friend WithEvents IrsForm1095BUC1 As IrsForm1095BUC
     Friend WithEvents IrsForm1099RUC1 As IrsForm1099RUC
     Friend WithEvents ucIrsFormw2 As IrsFormw2UC
+    Friend WithEvents ucIrsFormW2C As IrsFormW2CUC
 End Class

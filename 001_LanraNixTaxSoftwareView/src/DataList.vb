@@ -49,6 +49,8 @@ Public Class DataList
                 ucIrsFormw2 = New IrsFormw2UC With {.Name = "ucIrsFormw2", .CurrentMdiHostVm = currentMdiHostVm}
             Case IrsFormType.Form1095B
                 IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
+            Case IrsFormType.FormW2C
+                ucIrsFormW2C = New IrsFormW2CUC With {.Name = "ucIrsFormW2C", .CurrentMdiHostVM = currentMdiHostVm}
         End Select
         If FormUC IsNot Nothing Then pnlForm.Controls.Add(FormUC)
         pnlForm.Visible = FormUC IsNot Nothing
@@ -75,6 +77,7 @@ Public Class DataList
             If IrsForm1095BUC1 IsNot Nothing Then Return IrsForm1095BUC1
             If IrsForm1099RUC1 IsNot Nothing Then Return IrsForm1099RUC1
             If ucIrsFormw2 IsNot Nothing Then Return ucIrsFormw2
+            If ucIrsFormW2C IsNot Nothing Then Return ucIrsFormW2C
             Return IrsForm1098UC1
         End Get
     End Property
