@@ -102,11 +102,4 @@ Partial Public Class QueryBuilder
                 WHERE INSTR(SoftwareVersion, @Code) > 0 ORDER BY Id;"
     End Function
 
-    ''' <summary>
-    ''' Id, name and location code of every payer, ordered by name.
-    ''' </summary>
-    Public Shared Function GetFilerList() As String
-        Return "SELECT Id, name1, location FROM vwFilers ORDER BY name1;"
-    End Function
-
 End Class

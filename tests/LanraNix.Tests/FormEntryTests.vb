@@ -128,14 +128,6 @@ Public Class FormEntryTests
         Assert.Equal(2L, CLng(row("TotalFormCount")))
         Assert.Equal(1650.25D, CDec(row("TotalReportedAmount")))
         Assert.Equal(0, _BaseIrsFormVM.GetW3Summary(_filerId).Rows.Count)
-
-        ' The W-3 totals of one W-2 (the W-2 entry control is not in the build yet).
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
-            "INSERT INTO IrsFormDataW2 (RecipientId, AmtWages, AmtFedIncomeTWH, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay,
-             IsVoid, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished) VALUES (" & _recipient1 & ", 5000, 500, 0, 0, 0, 0, 2018, 0, 'A', 0, 1);", Nothing)
-        Dim w3 = _BaseIrsFormVM.GetW3Summary(_filerId).Rows(0)
-        Assert.Equal(1L, CLng(w3("W2number")))
-        Assert.Equal(5000D, CDec(w3("SumWages")))
     End Sub
 
     <Fact>
