@@ -14,7 +14,7 @@ Public Class DataList
     ''' <summary>
     ''' The forms a 1096 summarizes (their menu texts).
     ''' </summary>
-    Private Shared ReadOnly Forms1096 As String() = {"1098", "1098-E", "1098-T", "1099-A", "1099-B", "1099-C", "1099-CAP",
+    Friend Shared ReadOnly Forms1096 As String() = {"1098", "1098-E", "1098-T", "1099-A", "1099-B", "1099-C", "1099-CAP",
         "1099-DIV", "1099-G", "1099-INT", "1099-LTC", "1099-MISC", "1099-R", "1099-S", "3922", "5498", "5498-ESA", "5498-SA", "W-2G"}
 
     Public Property SelectedIrsForm As IrsFormType
@@ -49,6 +49,8 @@ Public Class DataList
                 ucIrsFormw2 = New IrsFormw2UC With {.Name = "ucIrsFormw2", .CurrentMdiHostVm = currentMdiHostVm}
             Case IrsFormType.Form1095B
                 IrsForm1095BUC1 = New IrsForm1095BUC With {.Name = "IrsForm1095BUC1", .CurrentMdiHostVM = currentMdiHostVm}
+            Case IrsFormType.FormW2C
+                ucIrsFormW2C = New IrsFormW2CUC With {.Name = "ucIrsFormW2C", .CurrentMdiHostVM = currentMdiHostVm}
         End Select
         If FormUC IsNot Nothing Then pnlForm.Controls.Add(FormUC)
         pnlForm.Visible = FormUC IsNot Nothing
@@ -75,6 +77,7 @@ Public Class DataList
             If IrsForm1095BUC1 IsNot Nothing Then Return IrsForm1095BUC1
             If IrsForm1099RUC1 IsNot Nothing Then Return IrsForm1099RUC1
             If ucIrsFormw2 IsNot Nothing Then Return ucIrsFormw2
+            If ucIrsFormW2C IsNot Nothing Then Return ucIrsFormW2C
             Return IrsForm1098UC1
         End Get
     End Property
