@@ -352,7 +352,9 @@ Public Class LoginIn
                     End Select
 
                     ' Reached after every branch, including those that caught an error, so the
-                    ' dialog never stays open after a correct login.
+                    ' dialog never stays open after a correct login. Closed first: under Mono only
+                    ' closing gives the main window back from ShowDialog.
+                    Close()
                     Dispose()
                 Else
                     ' The dialog stays open so the user can retry or use Forgot Password.
@@ -366,9 +368,13 @@ Public Class LoginIn
                 frm.CreateAccountStep11.txtEmail.Text = txtEmail.Text.Trim()
                 ' Other open forms are closed before the modal account-creation dialog is shown.
                 MDIHOST.CloseForms()
-                Dispose()
+                ' Hidden while the account dialog is open, then closed and disposed: under Mono a
+                ' dialog disposed before another one opens never returns from its ShowDialog.
+                Hide()
                 frm.StartPosition = FormStartPosition.CenterScreen
                 frm.ShowDialog()
+                Close()
+                Dispose()
             End If
         Catch generatedExceptionName As TimeoutException
             MsgBox("Your forms are in import queue. Visit " & partnerSite & " to check their status.", MsgBoxStyle.OkOnly, "Time Out")
