@@ -189,8 +189,14 @@ Public Class ExcelImportTests
                 If box Is Nothing OrElse Not answered.Add(box) Then Return
                 Dim controls = AllControls(box)
                 Dim fileName = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                If fileName IsNot Nothing Then fileName.Text = file
                 Dim button = controls.OfType(Of Button).FirstOrDefault(Function(c) {answer, "&Open", "Open", "&Yes", "Yes", "OK", "&OK", "Close"}.Contains(c.Text))
+                If fileName IsNot Nothing Then
+                    ' Mono's file dialog refuses every file while the folder it shows is missing (a
+                    ' remembered folder since deleted leaves it on ~/Desktop): it opens the file's folder first.
+                    fileName.Text = Path.GetDirectoryName(file)
+                    button.PerformClick()
+                    fileName.Text = file
+                End If
                 seen.Add(box.Text)
                 If button IsNot Nothing Then box.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
             End Sub
