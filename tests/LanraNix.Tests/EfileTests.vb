@@ -23,30 +23,19 @@ Public Class EfileTests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.CreateRegistered()
-        _payer = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Lender Bank", "", "")
-        _bob = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _payer & ");", "401-23-4561", "", "Bob", "Zane")
-        _ann = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _payer & ");", "401-23-4562", "", "Ann", "Young")
+        _payer = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _bob = TestDatabase.InsertRecipient(_payer, "401-23-4561", "Bob", "Zane")
+        _ann = TestDatabase.InsertRecipient(_payer, "401-23-4562", "Ann", "Young")
+        ' Empty, not NULL: the e-file labels join the middle name in, and a NULL would blank them.
+        TestDatabase.Execute("UPDATE BusinessEntity SET EntityName2 = '', PersNameMiddle = '';")
         For Each recipient In {_bob, _ann}
-            Execute("INSERT INTO IrsFormData1098 (RecipientId, AmtMortgageInterest, IsSameAddress, IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished)
+            TestDatabase.Execute("INSERT INTO IrsFormData1098 (RecipientId, AmtMortgageInterest, IsSameAddress, IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished)
                      VALUES (" & recipient & ", 1000, 0, 0, 0, 2018, 0, 'A', 0, 1);")
         Next
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, first As String, last As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, EntityName2, TaxId, IsTaxIdSSN, PersNameFirst, PersNameMiddle, PersNameLast, AddressStreetLine1,
-                   AddressCity, AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, '', @TaxId, 1, @First, '', @Last, '1 Main St',
-                   'Austin', 'TX', '78701', 'US', '5125550100');" & linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@First", first), New SQLiteParameter("@Last", last)}).Tables(0).Rows(0)(0))
-    End Function
-
-    Private Shared Sub Execute(sql As String)
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, sql, Nothing)
-    End Sub
-
     Private Shared Function Preparer() As DataRow
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetPreparer()).Tables(0).Rows(0)
+        Return TestDatabase.Query(QueryBuilder.GetPreparer()).Rows(0)
     End Function
 
     Private Shared Function Labels(table As DataTable) As String()
@@ -150,7 +139,7 @@ Public Class EfileTests
     <Fact>
     Public Sub FormsAreCollectedSentMarkedAndReset()
         NewDatabase()
-        Execute("INSERT INTO IrsFormData1094C (FilerId, TotalFormCount, IsAuthoritative, IsQualifyingOffer, IsSection4980h, Is98percent, IsCorrected, FILING)
+        TestDatabase.Execute("INSERT INTO IrsFormData1094C (FilerId, TotalFormCount, IsAuthoritative, IsQualifyingOffer, IsSection4980h, Is98percent, IsCorrected, FILING)
                  VALUES (" & _payer & ", 2, 1, 0, 0, 0, 0, 'O');
                  UPDATE TemplateRelation SET FormBoxName = 'Box1' WHERE FormDBName = 'AmtMortgageInterest' AND FormType = '1098';")
         Dim vm As New EfileFormsVM With {.TableList = New List(Of DataTable), .TableListFor94C = New List(Of DataTable), .SelectedItem = "1098", .SelectedValue = CStr(_payer)}
@@ -174,7 +163,7 @@ Public Class EfileTests
         vm.MarkSent()
         Assert.Equal(0, vm.GetEmployeeByFormType("1098", 0, CStr(_payer), "TIN").Rows.Count)
         Assert.Equal(2, vm.GetEmployeeByFormType("1098", 1, CStr(_payer), "TIN").Rows.Count)
-        Assert.True(CBool(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT IsEFile FROM IrsFormData1094C;").Tables(0).Rows(0)(0)))
+        Assert.True(CBool(TestDatabase.Value("SELECT IsEFile FROM IrsFormData1094C;")))
         Dim list As New EfileReportVm
         Assert.Equal("Lender Bank", list.GetFilterByFormType("1098").Rows(0)("EntityName1"))
         Assert.Equal({"401-23-4561", "401-23-4562"}, list.GetEmployeeEfileByFilter("1098", CStr(_payer)).Rows.Cast(Of DataRow)().Select(Function(r) r("TIN").ToString()).OrderBy(Function(t) t).ToArray())
@@ -237,11 +226,11 @@ Public Class EfileTests
     Public Sub TwoFormsAreEfiledThroughTheEfileWindow()
         NewDatabase()
         Dim hostVm As New MdiHostVM
-        Dim account = New EfileServiceClient(hostVm.GetEFile1Site("QWER 1234 TYUI") & hostVm.webservice).GetCreateOrGetAccountResponse(
-            "QWER 1234 TYUI", "LL", "guid", NewEmail(), "Secret12!", "Olive", "Owner", "", "10 Elm St", "", "Austin", "TX", "78701", "5125550199", "", "")
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, QueryBuilder.UpdateGUID(), {
+        Dim account = New EfileServiceClient(hostVm.GetEFile1Site(TestDatabase.OwnKey) & hostVm.webservice).GetCreateOrGetAccountResponse(
+            TestDatabase.OwnKey, "LL", "guid", NewEmail(), "Secret12!", "Olive", "Owner", "", "10 Elm St", "", "Austin", "TX", "78701", "5125550199", "", "")
+        TestDatabase.Execute(QueryBuilder.UpdateGUID(),
             New SQLiteParameter("@InstallGuid", "guid"), New SQLiteParameter("@Userid", account.UserId.ToString()), New SQLiteParameter("@ErrorLink", ""),
-            New SQLiteParameter("@UserEmail", "owner@example.test"), New SQLiteParameter("@IsAccountCreated", True)})
+            New SQLiteParameter("@UserEmail", "owner@example.test"), New SQLiteParameter("@IsAccountCreated", True))
         Dim outbox = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "E-file", "outbox")
 
         Using host As New Form With {.IsMdiContainer = True}

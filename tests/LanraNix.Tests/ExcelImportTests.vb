@@ -87,29 +87,25 @@ Public Class ExcelImportTests
         Return {dtErr.Rows.Count, dt.Rows.Count}
     End Function
 
-    Private Shared Function Query(sql As String) As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql).Tables(0)
-    End Function
-
     <Fact>
     Public Sub RecipientsListImportsGoodRowsRecordsTheBadOneAndOverwritesOrAdds()
         TestDatabase.Create()
         Dim payer = NewPayer()
         Dim vm As New ExcelImportRecipient(payer)
         Assert.Equal({1, 2}, Import(vm, Book(vm, Person("123-45-6781", "Ann"), Person("123-45-678", "Bob"), "RFIN=12-3456780;RcompName=Cy Corp;RAddress1=9 Elm;RCity=Reno;RState=nv;RZip=89501"), False))
-        Dim stored = Query("SELECT be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId ORDER BY r.Id")
+        Dim stored = TestDatabase.Query("SELECT be.* FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId ORDER BY r.Id")
         Assert.Equal({DataEncryption.Encrypt("123-45-6781"), DataEncryption.Encrypt("12-3456780")}, stored.Rows.Cast(Of DataRow).Select(Function(r) r("TaxId")))
         Assert.Equal({"NV", "US"}, {stored.Rows(1)("AddressStateOrProvince"), stored.Rows(1)("AddressCountryCode")})
-        Dim err = Query("SELECT * FROM ErrorExcel").Rows.Cast(Of DataRow).Single()
+        Dim err = TestDatabase.Query("SELECT * FROM ErrorExcel").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"Recipients List", "3", "RFIN", "The Tax Id must have 9 digits.", DataEncryption.Encrypt("123-45-678")},
                      {err("FormType"), err("RowNumber").ToString(), err("FieldName"), err("Message"), err("TaxId")})
 
         ' Add keeps Ann as she is and appends Dee; Overwrite replaces the list (Ann now in Dallas).
         Import(vm, Book(vm, Person("123-45-6781", "Ann", "RCity=Dallas"), Person("123-45-6784", "Dee")), True)
-        Assert.Equal({"Austin", "Reno", "Austin"}, Query("SELECT AddressCity FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId ORDER BY r.Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"Austin", "Reno", "Austin"}, TestDatabase.Query("SELECT AddressCity FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId ORDER BY r.Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Import(vm, Book(vm, Person("123-45-6781", "Ann", "RCity=Dallas")), False)
-        Assert.Equal({"Dallas"}, Query("SELECT AddressCity FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-        Assert.Equal(0, Query("SELECT * FROM ErrorExcel").Rows.Count)
+        Assert.Equal({"Dallas"}, TestDatabase.Query("SELECT AddressCity FROM Recipient r JOIN BusinessEntity be ON be.Id = r.RecipientEntityId").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal(0, TestDatabase.Query("SELECT * FROM ErrorExcel").Rows.Count)
     End Sub
 
     <Fact>
@@ -119,19 +115,19 @@ Public Class ExcelImportTests
         Dim vm As New ExcelImport1099miscVM(payer)
         Dim file = Book(vm, Person("123-45-6781", "Ann", "AmtNonEeCompensation=1,500.00"), Person("123-45-6782", "Bob", "AmtRent=200;IsFATCA=X"), Person("123-45-67891", "Cy", "AmtRent=5"))
         Assert.Equal({1, 2}, Import(vm, file, False))
-        Dim forms = Query("SELECT * FROM IrsFormData1099Misc ORDER BY Id")
+        Dim forms = TestDatabase.Query("SELECT * FROM IrsFormData1099Misc ORDER BY Id")
         Assert.Equal({payer.Id.ToString(), "A", "2018", "True", "False", "1500"},
                      {forms.Rows(0)("RecipientIrsFormDataId").ToString(), forms.Rows(0)("ClientId"), forms.Rows(0)("TaxYear").ToString(), forms.Rows(0)("IsFinished").ToString(), forms.Rows(0)("IsVoid").ToString(), CDec(forms.Rows(0)("AmtNonEeCompensation")).ToString()})
         Assert.Equal(True, forms.Rows(1)("IsFATCA"))
         Assert.Equal(2, _BaseIrsFormVM.GetFormRecipients(payer.Id, "1099-MISC", True).Rows.Count)
-        Assert.Equal("Cy Lee", Query("SELECT Name FROM ErrorExcel").Rows(0)(0))
+        Assert.Equal("Cy Lee", TestDatabase.Query("SELECT Name FROM ErrorExcel").Rows(0)(0))
 
         ' Add appends a second form (ClientId B) per recipient; Overwrite replaces the payer's 1099-MISC forms.
         Import(vm, file, True)
-        Assert.Equal({"A", "A", "B", "B"}, Query("SELECT ClientId FROM IrsFormData1099Misc ORDER BY ClientId").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
-        Assert.Equal(2, Query("SELECT * FROM Recipient").Rows.Count)
+        Assert.Equal({"A", "A", "B", "B"}, TestDatabase.Query("SELECT ClientId FROM IrsFormData1099Misc ORDER BY ClientId").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal(2, TestDatabase.Query("SELECT * FROM Recipient").Rows.Count)
         Import(vm, file, False)
-        Assert.Equal(2, Query("SELECT * FROM IrsFormData1099Misc").Rows.Count)
+        Assert.Equal(2, TestDatabase.Query("SELECT * FROM IrsFormData1099Misc").Rows.Count)
     End Sub
 
     <Fact>
@@ -141,15 +137,15 @@ Public Class ExcelImportTests
         Dim w2 As New ExcelImportW2Vm(payer)
         Assert.Equal({2, 1}, Import(w2, Book(w2, Person("123-45-6781", "Ann", "AmtWages=5000"), "RFIN=12-3456780;RcompName=Cy Corp;RAddress1=9 Elm;RCity=Reno;RState=NV;RZip=89501",
                                             Person("123-45-6783", "Bob", "AmtWages=12x")), False))
-        Assert.Equal(5000D, CDec(Query("SELECT AmtWages FROM IrsFormDataW2").Rows.Cast(Of DataRow).Single()(0)))
+        Assert.Equal(5000D, CDec(TestDatabase.Query("SELECT AmtWages FROM IrsFormDataW2").Rows.Cast(Of DataRow).Single()(0)))
         Assert.Equal({"The employee must have an SSN (XXX-XX-XXXX).", "The employee's first and last name are required.", "Not a valid amount: 12x"},
-                     Query("SELECT Message FROM ErrorExcel ORDER BY Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+                     TestDatabase.Query("SELECT Message FROM ErrorExcel ORDER BY Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
 
         Dim b As New ExcelImport1095BVM(payer)
         Assert.Equal({1, 1}, Import(b, Book(b, Person("123-45-6781", "Ann", "OriginCoverage=B;L23_FirstName=Ann;Is23AllMonths=X;L23_Dob=01/02/1980"), Person("123-45-6784", "Dee", "RState=ZZ")), False))
-        Dim form = Query("SELECT * FROM IrsFormData1095B").Rows.Cast(Of DataRow).Single()
+        Dim form = TestDatabase.Query("SELECT * FROM IrsFormData1095B").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"B", "True", "False", "1980-01-02"}, {form("OriginCoverage").ToString().Trim(), form("Is23AllMonths").ToString(), form("Is23Jan").ToString(), CDate(form("L23_Dob")).ToString("yyyy-MM-dd")})
-        Assert.Equal("Unknown state code ZZ.", Query("SELECT Message FROM ErrorExcel WHERE FormType = '1095-B'").Rows(0)(0))
+        Assert.Equal("Unknown state code ZZ.", TestDatabase.Query("SELECT Message FROM ErrorExcel WHERE FormType = '1095-B'").Rows(0)(0))
         ' The W-2 errors stay recorded beside those of the 1095-B import.
         Assert.Equal(2, _BaseExcelImport.GetErrorLists().Rows.Count)
 
@@ -248,7 +244,7 @@ Public Class ExcelImportTests
             dialog.txtExcelRecordCount.Text = "3"
             dialog.txtYear.Text = "2030"
             Assert.Equal({"Import Data"}, Drive(dialog, Sub() Click(dialog.cmdImport)))
-            Assert.Equal(0, Query("SELECT * FROM ErrorExcel").Rows.Count)
+            Assert.Equal(0, TestDatabase.Query("SELECT * FROM ErrorExcel").Rows.Count)
         End Using
     End Sub
 
@@ -271,8 +267,8 @@ Public Class ExcelImportTests
             End Using
 
             Assert.Equal({"Delete Data", "Reset Database"}, Drive(dialog, Sub() Click(dialog.cmdDBReset)))
-            Assert.Equal({0, 0}, {Query("SELECT * FROM Recipient").Rows.Count, Query("SELECT * FROM IrsFormData1099Misc").Rows.Count})
-            Assert.Equal(1, Query("SELECT * FROM BusinessEntity").Rows.Count)
+            Assert.Equal({0, 0}, {TestDatabase.Query("SELECT * FROM Recipient").Rows.Count, TestDatabase.Query("SELECT * FROM IrsFormData1099Misc").Rows.Count})
+            Assert.Equal(1, TestDatabase.Query("SELECT * FROM BusinessEntity").Rows.Count)
         End Using
     End Sub
 End Class

@@ -20,25 +20,13 @@ Public Class Form1095BTests
     ''' </summary>
     Private Sub NewDatabase(Optional payerIsSsn As Boolean = False, Optional payerCountry As String = "US")
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", If(payerIsSsn, "123-45-6780", "12-3456789"), payerIsSsn, "Health Plan Inc", "", payerCountry)
-        _recipientId = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6781", True, "", "Ann", "US")
+        _filerId = TestDatabase.InsertPayer(If(payerIsSsn, "123-45-6780", "12-3456789"), "Health Plan Inc", payerIsSsn, payerCountry)
+        _recipientId = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
+        TestDatabase.Execute("UPDATE BusinessEntity SET CompContactName = 'Pat Contact';")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, isSsn As Boolean, name1 As String, firstName As String, country As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone, CompContactName)
-                   VALUES (@Name1, @TaxId, @IsSsn, @First, @Last, '1 Main St', 'Austin', @State, '78701', @Country, '5125550100', 'Pat Contact');" &
-                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Dim ds = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@IsSsn", isSsn), New SQLiteParameter("@First", firstName),
-            New SQLiteParameter("@Last", If(firstName = "", "", "Lee")), New SQLiteParameter("@State", If(country = "US", "TX", "")),
-            New SQLiteParameter("@Country", country)})
-        Return CInt(ds.Tables(0).Rows(0)(0))
-    End Function
-
     Private Shared Function Forms1095B() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1095B ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormData1095B")
     End Function
 
     Private Function NewViewModel() As IrsForm1095BVM

@@ -21,24 +21,15 @@ Public Class Form1099MiscTests
     Private Sub NewDatabase()
         TestDatabase.Create()
         Dim host As New MdiHostVM
-        _payer = New FilerVm(host, 0) With {.TaxId = "12-3456789", .EntityName1 = "Acme Corp", .OfficeLocationCode = "0001", .KindOfPayer = "941",
-            .EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Springfield", .StateOrProvince = "IL", .PostalCode = "62701", .CountryCode = "US"}}
-        Assert.Empty(_payer.Update())
-        _ann = NewRecipient(host, "Ann", "234-56-7890")
-        _bob = NewRecipient(host, "Bob", "234-56-7891")
+        _payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
+        _ann = TestDatabase.NewRecipient(host, _payer, "Ann", "Lee", "234-56-7890")
+        _bob = TestDatabase.NewRecipient(host, _payer, "Bob", "Lee", "234-56-7891")
         Dim state As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = "TX", .StateID = "TX-0042"}
         state.SaveStateCode()
     End Sub
 
-    Private Function NewRecipient(host As MdiHostVM, first As String, tin As String) As RecipientVM
-        Dim recipient As New RecipientVM(host, _payer, 0) With {.TaxId = tin, .IsTaxIdSsn = True, .PersonNameFirst = first, .PersonNameLast = "Lee",
-            .EntityAddress = New AddressInfo With {.AddressLine1 = "2 Oak Ave", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "73301", .CountryCode = "US"}}
-        Assert.Empty(recipient.Update())
-        Return recipient
-    End Function
-
     Private Shared Function Forms() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1099Misc ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormData1099Misc")
     End Function
 
     <Fact>

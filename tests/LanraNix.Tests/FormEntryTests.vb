@@ -21,23 +21,13 @@ Public Class FormEntryTests
     ''' </summary>
     Private Sub NewDatabase(Optional secondWithoutTin As Boolean = False)
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Lender Bank", "")
-        _recipient1 = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6781", "", "Ann")
-        _recipient2 = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", If(secondWithoutTin, "", "123-45-6782"), "", "Bob")
+        _filerId = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _recipient1 = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
+        _recipient2 = TestDatabase.InsertRecipient(_filerId, If(secondWithoutTin, "", "123-45-6782"), "Bob", "Lee")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, @Last, '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
-                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Dim ds = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@First", firstName), New SQLiteParameter("@Last", If(firstName = "", "", "Lee"))})
-        Return CInt(ds.Tables(0).Rows(0)(0))
-    End Function
-
     Private Shared Function Forms1098() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1098 ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormData1098")
     End Function
 
     Private Shared Function NewControl() As IrsForm1098UC

@@ -21,23 +21,15 @@ Public Class FormW2CTests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.Create()
-        _payer = New FilerVm With {.TaxId = "12-3456789", .EntityName1 = "Acme Payroll", .OfficeLocationCode = "0001",
-                                   .KindOfPayer = "941", .KindOfEmployer = "None apply"}
-        _payer.EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "78701", .CountryCode = "US"}
-        _payer.Update()
-        For Each name In {"Ann", "Bob"}
-            Dim employee As New RecipientVM(Nothing, _payer, 0) With {.TaxId = If(name = "Ann", "401-23-4561", "401-23-4562"), .IsTaxIdSsn = True,
-                                                                      .PersonNameFirst = name, .PersonNameLast = "Lee"}
-            employee.EntityAddress = New AddressInfo With {.AddressLine1 = "2 Oak Ave", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "78702", .CountryCode = "US"}
-            employee.Update()
-            If _employee = 0 Then _employee = employee.Id
-        Next
+        _payer = TestDatabase.NewEmployer()
+        _employee = TestDatabase.NewEmployee(_payer, "401-23-4561", "Ann")
+        TestDatabase.NewEmployee(_payer, "401-23-4562", "Bob")
         Dim stateVm As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = "TX", .StateID = "TX-111"}
         stateVm.SaveStateCode()
     End Sub
 
     Private Shared Function FormsW2C() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormDataW2c ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormDataW2c")
     End Function
 
     <Fact>
@@ -88,8 +80,8 @@ Public Class FormW2CTests
         Assert.True(IsDBNull(FormsW2C().Rows(0)("ReportedSSN")))
 
         ' The W-2C branches of the list queries find the form; a second one takes the next letter.
-        Assert.Equal(1, DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetEmployeeByFormType("W-2C", _payer.Id, -1, "TIN")).Tables(0).Rows.Count)
-        Assert.Equal(1, DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetTaxDataByFiler("W-2C", _payer.Id, 0)).Tables(0).Rows.Count)
+        Assert.Equal(1, TestDatabase.Query(QueryBuilder.GetEmployeeByFormType("W-2C", _payer.Id, -1, "TIN")).Rows.Count)
+        Assert.Equal(1, TestDatabase.Query(QueryBuilder.GetTaxDataByFiler("W-2C", _payer.Id, 0)).Rows.Count)
         vm.TransId = String.Empty
         Assert.Empty(vm.UpdateTaxData())
         Assert.Equal("B", vm.TransId)

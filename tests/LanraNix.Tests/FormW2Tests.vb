@@ -22,27 +22,17 @@ Public Class FormW2Tests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.Create()
-        _payer = New FilerVm With {.TaxId = "12-3456789", .EntityName1 = "Acme Payroll", .OfficeLocationCode = "0001",
-                                   .KindOfPayer = "941", .KindOfEmployer = "None apply"}
-        _payer.EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "78701", .CountryCode = "US"}
-        _payer.Update()
-        _employee1 = AddEmployee("401-23-4561", "Ann")
-        _employee2 = AddEmployee("401-23-4562", "Bob")
+        _payer = TestDatabase.NewEmployer()
+        _employee1 = TestDatabase.NewEmployee(_payer, "401-23-4561", "Ann")
+        _employee2 = TestDatabase.NewEmployee(_payer, "401-23-4562", "Bob")
         For Each state In {Tuple.Create("TX", "TX-111"), Tuple.Create("CA", "CA-222")}
             Dim stateVm As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = state.Item1, .StateID = state.Item2}
             stateVm.SaveStateCode()
         Next
     End Sub
 
-    Private Function AddEmployee(ssn As String, firstName As String) As Integer
-        Dim employee As New RecipientVM(Nothing, _payer, 0) With {.TaxId = ssn, .IsTaxIdSsn = True, .PersonNameFirst = firstName, .PersonNameLast = "Lee"}
-        employee.EntityAddress = New AddressInfo With {.AddressLine1 = "2 Oak Ave", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "78702", .CountryCode = "US"}
-        employee.Update()
-        Return employee.Id
-    End Function
-
     Private Shared Function FormsW2() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormDataW2 ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormDataW2")
     End Function
 
     Private Shared Function NewControl() As IrsFormw2UC
@@ -235,7 +225,7 @@ Public Class FormW2Tests
         ' Box 12a of the W-3 adds the deferred compensation codes (D and AA), not DD.
         Assert.Equal(3000D, CDec(w3("SumCodeAmt")))
 
-        Dim california = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetW3DataForPrint(_payer.Id, "CA", "CA-222")).Tables(0).Rows(0)
+        Dim california = TestDatabase.Query(QueryBuilder.GetW3DataForPrint(_payer.Id, "CA", "CA-222")).Rows(0)
         Assert.Equal(1L, CLng(california("W2number")))
         Assert.Equal(60000D, CDec(california("SumWages")))
     End Sub

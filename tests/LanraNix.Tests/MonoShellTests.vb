@@ -11,8 +11,6 @@ Imports Assert = Xunit.Assert
 ''' </summary>
 Public Class MonoShellTests
 
-    Private Const OwnKey As String = "ZXCV 9876 ASDF"
-
     ''' <summary>
     ''' Manage Payers &amp; Recipients is open and has a paint pending, as when the Tax Forms menu
     ''' closes over it; choosing 1098 through the main window's own handler disposes it and opens
@@ -20,17 +18,8 @@ Public Class MonoShellTests
     ''' </summary>
     <Fact>
     Public Sub TaxFormChosenWhileManageIsOpenOpensItsListAndKeepsTheMainWindow()
-        TestDatabase.Create()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
-            "INSERT INTO SoftwareProductKey (CodeNumber, PartnerName, PartnerSite, SoftwareTitle) VALUES (@Code, 'Test partner', 'localhost', 'LSL'); UPDATE Preparer SET OptionToEfile = 'Denied';",
-            {New SQLiteParameter("@Code", OwnKey)})
-        Dim registration As New RegistrationVM
-        registration.UpdateProductKey(OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
-        registration.HasRegistered()
-        Dim payer As New FilerVm(New MdiHostVM, 0) With {.TaxId = "12-3456789", .EntityName1 = "Acme Corp", .OfficeLocationCode = "0001", .ContactPerson = "Pat Contact", .KindOfPayer = "941",
-            .EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Springfield", .StateOrProvince = "IL", .PostalCode = "62701", .CountryCode = "US"}}
-        payer.Phone.Number = "(555) 123-4567"
-        Assert.Empty(payer.Update())
+        TestDatabase.CreateRegistered()
+        TestDatabase.NewPayer(New MdiHostVM, "Acme Corp", "12-3456789")
 
         ' A fault in the message loop is thrown on into the test, which it then fails.
         Dim onFault As ThreadExceptionEventHandler = Sub(sender, e) Throw e.Exception

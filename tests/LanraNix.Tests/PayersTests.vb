@@ -10,49 +10,20 @@ Imports Assert = Xunit.Assert
 ''' </summary>
 Public Class PayersTests
 
-    Private Shared Function NewPayer(host As MdiHostVM, name As String, tin As String) As FilerVm
-        Dim payer As New FilerVm(host, 0)
-        payer.TaxId = tin
-        payer.EntityName1 = name
-        payer.OfficeLocationCode = "0001"
-        payer.EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Springfield", .StateOrProvince = "IL", .PostalCode = "62701", .CountryCode = "US"}
-        payer.Phone.Number = "(555) 123-4567"
-        payer.ContactPerson = "Pat Contact"
-        payer.KindOfPayer = "941"
-        Assert.Empty(payer.Update())
-        Return payer
-    End Function
-
-    Private Shared Function NewRecipient(host As MdiHostVM, payer As FilerVm, first As String, last As String, tin As String) As RecipientVM
-        Dim recipient As New RecipientVM(host, payer, 0)
-        recipient.TaxId = tin
-        recipient.IsTaxIdSsn = True
-        recipient.PersonNameFirst = first
-        recipient.PersonNameLast = last
-        recipient.EntityAddress = New AddressInfo With {.AddressLine1 = "2 Oak Ave", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "73301", .CountryCode = "US"}
-        recipient.Email = first.ToLower() & "@example.test"
-        Assert.Empty(recipient.Update())
-        Return recipient
-    End Function
-
     Private Shared Function AddW2(recipientId As Integer, state As String) As Integer
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString,
+        Return CInt(TestDatabase.Value(
             "INSERT INTO IrsFormDataW2 (RecipientId, IsStatutoryEmployee, IsRetirementPlan, IsThirdPartySickPay, IsVoid, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished, StateCode1)
              VALUES (@R, 0, 0, 0, 0, 2018, 0, 'LL', 0, 0, @State); SELECT last_insert_rowid();",
-            {New SQLiteParameter("@R", recipientId), New SQLiteParameter("@State", state)}).Tables(0).Rows(0)(0))
-    End Function
-
-    Private Shared Function Count(sql As String) As Integer
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql).Tables(0).Rows(0)(0))
+            New SQLiteParameter("@R", recipientId), New SQLiteParameter("@State", state)))
     End Function
 
     <Fact>
     Public Sub PayerIsAddedListedEditedAndDeletedWithEverythingItHolds()
         TestDatabase.Create()
         Dim host As New MdiHostVM
-        Dim payer = NewPayer(host, "Acme Corp", "12-3456789")
+        Dim payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
         Assert.True(payer.Id > 0)
-        Assert.Equal(DataEncryption.Encrypt("12-3456789"), DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT TaxId FROM BusinessEntity").Tables(0).Rows(0)(0))
+        Assert.Equal(DataEncryption.Encrypt("12-3456789"), TestDatabase.Value("SELECT TaxId FROM BusinessEntity"))
 
         Dim list As New MasterPayersVm(host)
         list.GetData()
@@ -66,15 +37,15 @@ Public Class PayersTests
         Assert.Equal("IL", reloaded.EntityAddress.StateOrProvince)
         Assert.Equal("941", reloaded.KindOfPayer)
 
-        Dim recipient = NewRecipient(host, payer, "Ann", "Lee", "234-56-7890")
+        Dim recipient = TestDatabase.NewRecipient(host, payer, "Ann", "Lee", "234-56-7890")
         AddW2(recipient.Id, "IL")
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "INSERT INTO IrsFormData1096 (FilerId) VALUES (@F); INSERT INTO StateCode (StateCode, StateID, FilerID) VALUES ('IL', '99', @F);",
-            {New SQLiteParameter("@F", payer.Id)})
+        TestDatabase.Execute("INSERT INTO IrsFormData1096 (FilerId) VALUES (@F); INSERT INTO StateCode (StateCode, StateID, FilerID) VALUES ('IL', '99', @F);",
+            New SQLiteParameter("@F", payer.Id))
 
         reloaded.Delete()
         Assert.Null(New FilerVm().GetData(payer.Id))
         For Each table In {"Filer", "Recipient", "BusinessEntity", "IrsFormDataW2", "IrsFormData1096", "StateCode"}
-            Assert.Equal(0, Count("SELECT COUNT(*) FROM " & table))
+            Assert.Equal("0", TestDatabase.Value("SELECT COUNT(*) FROM " & table))
         Next
     End Sub
 
@@ -82,16 +53,16 @@ Public Class PayersTests
     Public Sub RecipientIsAddedPrefilledFromAStoredTinEditedAndDeleted()
         TestDatabase.Create()
         Dim host As New MdiHostVM
-        Dim payer = NewPayer(host, "Acme Corp", "12-3456789")
-        Dim other = NewPayer(host, "Beta LLC", "23-4567890")
-        Dim ann = NewRecipient(host, payer, "Ann", "Lee", "234-56-7890")
+        Dim payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
+        Dim other = TestDatabase.NewPayer(host, "Beta LLC", "23-4567890")
+        Dim ann = TestDatabase.NewRecipient(host, payer, "Ann", "Lee", "234-56-7890")
 
         ' The dialog looks a typed TIN up under any payer and fills the new recipient from it.
         Dim stored = New RecipientVM().GetRecipientByTaxId(DataEncryption.Encrypt("234-56-7890"))
         Assert.Equal("Ann", stored.Rows(0)("PersNameFirst"))
         Assert.Equal("TX", stored.Rows(0)("AddressStateOrProvince"))
         Assert.Equal(0, New RecipientVM().GetRecipientByTaxId(DataEncryption.Encrypt("345-67-8901")).Rows.Count)
-        NewRecipient(host, other, "Ann", "Lee", "234-56-7890")
+        TestDatabase.NewRecipient(host, other, "Ann", "Lee", "234-56-7890")
 
         payer.GetPayerRecipientData(payer.Id)
         Assert.Equal(1, payer.CountOfRecipients)
@@ -114,8 +85,8 @@ Public Class PayersTests
         byId.Delete()
         payer.GetPayerRecipientData(payer.Id)
         Assert.Equal(0, payer.CountOfRecipients)
-        Assert.Equal(0, Count("SELECT COUNT(*) FROM IrsFormDataW2"))
-        Assert.Equal(1, Count("SELECT COUNT(*) FROM Recipient"))
+        Assert.Equal("0", TestDatabase.Value("SELECT COUNT(*) FROM IrsFormDataW2"))
+        Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM Recipient"))
     End Sub
 
     <Fact>
@@ -161,13 +132,13 @@ Public Class PayersTests
     Public Sub StateIdsAreSavedUpdatedDeletedAndPushedIntoFormRows()
         TestDatabase.Create()
         Dim host As New MdiHostVM
-        Dim payer = NewPayer(host, "Acme Corp", "12-3456789")
-        Dim w2 = AddW2(NewRecipient(host, payer, "Ann", "Lee", "234-56-7890").Id, "CA")
+        Dim payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
+        Dim w2 = AddW2(TestDatabase.NewRecipient(host, payer, "Ann", "Lee", "234-56-7890").Id, "CA")
 
         Dim vm As New StateCodeVM With {.Filerld = payer.Id, .StateCode = "CA", .StateID = "111-2222-3"}
         vm.SaveStateCode()
         vm.UpdateStateIdTaxForms()
-        Dim stateIdOfW2 = Function() DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT StateId1 FROM IrsFormDataW2 WHERE Id = " & w2).Tables(0).Rows(0)(0).ToString().Trim()
+        Dim stateIdOfW2 = Function() TestDatabase.Value("SELECT StateId1 FROM IrsFormDataW2 WHERE Id = " & w2).Trim()
         Assert.Equal("111-2222-3", stateIdOfW2())
 
         vm.StateID = "999-8888-7"

@@ -22,41 +22,27 @@ Public Class ReportsTests
     ''' and Acme Payroll with Dee Able.
     ''' </summary>
     Private Sub FillDatabase()
-        _payer1 = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Lender Bank", "", "", "")
-        _payer2 = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "98-7654321", "Acme Payroll", "", "", "")
-        _bob = AddRecipient(_payer1, "333-22-1111", "Bob", "Young", "")
-        _ann = AddRecipient(_payer1, "111-22-3333", "Ann", "Zane", "")
-        AddRecipient(_payer1, "222-33-4444", "", "", "Cid Holdings")
-        _dee = AddRecipient(_payer2, "444-55-6666", "Dee", "Able", "")
+        _payer1 = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _payer2 = TestDatabase.InsertPayer("98-7654321", "Acme Payroll")
+        _bob = TestDatabase.InsertRecipient(_payer1, "333-22-1111", "Bob", "Young")
+        _ann = TestDatabase.InsertRecipient(_payer1, "111-22-3333", "Ann", "Zane")
+        TestDatabase.InsertRecipient(_payer1, "222-33-4444", "", "", "Cid Holdings")
+        _dee = TestDatabase.InsertRecipient(_payer2, "444-55-6666", "Dee", "Able")
     End Sub
-
-    Private Shared Function AddRecipient(payer As Integer, tin As String, first As String, last As String, company As String) As Integer
-        Return AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & payer & ");", tin, "", first, last, company)
-    End Function
-
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, first As String, last As String, name2 As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, EntityName2, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @Name2, @TaxId, 1, @First, @Last, '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
-                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@Name2", name2), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@First", first), New SQLiteParameter("@Last", last)}).Tables(0).Rows(0)(0))
-    End Function
 
     ''' <summary>
     ''' A finished form of the recipient: the given values, 0 in the other required columns.
     ''' </summary>
     Private Shared Sub AddForm(table As String, recipientId As Integer, ParamArray values As (Column As String, Value As Object)())
         Dim columns As New Dictionary(Of String, Object) From {{"RecipientId", recipientId}, {"ClientId", "A"}, {"TaxYear", 2018}, {"IsFinished", 1}}
-        For Each column As DataRow In DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "PRAGMA table_info(" & table & ");").Tables(0).Rows
+        For Each column As DataRow In TestDatabase.Query("PRAGMA table_info(" & table & ");").Rows
             If CInt(column("notnull")) = 1 AndAlso CInt(column("pk")) = 0 AndAlso Not columns.ContainsKey(column("name").ToString()) Then columns(column("name").ToString()) = 0
         Next
         For Each value In values
             columns(value.Column) = value.Value
         Next
         Dim names = columns.Keys.ToList()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
-            "INSERT INTO " & table & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@p" & i)) & ");",
+        TestDatabase.Execute("INSERT INTO " & table & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@p" & i)) & ");",
             names.Select(Function(n, i) New SQLiteParameter("@p" & i, columns(n))).ToArray())
     End Sub
 
@@ -215,15 +201,7 @@ Public Class ReportsTests
     ''' </summary>
     <Fact>
     Public Sub SummaryMenuPreviewsTheFormsInTheViewer()
-        AppDomain.CurrentDomain.SetData("DataDirectory", IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "LanraNix.Tests", Guid.NewGuid().ToString("N"))).FullName)
-        Dim start As New MdiHostVM
-        start.UpdateDatabaseBeforeLaunch()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
-            "INSERT INTO SoftwareProductKey (CodeNumber, PartnerName, PartnerSite, SoftwareTitle) VALUES ('QWER 1234 TYUI', 'Test partner', 'localhost', 'LSL');
-             UPDATE Preparer SET OptionToEfile = 'Denied';", Nothing)
-        Dim registration As New RegistrationVM
-        registration.UpdateProductKey("QWER 1234 TYUI", "LaserLink for 2018", "LSL", "tester@example.test")
-        registration.HasRegistered()
+        TestDatabase.CreateRegistered()
         FillDatabase()
         AddForm("IrsFormData1098", _ann, ("AmtMortgageInterest", 1000D))
         AddForm("IrsFormData1098", _dee, ("AmtMortgageInterest", 70D))

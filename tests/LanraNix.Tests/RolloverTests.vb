@@ -11,36 +11,6 @@ Imports Assert = Xunit.Assert
 ''' </summary>
 Public Class RolloverTests
 
-    Private Shared Function NewPayer(host As MdiHostVM, name As String, tin As String) As FilerVm
-        Dim payer As New FilerVm(host, 0)
-        payer.TaxId = tin
-        payer.EntityName1 = name
-        payer.OfficeLocationCode = "0001"
-        payer.EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Springfield", .StateOrProvince = "IL", .PostalCode = "62701", .CountryCode = "US"}
-        payer.Phone.Number = "(555) 123-4567"
-        payer.ContactPerson = "Pat Contact"
-        Assert.Empty(payer.Update())
-        Return payer
-    End Function
-
-    Private Shared Sub NewRecipient(host As MdiHostVM, payer As FilerVm, first As String, tin As String)
-        Dim recipient As New RecipientVM(host, payer, 0)
-        recipient.TaxId = tin
-        recipient.IsTaxIdSsn = True
-        recipient.PersonNameFirst = first
-        recipient.PersonNameLast = "Lee"
-        recipient.EntityAddress = New AddressInfo With {.AddressLine1 = "2 Oak Ave", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "73301", .CountryCode = "US"}
-        Assert.Empty(recipient.Update())
-    End Sub
-
-    Private Shared Sub Run(sql As String, ParamArray parameters As SQLiteParameter())
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, sql, parameters)
-    End Sub
-
-    Private Shared Function Value(sql As String) As String
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql).Tables(0).Rows(0)(0).ToString()
-    End Function
-
     ''' <summary>
     ''' Last year's database as last year's program left it: Acme (two recipients) and Beta (two
     ''' recipients, a state ID), and an e-file account. Returns its path.
@@ -48,18 +18,16 @@ Public Class RolloverTests
     Private Shared Function MakePriorYearDatabase() As String
         TestDatabase.Create()
         Dim host As New MdiHostVM
-        Dim acme = NewPayer(host, "Acme Corp", "12-3456789")
-        NewRecipient(host, acme, "Ann", "234-56-7890")
-        NewRecipient(host, acme, "Bob", "345-67-8901")
-        Dim beta = NewPayer(host, "Beta LLC", "23-4567890")
-        NewRecipient(host, beta, "Cid", "456-78-9012")
-        NewRecipient(host, beta, "Dee", "567-89-0123")
-        Run("INSERT INTO StateCode (StateCode, StateID, FilerID) VALUES ('IL', '1234567', @F);", New SQLiteParameter("@F", beta.Id))
-        Run("UPDATE Preparer SET UserId = 'user-2017', PreparerEmail = 'preparer@example.test', IsAccountCreated = 1;")
+        Dim acme = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
+        TestDatabase.NewRecipient(host, acme, "Ann", "Lee", "234-56-7890")
+        TestDatabase.NewRecipient(host, acme, "Bob", "Lee", "345-67-8901")
+        Dim beta = TestDatabase.NewPayer(host, "Beta LLC", "23-4567890")
+        TestDatabase.NewRecipient(host, beta, "Cid", "Lee", "456-78-9012")
+        TestDatabase.NewRecipient(host, beta, "Dee", "Lee", "567-89-0123")
+        TestDatabase.Execute("INSERT INTO StateCode (StateCode, StateID, FilerID) VALUES ('IL', '1234567', @F);", New SQLiteParameter("@F", beta.Id))
+        TestDatabase.Execute("UPDATE Preparer SET UserId = 'user-2017', PreparerEmail = 'preparer@example.test', IsAccountCreated = 1;")
         SQLiteConnection.ClearAllPools()
-        Dim folder = Path.Combine(Path.GetTempPath(), "LanraNix.Tests", Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        Dim file = Path.Combine(folder, "TaxSoftware_2017.db")
+        Dim file = Path.Combine(TestDatabase.NewFolder(), "TaxSoftware_2017.db")
         IO.File.Copy(TestDatabase.DataFile(), file)
         Return file
     End Function
@@ -96,7 +64,7 @@ Public Class RolloverTests
 
         ' This year Acme is already a payer: all payers brings Beta alone, with its recipients.
         TestDatabase.Create()
-        NewPayer(New MdiHostVM, "Acme Corp", "12-3456789")
+        TestDatabase.NewPayer(New MdiHostVM, "Acme Corp", "12-3456789")
         Dim vm As New RolloverDataVM
         Assert.Equal(String.Empty, vm.LinkPreviousBusinessEntity(notADatabase, Nothing))
         Assert.True(vm.PayerTableExist())
@@ -118,10 +86,10 @@ Public Class RolloverTests
             Assert.Equal({"Acme Corp 0", "Beta LLC 2"}, now.Select(Function(p) p.EntityName1 & " " & p.CountOfRecipients))
             Assert.Equal("23-4567890", now(1).TaxId)
             Assert.Equal({"456-78-9012-Cid Lee", "567-89-0123-Dee Lee"}, now(1).Recipients.Select(Function(r) r.TaxIdAndEntityName))
-            Assert.Equal("1", Value("SELECT COUNT(*) FROM StateCode"))
-            Assert.Equal(CStr(now(1).Id), Value("SELECT FilerID FROM StateCode"))
+            Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM StateCode"))
+            Assert.Equal(CStr(now(1).Id), TestDatabase.Value("SELECT FilerID FROM StateCode"))
         Next
-        Assert.Equal("user-2017", Value("SELECT UserId FROM Preparer"))
+        Assert.Equal("user-2017", TestDatabase.Value("SELECT UserId FROM Preparer"))
 
         ' Into a fresh year, one chosen payer comes with its own recipients only.
         TestDatabase.Create()
@@ -135,7 +103,7 @@ Public Class RolloverTests
         Dim one = Payers()
         Assert.Equal({"Acme Corp 2"}, one.Select(Function(p) p.EntityName1 & " " & p.CountOfRecipients))
         Assert.Equal({"234-56-7890-Ann Lee", "345-67-8901-Bob Lee"}, one(0).Recipients.Select(Function(r) r.TaxIdAndEntityName))
-        Assert.Equal("0", Value("SELECT COUNT(*) FROM StateCode"))
+        Assert.Equal("0", TestDatabase.Value("SELECT COUNT(*) FROM StateCode"))
     End Sub
 
     ''' <summary>
@@ -148,7 +116,7 @@ Public Class RolloverTests
         Dim file = MakePriorYearDatabase()
         TestDatabase.CreateRegistered()
         Assert.Equal("NoAction", New RolloverDataVM().CheckLastYearDataImport())
-        Run("UPDATE Setting SET PriorVersion_DirectoryName = @Folder;", New SQLiteParameter("@Folder", Path.GetDirectoryName(file)))
+        TestDatabase.Execute("UPDATE Setting SET PriorVersion_DirectoryName = @Folder;", New SQLiteParameter("@Folder", Path.GetDirectoryName(file)))
         Assert.Equal(file, New RolloverDataVM().CheckLastYearDataImport())
 
         Dim offered = 0
@@ -185,7 +153,7 @@ Public Class RolloverTests
             Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
         Next
         timer.Stop()
-        Assert.Equal("4", Value("SELECT COUNT(*) FROM Recipient"))
+        Assert.Equal("4", TestDatabase.Value("SELECT COUNT(*) FROM Recipient"))
         Assert.Equal({file, "2 4"}, {offeredPath, totals})
     End Sub
 
@@ -197,7 +165,7 @@ Public Class RolloverTests
     <Fact>
     Public Sub NoticesStoreDoNotShowAgainAndBenefitsKeepTheirSize()
         TestDatabase.CreateRegistered()
-        Run("UPDATE Preparer SET IsTestPrint = 0;")
+        TestDatabase.Execute("UPDATE Preparer SET IsTestPrint = 0;")
         Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
         host.Show()
         Dim notice As New RollOverMsg
@@ -214,9 +182,9 @@ Public Class RolloverTests
         Assert.True(New PopupMessage().CheckTestPrint())
         Assert.False(New PopupMessage().CheckCorrection())
 
-        Run("UPDATE Preparer SET IsTestPrint = 0;")
+        TestDatabase.Execute("UPDATE Preparer SET IsTestPrint = 0;")
         For Each edition In {(1, "LaserLink for 2018", 540), (3, "2018 ACA Software by LanraNix", 480)}
-            Run("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
+            TestDatabase.Execute("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
             host.CurrMdiHostVm.GetApplicationSettings()
             host.mnuBenefit.PerformClick()
             Dim benefits = Application.OpenForms.OfType(Of RollOverMsg)().Single(Function(f) Not f.IsDisposed)

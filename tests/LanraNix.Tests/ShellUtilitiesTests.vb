@@ -12,10 +12,6 @@ Imports Assert = Xunit.Assert
 ''' </summary>
 Public Class ShellUtilitiesTests
 
-    Private Shared Function Value(sql As String) As String
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql).Tables(0).Rows(0)(0).ToString()
-    End Function
-
     ''' <summary>
     ''' A database whose UpdateControl holds no version (its vwFilers of an older shape) is upgraded
     ''' in the update window at start, once, and stamped; the next start opens no window.
@@ -23,8 +19,8 @@ Public Class ShellUtilitiesTests
     <Fact>
     Public Sub StartUpgradesAnOldDatabaseInTheUpdateWindowOnce()
         TestDatabase.CreateRegistered()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "DELETE FROM UpdateControl; DROP VIEW vwFilers;
-            CREATE VIEW vwFilers AS SELECT Filer.Id, TaxId, EntityName1 AS name1, CompOfficeCode AS location FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id;", Nothing)
+        TestDatabase.Execute("DELETE FROM UpdateControl; DROP VIEW vwFilers;
+            CREATE VIEW vwFilers AS SELECT Filer.Id, TaxId, EntityName1 AS name1, CompOfficeCode AS location FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id;")
         Dim windows As New HashSet(Of DbUpdate)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub() windows.UnionWith(Application.OpenForms.OfType(Of DbUpdate)())
@@ -34,8 +30,8 @@ Public Class ShellUtilitiesTests
             host.Show()
             Assert.True(host.mnuTaxForm.Enabled)
             Assert.Equal(1, windows.Count)
-            Assert.Equal("1", Value("SELECT COUNT(*) FROM UpdateControl WHERE Version = 1"))
-            Assert.Equal("1", Value("SELECT COUNT(*) FROM sqlite_master WHERE name = 'vwFilers' AND sql LIKE '%EmployerFaxNum%'"))
+            Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM UpdateControl WHERE Version = 1"))
+            Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM sqlite_master WHERE name = 'vwFilers' AND sql LIKE '%EmployerFaxNum%'"))
             host.Dispose()
             Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
         Next
@@ -52,8 +48,7 @@ Public Class ShellUtilitiesTests
         TestDatabase.Create()
         Dim missing As New List(Of String)
         For Each edition In {(1, "LaserLink for 2018"), (2, "TFP for 2018"), (3, "2018 ACA Software by LanraNix")}
-            DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;",
-                {New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2)})
+            TestDatabase.Execute("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
             Using dialog As New Instructions
                 dialog.Show()
                 Dim panel = {dialog.pnLaserLink, dialog.pnTFP, dialog.pnlACA}.Single(Function(p) p.Visible)

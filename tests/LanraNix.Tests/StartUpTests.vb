@@ -11,30 +11,15 @@ Imports Assert = Xunit.Assert
 ''' </summary>
 Public Class StartUpTests
 
-    Private Const OwnKey As String = "QWER 1234 TYUI"
-
     ''' <summary>
     ''' A new empty DataDirectory: the program creates the database itself.
     ''' </summary>
-    Private Shared Function NewDataDirectory() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "LanraNix.Tests", Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Return folder
-    End Function
-
     Private Shared Function StartProgram() As MdiHostVM
-        NewDataDirectory()
+        TestDatabase.NewDataDirectory()
         Dim vm As New MdiHostVM
         vm.UpdateDatabaseBeforeLaunch()
         Return vm
     End Function
-
-    Private Shared Sub AddOwnKey(key As String, group As String)
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString,
-            "INSERT INTO SoftwareProductKey (CodeNumber, PartnerName, PartnerSite, SoftwareTitle) VALUES (@Code, 'Test partner', 'localhost', @Group);",
-            {New SQLiteParameter("@Code", key), New SQLiteParameter("@Group", group)})
-    End Sub
 
     <Fact>
     Public Sub FreshDatabaseIsCreatedAtStartAndItsSettingsRead()
@@ -59,19 +44,13 @@ Public Class StartUpTests
     ''' </summary>
     <Fact>
     Public Sub MainWindowShowsTheMenusOfTheEdition()
-        StartProgram()
-        AddOwnKey(OwnKey, "LSL")
-        Dim registration As New RegistrationVM
-        registration.UpdateProductKey(OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
-        registration.HasRegistered()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Preparer SET OptionToEfile = 'Denied';", Nothing)
+        TestDatabase.CreateRegistered()
 
         Dim editions = {(1, "LaserLink for 2018", "1099-PATR", ""),
                         (2, "TFP for 2018", "1096", "1099-PATR"),
                         (3, "2018 ACA Software by LanraNix", "1095-B", "1098")}
         For Each edition In editions
-            DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;",
-                {New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2)})
+            TestDatabase.Execute("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
             Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
             host.Show()
             Dim menu = host.mnuTaxForm.DropDownItems.Cast(Of ToolStripItem)()
@@ -88,35 +67,35 @@ Public Class StartUpTests
     <Fact>
     Public Sub ProductKeyMustBeOneOfTheEditionsGroup()
         StartProgram()
-        AddOwnKey(OwnKey, "LSL")
-        AddOwnKey("ZXCV 5678 BNMA", "TFP")
+        TestDatabase.AddProductKey(TestDatabase.OwnKey, "LSL")
+        TestDatabase.AddProductKey("ZXCV 5678 BNMA", "TFP")
         Dim registration As New RegistrationVM
 
-        Assert.True(registration.ValidateProductKey(OwnKey, "LSL"))
+        Assert.True(registration.ValidateProductKey(TestDatabase.OwnKey, "LSL"))
         Assert.True(registration.ValidateProductKey("qwer1234tyui", "LSL"))
         Assert.False(registration.ValidateProductKey("ZXCV 5678 BNMA", "LSL"))
         Assert.False(registration.ValidateProductKey("AAAA BBBB CCCC", "LSL"))
         Assert.False(registration.ValidateProductKey("", "LSL"))
-        Assert.False(registration.ValidateProductKey(OwnKey, ""))
+        Assert.False(registration.ValidateProductKey(TestDatabase.OwnKey, ""))
     End Sub
 
     <Fact>
     Public Sub RegistrationGateOpensOnlyWithAStoredKeyAndRegistration()
         Dim vm = StartProgram()
-        AddOwnKey(OwnKey, "LSL")
+        TestDatabase.AddProductKey(TestDatabase.OwnKey, "LSL")
         Dim registration As New RegistrationVM
         Assert.False(registration.CheckProductKey())
 
-        registration.UpdateProductKey(OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
+        registration.UpdateProductKey(TestDatabase.OwnKey, "LaserLink for 2018", "LSL", "tester@example.test")
         Assert.True(registration.CheckProductKey())
         Assert.Equal("False", vm.CheckRegistration())
 
         registration.HasRegistered()
         Assert.Equal("True", vm.CheckRegistration())
-        Assert.Equal("localhost", DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetPreparer).Tables(0).Rows(0)("PartnerWebsite").ToString())
+        Assert.Equal("localhost", TestDatabase.Query(QueryBuilder.GetPreparer).Rows(0)("PartnerWebsite").ToString())
 
         ' A key of another edition's group is refused at the next start.
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE SoftwareProductKey SET SoftwareTitle = 'ACA' WHERE CodeNumber = @Code;", {New SQLiteParameter("@Code", OwnKey)})
+        TestDatabase.Execute("UPDATE SoftwareProductKey SET SoftwareTitle = 'ACA' WHERE CodeNumber = @Code;", New SQLiteParameter("@Code", TestDatabase.OwnKey))
         Assert.Equal("False", vm.CheckRegistration())
     End Sub
 

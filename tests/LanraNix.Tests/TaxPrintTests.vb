@@ -19,20 +19,12 @@ Public Class TaxPrintTests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());", "12-3456789", "Lender Bank", "")
-        _recipientId = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (last_insert_rowid(), " & _filerId & ");", "123-45-6781", "", "Ann")
+        _filerId = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _recipientId = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, 'Lee', '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
-                   linkSql & " SELECT last_insert_rowid();"
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)), New SQLiteParameter("@First", firstName)}).Tables(0).Rows(0)(0))
-    End Function
-
     Private Sub Execute(sql As String)
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, sql.Replace("@R", _recipientId.ToString()).Replace("@F", _filerId.ToString()), Nothing)
+        TestDatabase.Execute(sql, New SQLiteParameter("@R", _recipientId), New SQLiteParameter("@F", _filerId))
     End Sub
 
     Private Shared Function OpenTaxPrint(formType As String) As TaxPrint
