@@ -47,26 +47,6 @@ Public Class EfileTests
     End Function
 
     ''' <summary>
-    ''' Runs action while closing each message box and dialog of the given types it opens; returns
-    ''' their captions.
-    ''' </summary>
-    Private Shared Function Answering(action As Action, ParamArray dialogs As Type()) As List(Of String)
-        Dim captions As New List(Of String)
-        Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick,
-                Sub()
-                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm" OrElse dialogs.Contains(f.GetType())).ToList()
-                        captions.Add(box.Text)
-                        box.Close()
-                    Next
-                End Sub
-            timer.Start()
-            action()
-        End Using
-        Return captions
-    End Function
-
-    ''' <summary>
     ''' CreateAcount's three steps make the account at the partner site and store it in the
     ''' Preparer row; the same e-mail with a wrong password shows InvalidMessage. LoginIn then
     ''' refuses a wrong password and, with the right one, opens the e-file window and writes the
@@ -91,7 +71,7 @@ Public Class EfileTests
             End With
             wizard.btnNextStep.PerformClick()
             Assert.Equal("Create Account", wizard.btnNextStep.Text)
-            Assert.Equal({"Create E-file Account"}, Answering(AddressOf wizard.btnNextStep.PerformClick))
+            Assert.Equal({"Create E-file Account"}, TestWindows.Answering(Nothing, AddressOf wizard.btnNextStep.PerformClick))
             Assert.Equal("E-file My Forms", wizard.btnNextStep.Text)
             Assert.Equal("getchange", wizard.getLoginin)
         End Using
@@ -108,7 +88,7 @@ Public Class EfileTests
             wizard.CreateAccountStep11.txtEmail.Text = email
             wizard.CreateAccountStep11.txtPassword.Text = "Wrong123!"
             wizard.CreateAccountStep11.txtConfirmPass.Text = "Wrong123!"
-            Assert.Equal({"Invalid Password"}, Answering(AddressOf wizard.btnNextStep.PerformClick, GetType(InvalidMessage)))
+            Assert.Equal({"Invalid Password"}, TestWindows.Answering(Nothing, AddressOf wizard.btnNextStep.PerformClick, GetType(InvalidMessage)))
             Assert.True(wizard.CreateAccountStep11.Visible)
         End Using
 
@@ -241,7 +221,7 @@ Public Class EfileTests
             window.cboForm.SelectedItem = "1098"
             Assert.Equal(2, window.RecipientsToEfile.Items.Count)
             window.btnSelectNoEfile.PerformClick()
-            Dim captions = Answering(
+            Dim captions = TestWindows.Answering(Nothing,
                 Sub()
                     window.btnEfile.PerformClick()
                     Dim until = Date.Now.AddSeconds(20)

@@ -206,10 +206,6 @@ Public Class ExcelImportTests
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    Private Shared Sub Click(button As Button)
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function ViewModel(dialog As ExcelImport) As _BaseExcelImport
         Return CType(GetType(ExcelImport).GetField("_vm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog), _BaseExcelImport)
     End Function
@@ -240,10 +236,10 @@ Public Class ExcelImportTests
             Assert.Empty(choose(payer, "W-2C"))
             Assert.IsType(Of ExcelImportW2cvm)(ViewModel(dialog))
             dialog.txtExcelRecordCount.Text = ""
-            Assert.Equal({"Import Data"}, Drive(dialog, Sub() Click(dialog.cmdImport)))
+            Assert.Equal({"Import Data"}, Drive(dialog, Sub() TestWindows.Click(dialog.cmdImport)))
             dialog.txtExcelRecordCount.Text = "3"
             dialog.txtYear.Text = "2030"
-            Assert.Equal({"Import Data"}, Drive(dialog, Sub() Click(dialog.cmdImport)))
+            Assert.Equal({"Import Data"}, Drive(dialog, Sub() TestWindows.Click(dialog.cmdImport)))
             Assert.Equal(0, TestDatabase.Query("SELECT * FROM ErrorExcel").Rows.Count)
         End Using
     End Sub
@@ -257,7 +253,7 @@ Public Class ExcelImportTests
             dialog.cboTaxForm.SelectedItem = "1099-MISC"
             dialog.txtExcelRecordCount.Text = "3"
             Dim file = Book(ViewModel(dialog), Person("123-45-6781", "Ann", "AmtRent=10"), Person("123-45-6782", "Bob", "AmtRent=20"), Person("12-45-6783", "Cy", "AmtRent=30"))
-            Assert.Equal({"Import Data", "Open", "Errors Found"}, Drive(dialog, Sub() Click(dialog.cmdImport), "Overwrite", file))
+            Assert.Equal({"Import Data", "Open", "Errors Found"}, Drive(dialog, Sub() TestWindows.Click(dialog.cmdImport), "Overwrite", file))
             Assert.Equal(2, dialog.gridExcel.Rows.Count)
             Assert.Equal(2, _BaseIrsFormVM.GetFormRecipients(payer.Id, "1099-MISC", True).Rows.Count)
             Using errors As New PayeesErr(_host)
@@ -266,7 +262,7 @@ Public Class ExcelImportTests
                 Assert.Equal({"4", "12-45-6783", "Cy Lee", "RFIN"}, Enumerable.Range(0, 4).Select(Function(i) errors.dgvErrors.Rows(0).Cells(i).Value.ToString()))
             End Using
 
-            Assert.Equal({"Delete Data", "Reset Database"}, Drive(dialog, Sub() Click(dialog.cmdDBReset)))
+            Assert.Equal({"Delete Data", "Reset Database"}, Drive(dialog, Sub() TestWindows.Click(dialog.cmdDBReset)))
             Assert.Equal({0, 0}, {TestDatabase.Query("SELECT * FROM Recipient").Rows.Count, TestDatabase.Query("SELECT * FROM IrsFormData1099Misc").Rows.Count})
             Assert.Equal(1, TestDatabase.Query("SELECT * FROM BusinessEntity").Rows.Count)
         End Using

@@ -36,12 +36,6 @@ Public Class Form1095BTests
         Return vm
     End Function
 
-    Private Shared Function NewControl() As IrsForm1095BUC
-        Dim uc As New IrsForm1095BUC()
-        uc.CreateControl()
-        Return uc
-    End Function
-
     <Fact>
     Public Sub Form1095BIsSavedReloadedUpdatedAndVoided()
         NewDatabase()
@@ -87,7 +81,7 @@ Public Class Form1095BTests
     <Fact>
     Public Sub CoveredIndividualsOfControlLines17To34AreFormLines23To40()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1095BUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Assert.Equal("123-45-6781", uc.txtTaxpayerNo.Text)
         Assert.Equal("12-3456789", uc.txtFederalNum.Text)
@@ -131,7 +125,7 @@ Public Class Form1095BTests
     <Fact>
     Public Sub AllTwelveMonthsClearsAndDisablesTheSingleMonths()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1095BUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Assert.False(uc.chkIs20AllMonths.Enabled)
         uc.SetCoveredIndividual(20, "Ann", "", "Lee", "")
@@ -147,7 +141,7 @@ Public Class Form1095BTests
     <Fact>
     Public Sub PayerWithAnSsnOrOutsideTheAcaCountriesCannotFile()
         NewDatabase(payerIsSsn:=True)
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1095BUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Dim messages = uc.Save()
         Assert.Equal({"Validation payer SSN|rfin"}, messages.Keys)
@@ -164,14 +158,9 @@ Public Class Form1095BTests
     <Fact>
     Public Sub DataListSavesA1095BAndThe1094BCountsIt()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1095B)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1095B)
             Assert.Equal(1, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(list.btnSave.Enabled)
             list.IrsForm1095BUC1.SetCoveredIndividual(17, "Ann", "", "Lee", "")
             list.IrsForm1095BUC1.chkIs17AllMonths.Checked = True
@@ -184,9 +173,7 @@ Public Class Form1095BTests
             list.Close()
         End Using
 
-        Using transmittal As New DataList(host, IrsFormType.Form1094B)
-            transmittal.Show()
-            Application.DoEvents()
+        Using transmittal = TestWindows.ShowDataList(IrsFormType.Form1094B)
             Dim rows = transmittal.dgvSummary.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(0).Value.ToString(), Function(r) r.Cells(1).Value.ToString())
             Assert.Equal("1", rows("9 Total number of Forms 1095-B"))
             Assert.Equal("12-3456789", rows("2 Employer identification number (EIN)"))

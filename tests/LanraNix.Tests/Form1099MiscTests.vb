@@ -35,8 +35,7 @@ Public Class Form1099MiscTests
     <Fact>
     Public Sub Form1099MiscIsSavedReloadedUpdatedAndVoided()
         NewDatabase()
-        Dim uc As New IrsForm1099miscUC()
-        uc.CreateControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1099miscUC)()
         uc.SetNewViewModel(_ann.Id, _payer.Id)
         Assert.Equal("234-56-7890", uc.txtRecipientTaxId.Text)
         Assert.Equal("12-3456789", uc.txtFilerFederalTaxId.Text)
@@ -121,15 +120,10 @@ Public Class Form1099MiscTests
     <Fact>
     Public Sub DataListSavesTwo1099MiscFormsThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1099Misc)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1099Misc)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
             For Each amount In {"900", "1,250.00"}
-                onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+                TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
                 Assert.True(list.btnSave.Enabled)
                 list.ucIrsForm1099misc.txtNonEmployeeCompensation.Text = amount
                 Assert.True(list.ucIrsForm1099misc.Changes())

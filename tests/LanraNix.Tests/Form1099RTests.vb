@@ -29,15 +29,10 @@ Public Class Form1099RTests
     End Function
 
     Private Function NewControl() As IrsForm1099RUC
-        Dim uc As New IrsForm1099RUC()
-        uc.CreateControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1099RUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Return uc
     End Function
-
-    Private Shared Sub Raise(control As Control, method As String, args As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {args})
-    End Sub
 
     <Fact>
     Public Sub Form1099RIsSavedReloadedUpdatedAndVoided()
@@ -119,23 +114,23 @@ Public Class Form1099RTests
     Public Sub Box2bChecksExcludeEachOtherAndStateBoxesTakeLettersOnly()
         NewDatabase()
         Dim uc = NewControl()
-        Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
+        TestWindows.Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
         Assert.True(uc.chkIsNotDetermined.Checked)
-        Raise(uc.chkIsTotalDistribution, "OnClick", EventArgs.Empty)
+        TestWindows.Raise(uc.chkIsTotalDistribution, "OnClick", EventArgs.Empty)
         Assert.True(uc.chkIsTotalDistribution.Checked)
         Assert.False(uc.chkIsNotDetermined.Checked)
-        Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
+        TestWindows.Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
         Assert.False(uc.chkIsTotalDistribution.Checked)
 
         For Each box In {uc.txtState1, uc.txtState2}
             Dim digit As New KeyPressEventArgs("1"c)
-            Raise(box, "OnKeyPress", digit)
+            TestWindows.Raise(box, "OnKeyPress", digit)
             Assert.True(digit.Handled)
             Dim letter As New KeyPressEventArgs("t"c)
-            Raise(box, "OnKeyPress", letter)
+            TestWindows.Raise(box, "OnKeyPress", letter)
             Assert.False(letter.Handled)
             box.Text = "t"
-            Raise(box, "OnKeyPress", New KeyPressEventArgs("x"c))
+            TestWindows.Raise(box, "OnKeyPress", New KeyPressEventArgs("x"c))
             Assert.Equal(1, box.SelectionStart)
         Next
     End Sub
@@ -143,14 +138,9 @@ Public Class Form1099RTests
     <Fact>
     Public Sub DataListSavesA1099RThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1099R)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1099R)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(list.btnSave.Enabled)
             list.IrsForm1099RUC1.txtAmtGrossDistribution.Text = "900"
             list.IrsForm1099RUC1.txtDistributionCode.Text = "7"

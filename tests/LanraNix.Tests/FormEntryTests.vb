@@ -30,16 +30,10 @@ Public Class FormEntryTests
         Return TestDatabase.TableRows("IrsFormData1098")
     End Function
 
-    Private Shared Function NewControl() As IrsForm1098UC
-        Dim uc As New IrsForm1098UC()
-        uc.CreateControl()
-        Return uc
-    End Function
-
     <Fact>
     Public Sub Form1098IsSavedReloadedUpdatedAndVoided()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient1, _filerId)
         Assert.Equal("123-45-6781", uc.txtTaxpayerNo.Text)
         uc.txtMortage.Text = "1,234.50"
@@ -72,7 +66,7 @@ Public Class FormEntryTests
     <Fact>
     Public Sub SaveReportsBadAmountAndMissingRecipientTin()
         NewDatabase(secondWithoutTin:=True)
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient2, _filerId)
         uc.txtMortage.Text = "1.2.3"
         Dim messages = uc.Save()
@@ -87,7 +81,7 @@ Public Class FormEntryTests
         NewDatabase()
         Assert.Equal(2, _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", False).Rows.Count)
         Assert.Equal(0, _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", True).Rows.Count)
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient2, _filerId)
         uc.txtMortage.Text = "700"
         Assert.Empty(uc.Save())
@@ -105,7 +99,7 @@ Public Class FormEntryTests
     <Fact>
     Public Sub Summary1096TotalsTwo1098Forms()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient1, _filerId)
         uc.txtMortage.Text = "1000"
         uc.txtPointPaid.Text = "50.25"
@@ -123,17 +117,12 @@ Public Class FormEntryTests
     <Fact>
     Public Sub DataListSavesA1098ThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1098)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1098)
             Assert.Equal(_filerId, list.SelectedFiler.Id)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
             Assert.False(list.btnSave.Enabled)
 
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(list.btnSave.Enabled)
             list.IrsForm1098UC1.txtMortage.Text = "900"
             Assert.True(list.IrsForm1098UC1.Changes())

@@ -134,18 +134,13 @@ Public Class FormW2CTests
     <Fact>
     Public Sub DataListSavesAndUpdatesAW2CThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.FormW2C)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.FormW2C)
             Dim uc = list.ucIrsFormW2C
             Assert.Same(uc, list.pnlForm.Controls(0))
             Assert.Equal("Acme Payroll", uc.txtFilerName.Text)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
 
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.Equal("401-23-4561", uc.txtRecipientSSN.Text)
             Assert.Equal("Austin, TX 78702", uc.txtRecipientAddressCityStateZip.Text)
             uc.txtYearCorrected.Text = "2017"

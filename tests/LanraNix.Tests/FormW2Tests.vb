@@ -35,44 +35,17 @@ Public Class FormW2Tests
         Return TestDatabase.TableRows("IrsFormDataW2")
     End Function
 
-    Private Shared Function NewControl() As IrsFormw2UC
-        Dim uc As New IrsFormw2UC()
-        uc.CreateControl()
-        Return uc
-    End Function
-
     ''' <summary>
     ''' Leaves a box as the user does, so its Leave handlers run.
     ''' </summary>
     Private Shared Sub Leave(box As TextBox)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
+        TestWindows.Raise(box, "OnLeave", EventArgs.Empty)
     End Sub
-
-    ''' <summary>
-    ''' Runs action while answering each message box it opens with the button answer (or closing it);
-    ''' returns the message boxes' captions.
-    ''' </summary>
-    Private Shared Function Answering(answer As String, action As Action) As List(Of String)
-        Dim captions As New List(Of String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                    captions.Add(box.Text)
-                    Dim button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
-                    If button Is Nothing Then box.Close() Else button.PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        action()
-        timer.Stop()
-        Return captions
-    End Function
 
     <Fact>
     Public Sub FormW2IsSavedReloadedUpdatedAndVoided()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsFormw2UC)()
         uc.SetNewViewModel(_employee1, _payer.Id)
         Assert.Equal("401-23-4561", uc.txtRecipientSSN.Text)
         Assert.Equal("12-3456789", uc.txtFilerEIN.Text)
@@ -135,30 +108,30 @@ Public Class FormW2Tests
     <Fact>
     Public Sub SocialSecurityAndMedicareTaxFollowTheWagesUpToTheWageBase()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsFormw2UC)()
         uc.SetNewViewModel(_employee1, _payer.Id)
 
         uc.txtSSWages.Text = "128400"
         uc.txtMedicareWagesTips.Text = "200000"
-        Assert.Empty(Answering("OK", Sub()
-                                         Leave(uc.txtSSWages)
-                                         Leave(uc.txtMedicareWagesTips)
-                                     End Sub))
+        Assert.Empty(TestWindows.Answering("OK", Sub()
+                                                     Leave(uc.txtSSWages)
+                                                     Leave(uc.txtMedicareWagesTips)
+                                                 End Sub))
         Assert.Equal("128,400.00", uc.txtSSWages.Text)
         Assert.Equal("7,960.80", uc.txtSSTWH.Text)
         Assert.Equal("2,900.00", uc.txtMedicareTWH.Text)
 
         ' Above the wage base box 3 is capped (with a reminder) and box 4 follows it.
         uc.txtSSWages.Text = "150,000.00"
-        Assert.Equal({"Reminder"}, Answering("OK", Sub() Leave(uc.txtSSWages)))
+        Assert.Equal({"Reminder"}, TestWindows.Answering("OK", Sub() Leave(uc.txtSSWages)))
         Assert.Equal("128,400.00", uc.txtSSWages.Text)
         Assert.Equal("7,960.80", uc.txtSSTWH.Text)
         ' Box 4 above the most tax is set back to 6.2% of box 3.
         uc.txtSSWages.Text = "50000"
-        Answering("OK", Sub() Leave(uc.txtSSWages))
+        TestWindows.Answering("OK", Sub() Leave(uc.txtSSWages))
         Assert.Equal("3,100.00", uc.txtSSTWH.Text)
         uc.txtSSTWH.Text = "9000"
-        Assert.Equal({"Reminder"}, Answering("OK", Sub() Leave(uc.txtSSTWH)))
+        Assert.Equal({"Reminder"}, TestWindows.Answering("OK", Sub() Leave(uc.txtSSTWH)))
         Assert.Equal("3,100.00", uc.txtSSTWH.Text)
 
         ' Typed past the control, the validator refuses amounts above the limits.
@@ -196,7 +169,7 @@ Public Class FormW2Tests
     <Fact>
     Public Sub W3TotalsTwoW2FormsWithTwoStates()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsFormw2UC)()
         For Each employee In {Tuple.Create(_employee1, "40000", "D", "TX", "TX-111", "1000"), Tuple.Create(_employee2, "60000", "AA", "CA", "CA-222", "2000")}
             uc.SetNewViewModel(employee.Item1, _payer.Id)
             uc.txtWages.Text = employee.Item2
@@ -233,17 +206,12 @@ Public Class FormW2Tests
     <Fact>
     Public Sub DataListSavesAndVoidsAW2ThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.FormW2)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.FormW2)
             Assert.Same(list.ucIrsFormw2, list.pnlForm.Controls(0))
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
             Assert.False(list.btnSave.Enabled)
 
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 1)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 1))
             Assert.True(list.btnSave.Enabled)
             Assert.Equal("Bob", list.ucIrsFormw2.txtRecipientNameFirst.Text)
             list.ucIrsFormw2.txtWages.Text = "900"
@@ -255,7 +223,7 @@ Public Class FormW2Tests
             Assert.False(list.ucIrsFormw2.Changes())
 
             ' Void: confirmed, the form is deleted and the employee is not ready again.
-            Assert.Equal({"W-2"}, Answering("Yes", Sub() list.ucIrsFormw2.cbIsVoid.Checked = True))
+            Assert.Equal({"W-2"}, TestWindows.Answering("Yes", Sub() list.ucIrsFormw2.cbIsVoid.Checked = True))
             Assert.Equal(0, FormsW2().Rows.Count)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
             Assert.False(list.ucIrsFormw2.Enabled)

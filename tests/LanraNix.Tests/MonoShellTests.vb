@@ -45,8 +45,7 @@ Public Class MonoShellTests
             Assert.False(closing)
         Finally
             RemoveHandler Application.ThreadException, onFault
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            TestWindows.CloseMainWindow(host)
         End Try
     End Sub
 

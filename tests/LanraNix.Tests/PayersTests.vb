@@ -200,7 +200,7 @@ Public Class PayersTests
             End Sub
         timer.Start()
         ' The window is an MDI child of the hidden main window, so its button is clicked through OnClick.
-        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(manage.btnNewPayer, {EventArgs.Empty})
+        TestWindows.Click(manage.btnNewPayer)
         timer.Stop()
 
         Assert.Equal({"Please enter the payer's name."}, refused)
@@ -211,7 +211,6 @@ Public Class PayersTests
         Assert.Equal("IL", saved.Filers(0).EntityAddress.StateOrProvince)
         Assert.Equal("US", saved.Filers(0).EntityAddress.CountryCode)
         manage.Dispose()
-        Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost.Dispose()
-        Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+        TestWindows.CloseMainWindow(Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost)
     End Sub
 End Class

@@ -206,8 +206,7 @@ Public Class ReportsTests
         AddForm("IrsFormData1098", _ann, ("AmtMortgageInterest", 1000D))
         AddForm("IrsFormData1098", _dee, ("AmtMortgageInterest", 70D))
 
-        Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-        host.Show()
+        Dim host = TestWindows.ShowMainWindow()
         Dim seen As String() = Nothing
         Dim previewed = False
         Dim report As String = Nothing
@@ -241,8 +240,7 @@ Public Class ReportsTests
             host.mnuSummary.PerformClick()
             timer.Stop()
         End Using
-        host.Dispose()
-        Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+        TestWindows.CloseMainWindow(host)
 
         Assert.Equal("Summary Report", report)
         Assert.Equal({"111-22-3333"}, seen)

@@ -139,8 +139,7 @@ Public Class RolloverTests
             End Sub
         timer.Start()
         For start = 1 To 2
-            Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-            host.Show()
+            Dim host = TestWindows.ShowMainWindow()
             Assert.Equal(1, offered)
             Assert.Equal("NoAction", New RolloverDataVM().CheckLastYearDataImport())
             If start = 1 Then
@@ -149,8 +148,7 @@ Public Class RolloverTests
                 Assert.Equal({"Acme Corp", "Beta LLC"}, manage.dgvFiler.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("colFilerName").Value.ToString()))
                 manage.Dispose()
             End If
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            TestWindows.CloseMainWindow(host)
         Next
         timer.Stop()
         Assert.Equal("4", TestDatabase.Value("SELECT COUNT(*) FROM Recipient"))
@@ -166,8 +164,7 @@ Public Class RolloverTests
     Public Sub NoticesStoreDoNotShowAgainAndBenefitsKeepTheirSize()
         TestDatabase.CreateRegistered()
         TestDatabase.Execute("UPDATE Preparer SET IsTestPrint = 0;")
-        Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-        host.Show()
+        Dim host = TestWindows.ShowMainWindow()
         Dim notice As New RollOverMsg
         notice.picEfileMsg.Visible = False
         notice.pnlEfileACAmsg.Visible = False
@@ -193,8 +190,7 @@ Public Class RolloverTests
         Next
         Assert.False(New PopupMessage().CheckTestPrint())
         Assert.False(New PopupMessage().CheckCorrection())
-        host.Dispose()
-        Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+        TestWindows.CloseMainWindow(host)
     End Sub
 
 End Class

@@ -26,14 +26,12 @@ Public Class ShellUtilitiesTests
         AddHandler timer.Tick, Sub() windows.UnionWith(Application.OpenForms.OfType(Of DbUpdate)())
         timer.Start()
         For start = 1 To 2
-            Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-            host.Show()
+            Dim host = TestWindows.ShowMainWindow()
             Assert.True(host.mnuTaxForm.Enabled)
             Assert.Equal(1, windows.Count)
             Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM UpdateControl WHERE Version = 1"))
             Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM sqlite_master WHERE name = 'vwFilers' AND sql LIKE '%EmployerFaxNum%'"))
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            TestWindows.CloseMainWindow(host)
         Next
         timer.Stop()
     End Sub

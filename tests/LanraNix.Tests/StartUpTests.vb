@@ -51,16 +51,14 @@ Public Class StartUpTests
                         (3, "2018 ACA Software by LanraNix", "1095-B", "1098")}
         For Each edition In editions
             TestDatabase.Execute("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
-            Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-            host.Show()
+            Dim host = TestWindows.ShowMainWindow()
             Dim menu = host.mnuTaxForm.DropDownItems.Cast(Of ToolStripItem)()
             Assert.Equal(edition.Item2, host.Text)
             Assert.True(menu.Single(Function(item) item.Text = edition.Item3).Available)
             Assert.False(menu.Any(Function(item) item.Text = edition.Item4 AndAlso item.Available))
             Assert.Equal(edition.Item1 = 3, host.FTECalculator.Available)
             Assert.True(host.mnuTaxForm.Enabled)
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            TestWindows.CloseMainWindow(host)
         Next
     End Sub
 

@@ -111,8 +111,7 @@ Public Class TaxPrintTests
                 Assert.Equal(IrsFormType.ALE1095BForm, list.SelectedIrsForm)
             End Using
         Finally
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            TestWindows.CloseMainWindow(host)
         End Try
     End Sub
 
