@@ -1,9 +1,5 @@
-Imports System.Data.SQLite
-Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' The data layer: database creation, the SQL texts of QueryBuilder, DBUtils' parameter rules and

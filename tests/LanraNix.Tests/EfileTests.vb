@@ -1,10 +1,4 @@
-Imports System.Data.SQLite
-Imports System.IO
 Imports LanraNix.TaxSoftware.EfileService
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' E-file: the account wizard and the log-in against the stand-in partner site, forms collected,

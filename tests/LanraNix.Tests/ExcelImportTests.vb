@@ -1,10 +1,5 @@
-Imports System.IO
 Imports System.IO.Compression
 Imports System.Reflection
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' Excel import of recipients and tax forms through the import view models as ExcelImport calls

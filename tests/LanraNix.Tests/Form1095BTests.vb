@@ -1,11 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' The 1095-B: its view model and validator, the entry control with its covered individuals, and
 ''' the 1094-B transmittal in DataList.

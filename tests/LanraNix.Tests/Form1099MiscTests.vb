@@ -1,10 +1,4 @@
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
 Imports LanraNix.TaxSoftware.ViewModel.Validation.FormValidation
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' The 1099-MISC: its control with view model and validator, in DataList and in the 1096 summary.

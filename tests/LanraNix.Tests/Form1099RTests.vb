@@ -1,11 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' 1099-R entry: the control with its view model and validator, and the control inside DataList.
 ''' </summary>

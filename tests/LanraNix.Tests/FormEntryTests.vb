@@ -1,11 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Tax-form entry: the 1098 control with its view model and validator, the DataList lists and the
 ''' 1096 summary.

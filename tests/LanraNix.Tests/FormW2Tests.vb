@@ -1,10 +1,4 @@
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
 Imports LanraNix.TaxSoftware.ViewModel.Validation.FormValidation
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' W-2 entry: the control with its view model and validator, the social security and Medicare

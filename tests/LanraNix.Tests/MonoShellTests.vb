@@ -1,10 +1,4 @@
-Imports System.Data.SQLite
 Imports System.Threading
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' The main window under Mono: going from one window to the next through its menus.

@@ -1,9 +1,3 @@
-Imports System.Data.SQLite
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Payers, recipients and state IDs through the view models as the payer/recipient dialog and
 ''' "Manage Payers &amp; Recipients" call them, on a fresh database.

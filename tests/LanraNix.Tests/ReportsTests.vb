@@ -1,9 +1,3 @@
-Imports System.Data.SQLite
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Reports: the data of the Master Database, Payer/Recipient, Summary and Totals reports for two
 ''' payers with their recipients and 1098, W-2 and 1095-B forms, shown by the ReportContainer

@@ -1,10 +1,3 @@
-Imports System.Data.SQLite
-Imports System.IO
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' The prior-year rollover through RolloverDataVM and the RollOverData dialog, from a database that
 ''' last year's program made (two payers, four recipients), and the notices of RollOverMsg.

@@ -1,10 +1,4 @@
 Imports System.ComponentModel
-Imports System.Data.SQLite
-Imports System.IO
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' The database update window at start, the instruction documents the program opens and the FTE

@@ -1,10 +1,3 @@
-Imports System.Data.SQLite
-Imports System.IO
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Start-up and exit of the program through the main window's view model: a fresh database made by
 ''' the program, the edition of the Setting row, the registration gate and compaction on exit.

@@ -1,10 +1,3 @@
-Imports System.Data.SQLite
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Print Tax Forms: the pages TaxPrint draws from the forms' data, the 1094-C notice before
 ''' printing, and the printer setup.

@@ -1,8 +1,4 @@
 Imports System.Configuration
-Imports System.IO
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ' The database is found through the process-wide DataDirectory, so tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>

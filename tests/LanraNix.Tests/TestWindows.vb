@@ -1,7 +1,4 @@
 Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
 
 ''' <summary>
 ''' Drives the program's windows as a user does: events raised on controls, the form lists, the main
