@@ -177,17 +177,15 @@ Public Class ExcelImportTests
         AddHandler timer.Tick,
             Sub()
                 Dim box = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f IsNot dialog AndAlso f.Visible AndAlso f.Modal)
-                If box Is Nothing OrElse Not answered.Add(box) Then Return
+                If box Is Nothing OrElse answered.Contains(box) Then Return
                 Dim controls = AllControls(box)
+                ' Mono's file dialog lists its folder on a thread that fails once the dialog is closed:
+                ' as a user does, the test waits for the list.
+                If controls.OfType(Of ListView).Any(Function(list) list.Items.Count = 0) Then Return
+                answered.Add(box)
                 Dim fileName = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If fileName IsNot Nothing Then fileName.Text = file
                 Dim button = controls.OfType(Of Button).FirstOrDefault(Function(c) {answer, "&Open", "Open", "&Yes", "Yes", "OK", "&OK", "Close"}.Contains(c.Text))
-                If fileName IsNot Nothing Then
-                    ' Mono's file dialog refuses every file while the folder it shows is missing (a
-                    ' remembered folder since deleted leaves it on ~/Desktop): it opens the file's folder first.
-                    fileName.Text = Path.GetDirectoryName(file)
-                    button.PerformClick()
-                    fileName.Text = file
-                End If
                 seen.Add(box.Text)
                 If button IsNot Nothing Then box.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
             End Sub
@@ -243,6 +241,9 @@ Public Class ExcelImportTests
     Public Sub DialogImportsAWorkbookAndResetsThePayer()
         TestDatabase.Create()
         Dim payer = NewPayer()
+        ' Mono's file dialog refuses every file while the folder it shows is missing: a remembered
+        ' folder since deleted leaves it on the desktop folder, which this machine may lack.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
         Using dialog As New ExcelImport(_host, payer)
             dialog.Show()
             dialog.cboTaxForm.SelectedItem = "1099-MISC"
