@@ -74,18 +74,14 @@ Public Class DataLayerTests
     <Fact>
     Public Sub W3StateAndLocalTotalsCountAnUnusedSecondSlotAsZero()
         Dim cs = TestDatabase.Create()
-        Dim filerId As Long
-        Using conn As New SQLiteConnection(cs)
-            conn.Open()
-            filerId = NewPayer(conn)
-            Insert(conn, "IrsFormDataW2", New Dictionary(Of String, Object) From {
-                {"RecipientId", NewRecipient(conn, filerId)}, {"IsFinished", 1}, {"AmtWages", 1000}, {"StateCode1", "CA"},
-                {"AmtStateWages1", 900}, {"AmtStateIncome1", 40}, {"AmtLocalWages1", 800}, {"AmtLocalIncome1", 8}})
-        End Using
+        Dim filerId = NewPayer()
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {
+            {"RecipientId", NewRecipient(filerId)}, {"IsFinished", 1}, {"AmtWages", 1000}, {"StateCode1", "CA"},
+            {"AmtStateWages1", 900}, {"AmtStateIncome1", 40}, {"AmtLocalWages1", 800}, {"AmtLocalIncome1", 8}})
         DBUtils.ExecuteSQLiteNonQuery(cs, QueryBuilder.CreateTempW3, Nothing)
 
         For Each stateCode In {"", "CA"}
-            Dim row = DBUtils.ExecuteSQLiteDataset(cs, QueryBuilder.GetW3DataForPrint(CInt(filerId), stateCode, "123")).Tables(0).Rows(0)
+            Dim row = DBUtils.ExecuteSQLiteDataset(cs, QueryBuilder.GetW3DataForPrint(filerId, stateCode, "123")).Tables(0).Rows(0)
             Assert.Equal(900D, CDec(row("SumStateWages")))
             Assert.Equal(40D, CDec(row("SumStateIncome")))
             Assert.Equal(800D, CDec(row("SumLocalWages")))
@@ -96,15 +92,11 @@ Public Class DataLayerTests
     <Fact>
     Public Sub UpdateTaxTableWithStateIdFillsTheStateIdsOfThePayersForms()
         Dim cs = TestDatabase.Create()
-        Dim ownW2, otherW2 As Long
-        Using conn As New SQLiteConnection(cs)
-            conn.Open()
-            Dim filerId = NewPayer(conn)
-            Dim otherFilerId = NewPayer(conn)
-            Insert(conn, "StateCode", New Dictionary(Of String, Object) From {{"StateCode", "CA"}, {"StateID", "CA-777"}, {"FilerID", filerId}})
-            ownW2 = Insert(conn, "IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(conn, filerId)}, {"StateCode1", "CA"}, {"StateCode2", "NY"}})
-            otherW2 = Insert(conn, "IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(conn, otherFilerId)}, {"StateCode1", "CA"}})
-        End Using
+        Dim filerId = NewPayer()
+        Dim otherFilerId = NewPayer()
+        TestDatabase.InsertRow("StateCode", New Dictionary(Of String, Object) From {{"StateCode", "CA"}, {"StateID", "CA-777"}, {"FilerID", filerId}})
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(filerId)}, {"StateCode1", "CA"}, {"StateCode2", "NY"}})
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(otherFilerId)}, {"StateCode1", "CA"}})
 
         DBUtils.ExecuteSQLiteNonQuery(cs, QueryBuilder.UpdateTaxTableWithStateId, Nothing)
 
@@ -130,15 +122,11 @@ Public Class DataLayerTests
     <Fact>
     Public Sub ResetDatabaseDeletesOnlyThePayersRecipientsAndForms()
         Dim cs = TestDatabase.Create()
-        Dim filerId, otherFilerId As Long
-        Using conn As New SQLiteConnection(cs)
-            conn.Open()
-            filerId = NewPayer(conn)
-            otherFilerId = NewPayer(conn)
-            Insert(conn, "IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(conn, filerId)}})
-            Insert(conn, "IrsFormData1098t", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(conn, filerId)}})
-            Insert(conn, "IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(conn, otherFilerId)}})
-        End Using
+        Dim filerId = NewPayer()
+        Dim otherFilerId = NewPayer()
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(filerId)}})
+        TestDatabase.InsertRow("IrsFormData1098t", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(filerId)}})
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", NewRecipient(otherFilerId)}})
         Dim p = {New SQLiteParameter("@FilerId", filerId), New SQLiteParameter("@IsDelete", "0"), Nothing}
 
         DBUtils.ExecuteSQLiteNonQuery(cs, QueryBuilder.DeleteAllFormsByFiler, p)
@@ -154,13 +142,9 @@ Public Class DataLayerTests
     <Fact>
     Public Sub W298TCountsTheRecipientsW2And1098TForms()
         Dim cs = TestDatabase.Create()
-        Dim recipientId As Long
-        Using conn As New SQLiteConnection(cs)
-            conn.Open()
-            recipientId = NewRecipient(conn, NewPayer(conn))
-            Insert(conn, "IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", recipientId}})
-            Insert(conn, "IrsFormData1098t", New Dictionary(Of String, Object) From {{"RecipientId", recipientId}})
-        End Using
+        Dim recipientId = NewRecipient(NewPayer())
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", recipientId}})
+        TestDatabase.InsertRow("IrsFormData1098t", New Dictionary(Of String, Object) From {{"RecipientId", recipientId}})
         Dim row = DBUtils.ExecuteSQLiteDataset(cs, QueryBuilder.GetW298TFormByRecipient, {Nothing, New SQLiteParameter("@RecipientId", recipientId)}).Tables(0).Rows(0)
         Assert.Equal(2, Integer.Parse(row("W298tcount").ToString()))
     End Sub
@@ -277,37 +261,11 @@ Public Class DataLayerTests
         Return names
     End Function
 
-    ''' <summary>
-    ''' Inserts a row; NOT NULL columns without a default that values leaves out get 0. Returns the
-    ''' new row id.
-    ''' </summary>
-    Private Shared Function Insert(conn As SQLiteConnection, table As String, values As Dictionary(Of String, Object)) As Long
-        Dim row As New Dictionary(Of String, Object)(values, StringComparer.OrdinalIgnoreCase)
-        Using info As New SQLiteCommand("PRAGMA table_info(" & table & ");", conn), reader = info.ExecuteReader()
-            While reader.Read()
-                If CLng(reader("notnull")) = 1 AndAlso reader("dflt_value") Is DBNull.Value AndAlso CLng(reader("pk")) = 0 AndAlso Not row.ContainsKey(reader("name").ToString()) Then
-                    row(reader("name").ToString()) = 0
-                End If
-            End While
-        End Using
-        Dim names = row.Keys.ToList()
-        Using cmd As New SQLiteCommand("INSERT INTO " & table & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@p" & i)) & "); SELECT last_insert_rowid();", conn)
-            For i = 0 To names.Count - 1
-                cmd.Parameters.AddWithValue("@p" & i, row(names(i)))
-            Next
-            Return CLng(cmd.ExecuteScalar())
-        End Using
+    Private Shared Function NewPayer() As Integer
+        Return TestDatabase.InsertPayer("12-3456789", "Payer Inc")
     End Function
 
-    Private Shared Function NewPayer(conn As SQLiteConnection) As Long
-        Dim entityId = Insert(conn, "BusinessEntity", New Dictionary(Of String, Object) From {
-            {"EntityName1", "Payer Inc"}, {"TaxId", DataEncryption.Encrypt("12-3456789")}, {"AddressCountryCode", "US"}, {"AddressStateOrProvince", "CA"}})
-        Return Insert(conn, "Filer", New Dictionary(Of String, Object) From {{"FilerEntityId", entityId}})
-    End Function
-
-    Private Shared Function NewRecipient(conn As SQLiteConnection, filerId As Long) As Long
-        Dim entityId = Insert(conn, "BusinessEntity", New Dictionary(Of String, Object) From {
-            {"PersNameFirst", "Ann"}, {"PersNameLast", "Lee"}, {"TaxId", DataEncryption.Encrypt("123-45-6789")}, {"AddressCountryCode", "US"}, {"AddressStateOrProvince", "CA"}})
-        Return Insert(conn, "Recipient", New Dictionary(Of String, Object) From {{"RecipientEntityId", entityId}, {"FilerId", filerId}})
+    Private Shared Function NewRecipient(filerId As Integer) As Integer
+        Return TestDatabase.InsertRecipient(filerId, "123-45-6789", "Ann", "Lee")
     End Function
 End Class

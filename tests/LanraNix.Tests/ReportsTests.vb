@@ -29,15 +29,10 @@ Public Class ReportsTests
     ''' </summary>
     Private Shared Sub AddForm(table As String, recipientId As Integer, ParamArray values As (Column As String, Value As Object)())
         Dim columns As New Dictionary(Of String, Object) From {{"RecipientId", recipientId}, {"ClientId", "A"}, {"TaxYear", 2018}, {"IsFinished", 1}}
-        For Each column As DataRow In TestDatabase.Query("PRAGMA table_info(" & table & ");").Rows
-            If CInt(column("notnull")) = 1 AndAlso CInt(column("pk")) = 0 AndAlso Not columns.ContainsKey(column("name").ToString()) Then columns(column("name").ToString()) = 0
-        Next
         For Each value In values
             columns(value.Column) = value.Value
         Next
-        Dim names = columns.Keys.ToList()
-        TestDatabase.Execute("INSERT INTO " & table & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@p" & i)) & ");",
-            names.Select(Function(n, i) New SQLiteParameter("@p" & i, columns(n))).ToArray())
+        TestDatabase.InsertRow(table, columns)
     End Sub
 
     ''' <summary>

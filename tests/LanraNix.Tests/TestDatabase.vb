@@ -112,6 +112,22 @@ Public NotInheritable Class TestDatabase
     End Function
 
     ''' <summary>
+    ''' Inserts a row of the values; the NOT NULL columns without a default that values leaves out
+    ''' get 0. Returns the new row's id.
+    ''' </summary>
+    Public Shared Function InsertRow(table As String, values As IDictionary(Of String, Object)) As Integer
+        Dim row As New Dictionary(Of String, Object)(values, StringComparer.OrdinalIgnoreCase)
+        For Each column As DataRow In Query("PRAGMA table_info(" & table & ");").Rows
+            If CLng(column("notnull")) = 1 AndAlso IsDBNull(column("dflt_value")) AndAlso CLng(column("pk")) = 0 AndAlso Not row.ContainsKey(column("name").ToString()) Then
+                row(column("name").ToString()) = 0
+            End If
+        Next
+        Dim names = row.Keys.ToList()
+        Return CInt(Value("INSERT INTO " & table & " (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", names.Select(Function(n, i) "@p" & i)) & "); SELECT last_insert_rowid();",
+            names.Select(Function(n, i) New SQLiteParameter("@p" & i, row(n))).ToArray()))
+    End Function
+
+    ''' <summary>
     ''' Inserts a payer straight into the tables: its BusinessEntity at 1 Main St, Austin, TX 78701
     ''' (no state outside the US) with the TIN encrypted, and its Filer row. Returns the Filer id.
     ''' </summary>
