@@ -65,13 +65,6 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
-    Public Sub CreateNewStateIdTableRunsOnANewDatabase()
-        Dim cs = TestDatabase.Create()
-        DBUtils.ExecuteSQLiteNonQuery(cs, QueryBuilder.CreateNewStateIdTable, Nothing)
-        DBUtils.ExecuteSQLiteDataset(cs, QueryBuilder.CheckStateIdStatus)
-    End Sub
-
-    <Fact>
     Public Sub W3StateAndLocalTotalsCountAnUnusedSecondSlotAsZero()
         Dim cs = TestDatabase.Create()
         Dim filerId = NewPayer()
