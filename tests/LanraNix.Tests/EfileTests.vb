@@ -1,10 +1,4 @@
-Imports System.Data.SQLite
-Imports System.IO
 Imports LanraNix.TaxSoftware.EfileService
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' E-file: the account wizard and the log-in against the stand-in partner site, forms collected,
@@ -23,30 +17,19 @@ Public Class EfileTests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.CreateRegistered()
-        _payer = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Lender Bank", "", "")
-        _bob = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _payer & ");", "401-23-4561", "", "Bob", "Zane")
-        _ann = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _payer & ");", "401-23-4562", "", "Ann", "Young")
+        _payer = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _bob = TestDatabase.InsertRecipient(_payer, "401-23-4561", "Bob", "Zane")
+        _ann = TestDatabase.InsertRecipient(_payer, "401-23-4562", "Ann", "Young")
+        ' Empty, not NULL: the e-file labels join the middle name in, and a NULL would blank them.
+        TestDatabase.Execute("UPDATE BusinessEntity SET EntityName2 = '', PersNameMiddle = '';")
         For Each recipient In {_bob, _ann}
-            Execute("INSERT INTO IrsFormData1098 (RecipientId, AmtMortgageInterest, IsSameAddress, IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished)
+            TestDatabase.Execute("INSERT INTO IrsFormData1098 (RecipientId, AmtMortgageInterest, IsSameAddress, IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished)
                      VALUES (" & recipient & ", 1000, 0, 0, 0, 2018, 0, 'A', 0, 1);")
         Next
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, first As String, last As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, EntityName2, TaxId, IsTaxIdSSN, PersNameFirst, PersNameMiddle, PersNameLast, AddressStreetLine1,
-                   AddressCity, AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, '', @TaxId, 1, @First, '', @Last, '1 Main St',
-                   'Austin', 'TX', '78701', 'US', '5125550100');" & linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@First", first), New SQLiteParameter("@Last", last)}).Tables(0).Rows(0)(0))
-    End Function
-
-    Private Shared Sub Execute(sql As String)
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, sql, Nothing)
-    End Sub
-
     Private Shared Function Preparer() As DataRow
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, QueryBuilder.GetPreparer()).Tables(0).Rows(0)
+        Return TestDatabase.Query(QueryBuilder.GetPreparer()).Rows(0)
     End Function
 
     Private Shared Function Labels(table As DataTable) As String()
@@ -55,26 +38,6 @@ Public Class EfileTests
 
     Private Shared Function NewEmail() As String
         Return "owner" & Guid.NewGuid().ToString("N").Substring(0, 8) & "@example.test"
-    End Function
-
-    ''' <summary>
-    ''' Runs action while closing each message box and dialog of the given types it opens; returns
-    ''' their captions.
-    ''' </summary>
-    Private Shared Function Answering(action As Action, ParamArray dialogs As Type()) As List(Of String)
-        Dim captions As New List(Of String)
-        Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick,
-                Sub()
-                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm" OrElse dialogs.Contains(f.GetType())).ToList()
-                        captions.Add(box.Text)
-                        box.Close()
-                    Next
-                End Sub
-            timer.Start()
-            action()
-        End Using
-        Return captions
     End Function
 
     ''' <summary>
@@ -102,7 +65,7 @@ Public Class EfileTests
             End With
             wizard.btnNextStep.PerformClick()
             Assert.Equal("Create Account", wizard.btnNextStep.Text)
-            Assert.Equal({"Create E-file Account"}, Answering(AddressOf wizard.btnNextStep.PerformClick))
+            Assert.Equal({"Create E-file Account"}, TestWindows.Answering(Nothing, AddressOf wizard.btnNextStep.PerformClick))
             Assert.Equal("E-file My Forms", wizard.btnNextStep.Text)
             Assert.Equal("getchange", wizard.getLoginin)
         End Using
@@ -119,7 +82,7 @@ Public Class EfileTests
             wizard.CreateAccountStep11.txtEmail.Text = email
             wizard.CreateAccountStep11.txtPassword.Text = "Wrong123!"
             wizard.CreateAccountStep11.txtConfirmPass.Text = "Wrong123!"
-            Assert.Equal({"Invalid Password"}, Answering(AddressOf wizard.btnNextStep.PerformClick, GetType(InvalidMessage)))
+            Assert.Equal({"Invalid Password"}, TestWindows.Answering(Nothing, AddressOf wizard.btnNextStep.PerformClick, GetType(InvalidMessage)))
             Assert.True(wizard.CreateAccountStep11.Visible)
         End Using
 
@@ -150,7 +113,7 @@ Public Class EfileTests
     <Fact>
     Public Sub FormsAreCollectedSentMarkedAndReset()
         NewDatabase()
-        Execute("INSERT INTO IrsFormData1094C (FilerId, TotalFormCount, IsAuthoritative, IsQualifyingOffer, IsSection4980h, Is98percent, IsCorrected, FILING)
+        TestDatabase.Execute("INSERT INTO IrsFormData1094C (FilerId, TotalFormCount, IsAuthoritative, IsQualifyingOffer, IsSection4980h, Is98percent, IsCorrected, FILING)
                  VALUES (" & _payer & ", 2, 1, 0, 0, 0, 0, 'O');
                  UPDATE TemplateRelation SET FormBoxName = 'Box1' WHERE FormDBName = 'AmtMortgageInterest' AND FormType = '1098';")
         Dim vm As New EfileFormsVM With {.TableList = New List(Of DataTable), .TableListFor94C = New List(Of DataTable), .SelectedItem = "1098", .SelectedValue = CStr(_payer)}
@@ -174,7 +137,7 @@ Public Class EfileTests
         vm.MarkSent()
         Assert.Equal(0, vm.GetEmployeeByFormType("1098", 0, CStr(_payer), "TIN").Rows.Count)
         Assert.Equal(2, vm.GetEmployeeByFormType("1098", 1, CStr(_payer), "TIN").Rows.Count)
-        Assert.True(CBool(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT IsEFile FROM IrsFormData1094C;").Tables(0).Rows(0)(0)))
+        Assert.True(CBool(TestDatabase.Value("SELECT IsEFile FROM IrsFormData1094C;")))
         Dim list As New EfileReportVm
         Assert.Equal("Lender Bank", list.GetFilterByFormType("1098").Rows(0)("EntityName1"))
         Assert.Equal({"401-23-4561", "401-23-4562"}, list.GetEmployeeEfileByFilter("1098", CStr(_payer)).Rows.Cast(Of DataRow)().Select(Function(r) r("TIN").ToString()).OrderBy(Function(t) t).ToArray())
@@ -237,11 +200,11 @@ Public Class EfileTests
     Public Sub TwoFormsAreEfiledThroughTheEfileWindow()
         NewDatabase()
         Dim hostVm As New MdiHostVM
-        Dim account = New EfileServiceClient(hostVm.GetEFile1Site("QWER 1234 TYUI") & hostVm.webservice).GetCreateOrGetAccountResponse(
-            "QWER 1234 TYUI", "LL", "guid", NewEmail(), "Secret12!", "Olive", "Owner", "", "10 Elm St", "", "Austin", "TX", "78701", "5125550199", "", "")
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, QueryBuilder.UpdateGUID(), {
+        Dim account = New EfileServiceClient(hostVm.GetEFile1Site(TestDatabase.OwnKey) & hostVm.webservice).GetCreateOrGetAccountResponse(
+            TestDatabase.OwnKey, "LL", "guid", NewEmail(), "Secret12!", "Olive", "Owner", "", "10 Elm St", "", "Austin", "TX", "78701", "5125550199", "", "")
+        TestDatabase.Execute(QueryBuilder.UpdateGUID(),
             New SQLiteParameter("@InstallGuid", "guid"), New SQLiteParameter("@Userid", account.UserId.ToString()), New SQLiteParameter("@ErrorLink", ""),
-            New SQLiteParameter("@UserEmail", "owner@example.test"), New SQLiteParameter("@IsAccountCreated", True)})
+            New SQLiteParameter("@UserEmail", "owner@example.test"), New SQLiteParameter("@IsAccountCreated", True))
         Dim outbox = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "E-file", "outbox")
 
         Using host As New Form With {.IsMdiContainer = True}
@@ -252,7 +215,7 @@ Public Class EfileTests
             window.cboForm.SelectedItem = "1098"
             Assert.Equal(2, window.RecipientsToEfile.Items.Count)
             window.btnSelectNoEfile.PerformClick()
-            Dim captions = Answering(
+            Dim captions = TestWindows.Answering(Nothing,
                 Sub()
                     window.btnEfile.PerformClick()
                     Dim until = Date.Now.AddSeconds(20)

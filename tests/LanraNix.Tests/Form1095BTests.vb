@@ -1,11 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' The 1095-B: its view model and validator, the entry control with its covered individuals, and
 ''' the 1094-B transmittal in DataList.
@@ -20,25 +12,13 @@ Public Class Form1095BTests
     ''' </summary>
     Private Sub NewDatabase(Optional payerIsSsn As Boolean = False, Optional payerCountry As String = "US")
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", If(payerIsSsn, "123-45-6780", "12-3456789"), payerIsSsn, "Health Plan Inc", "", payerCountry)
-        _recipientId = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6781", True, "", "Ann", "US")
+        _filerId = TestDatabase.InsertPayer(If(payerIsSsn, "123-45-6780", "12-3456789"), "Health Plan Inc", payerIsSsn, payerCountry)
+        _recipientId = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
+        TestDatabase.Execute("UPDATE BusinessEntity SET CompContactName = 'Pat Contact';")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, isSsn As Boolean, name1 As String, firstName As String, country As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone, CompContactName)
-                   VALUES (@Name1, @TaxId, @IsSsn, @First, @Last, '1 Main St', 'Austin', @State, '78701', @Country, '5125550100', 'Pat Contact');" &
-                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Dim ds = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@IsSsn", isSsn), New SQLiteParameter("@First", firstName),
-            New SQLiteParameter("@Last", If(firstName = "", "", "Lee")), New SQLiteParameter("@State", If(country = "US", "TX", "")),
-            New SQLiteParameter("@Country", country)})
-        Return CInt(ds.Tables(0).Rows(0)(0))
-    End Function
-
     Private Shared Function Forms1095B() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1095B ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormData1095B")
     End Function
 
     Private Function NewViewModel() As IrsForm1095BVM
@@ -46,12 +26,6 @@ Public Class Form1095BTests
         vm.RetrievePayerData(_filerId)
         vm.RetrieveRecipientData(_recipientId, _filerId)
         Return vm
-    End Function
-
-    Private Shared Function NewControl() As IrsForm1095BUC
-        Dim uc As New IrsForm1095BUC()
-        uc.CreateControl()
-        Return uc
     End Function
 
     <Fact>
@@ -99,7 +73,7 @@ Public Class Form1095BTests
     <Fact>
     Public Sub CoveredIndividualsOfControlLines17To34AreFormLines23To40()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1095BUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Assert.Equal("123-45-6781", uc.txtTaxpayerNo.Text)
         Assert.Equal("12-3456789", uc.txtFederalNum.Text)
@@ -143,7 +117,7 @@ Public Class Form1095BTests
     <Fact>
     Public Sub AllTwelveMonthsClearsAndDisablesTheSingleMonths()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1095BUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Assert.False(uc.chkIs20AllMonths.Enabled)
         uc.SetCoveredIndividual(20, "Ann", "", "Lee", "")
@@ -159,7 +133,7 @@ Public Class Form1095BTests
     <Fact>
     Public Sub PayerWithAnSsnOrOutsideTheAcaCountriesCannotFile()
         NewDatabase(payerIsSsn:=True)
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1095BUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Dim messages = uc.Save()
         Assert.Equal({"Validation payer SSN|rfin"}, messages.Keys)
@@ -176,14 +150,9 @@ Public Class Form1095BTests
     <Fact>
     Public Sub DataListSavesA1095BAndThe1094BCountsIt()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1095B)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1095B)
             Assert.Equal(1, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(list.btnSave.Enabled)
             list.IrsForm1095BUC1.SetCoveredIndividual(17, "Ann", "", "Lee", "")
             list.IrsForm1095BUC1.chkIs17AllMonths.Checked = True
@@ -196,9 +165,7 @@ Public Class Form1095BTests
             list.Close()
         End Using
 
-        Using transmittal As New DataList(host, IrsFormType.Form1094B)
-            transmittal.Show()
-            Application.DoEvents()
+        Using transmittal = TestWindows.ShowDataList(IrsFormType.Form1094B)
             Dim rows = transmittal.dgvSummary.Rows.Cast(Of DataGridViewRow).ToDictionary(Function(r) r.Cells(0).Value.ToString(), Function(r) r.Cells(1).Value.ToString())
             Assert.Equal("1", rows("9 Total number of Forms 1095-B"))
             Assert.Equal("12-3456789", rows("2 Employer identification number (EIN)"))

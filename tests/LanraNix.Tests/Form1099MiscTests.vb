@@ -1,10 +1,4 @@
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
 Imports LanraNix.TaxSoftware.ViewModel.Validation.FormValidation
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' The 1099-MISC: its control with view model and validator, in DataList and in the 1096 summary.
@@ -21,31 +15,21 @@ Public Class Form1099MiscTests
     Private Sub NewDatabase()
         TestDatabase.Create()
         Dim host As New MdiHostVM
-        _payer = New FilerVm(host, 0) With {.TaxId = "12-3456789", .EntityName1 = "Acme Corp", .OfficeLocationCode = "0001", .KindOfPayer = "941",
-            .EntityAddress = New AddressInfo With {.AddressLine1 = "1 Main St", .City = "Springfield", .StateOrProvince = "IL", .PostalCode = "62701", .CountryCode = "US"}}
-        Assert.Empty(_payer.Update())
-        _ann = NewRecipient(host, "Ann", "234-56-7890")
-        _bob = NewRecipient(host, "Bob", "234-56-7891")
+        _payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
+        _ann = TestDatabase.NewRecipient(host, _payer, "Ann", "Lee", "234-56-7890")
+        _bob = TestDatabase.NewRecipient(host, _payer, "Bob", "Lee", "234-56-7891")
         Dim state As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = "TX", .StateID = "TX-0042"}
         state.SaveStateCode()
     End Sub
 
-    Private Function NewRecipient(host As MdiHostVM, first As String, tin As String) As RecipientVM
-        Dim recipient As New RecipientVM(host, _payer, 0) With {.TaxId = tin, .IsTaxIdSsn = True, .PersonNameFirst = first, .PersonNameLast = "Lee",
-            .EntityAddress = New AddressInfo With {.AddressLine1 = "2 Oak Ave", .City = "Austin", .StateOrProvince = "TX", .PostalCode = "73301", .CountryCode = "US"}}
-        Assert.Empty(recipient.Update())
-        Return recipient
-    End Function
-
     Private Shared Function Forms() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1099Misc ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormData1099Misc")
     End Function
 
     <Fact>
     Public Sub Form1099MiscIsSavedReloadedUpdatedAndVoided()
         NewDatabase()
-        Dim uc As New IrsForm1099miscUC()
-        uc.CreateControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1099miscUC)()
         uc.SetNewViewModel(_ann.Id, _payer.Id)
         Assert.Equal("234-56-7890", uc.txtRecipientTaxId.Text)
         Assert.Equal("12-3456789", uc.txtFilerFederalTaxId.Text)
@@ -130,15 +114,10 @@ Public Class Form1099MiscTests
     <Fact>
     Public Sub DataListSavesTwo1099MiscFormsThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1099Misc)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1099Misc)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
             For Each amount In {"900", "1,250.00"}
-                onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+                TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
                 Assert.True(list.btnSave.Enabled)
                 list.ucIrsForm1099misc.txtNonEmployeeCompensation.Text = amount
                 Assert.True(list.ucIrsForm1099misc.Changes())

@@ -1,11 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' 1099-R entry: the control with its view model and validator, and the control inside DataList.
 ''' </summary>
@@ -19,35 +11,20 @@ Public Class Form1099RTests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Pension Fund", "")
-        _recipientId = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6781", "", "Ann")
-        AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6782", "", "Bob")
+        _filerId = TestDatabase.InsertPayer("12-3456789", "Pension Fund")
+        _recipientId = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
+        TestDatabase.InsertRecipient(_filerId, "123-45-6782", "Bob", "Lee")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, @Last, '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
-                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Dim ds = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@First", firstName), New SQLiteParameter("@Last", If(firstName = "", "", "Lee"))})
-        Return CInt(ds.Tables(0).Rows(0)(0))
-    End Function
-
     Private Shared Function Forms1099R() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1099R ORDER BY Id;").Tables(0)
+        Return TestDatabase.TableRows("IrsFormData1099R")
     End Function
 
     Private Function NewControl() As IrsForm1099RUC
-        Dim uc As New IrsForm1099RUC()
-        uc.CreateControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1099RUC)()
         uc.SetNewViewModel(_recipientId, _filerId)
         Return uc
     End Function
-
-    Private Shared Sub Raise(control As Control, method As String, args As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {args})
-    End Sub
 
     <Fact>
     Public Sub Form1099RIsSavedReloadedUpdatedAndVoided()
@@ -129,23 +106,23 @@ Public Class Form1099RTests
     Public Sub Box2bChecksExcludeEachOtherAndStateBoxesTakeLettersOnly()
         NewDatabase()
         Dim uc = NewControl()
-        Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
+        TestWindows.Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
         Assert.True(uc.chkIsNotDetermined.Checked)
-        Raise(uc.chkIsTotalDistribution, "OnClick", EventArgs.Empty)
+        TestWindows.Raise(uc.chkIsTotalDistribution, "OnClick", EventArgs.Empty)
         Assert.True(uc.chkIsTotalDistribution.Checked)
         Assert.False(uc.chkIsNotDetermined.Checked)
-        Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
+        TestWindows.Raise(uc.chkIsNotDetermined, "OnClick", EventArgs.Empty)
         Assert.False(uc.chkIsTotalDistribution.Checked)
 
         For Each box In {uc.txtState1, uc.txtState2}
             Dim digit As New KeyPressEventArgs("1"c)
-            Raise(box, "OnKeyPress", digit)
+            TestWindows.Raise(box, "OnKeyPress", digit)
             Assert.True(digit.Handled)
             Dim letter As New KeyPressEventArgs("t"c)
-            Raise(box, "OnKeyPress", letter)
+            TestWindows.Raise(box, "OnKeyPress", letter)
             Assert.False(letter.Handled)
             box.Text = "t"
-            Raise(box, "OnKeyPress", New KeyPressEventArgs("x"c))
+            TestWindows.Raise(box, "OnKeyPress", New KeyPressEventArgs("x"c))
             Assert.Equal(1, box.SelectionStart)
         Next
     End Sub
@@ -153,14 +130,9 @@ Public Class Form1099RTests
     <Fact>
     Public Sub DataListSavesA1099RThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1099R)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1099R)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(list.btnSave.Enabled)
             list.IrsForm1099RUC1.txtAmtGrossDistribution.Text = "900"
             list.IrsForm1099RUC1.txtDistributionCode.Text = "7"

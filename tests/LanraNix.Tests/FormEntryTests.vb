@@ -1,11 +1,3 @@
-Imports System.Data.SQLite
-Imports System.Reflection
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Tax-form entry: the 1098 control with its view model and validator, the DataList lists and the
 ''' 1096 summary.
@@ -21,35 +13,19 @@ Public Class FormEntryTests
     ''' </summary>
     Private Sub NewDatabase(Optional secondWithoutTin As Boolean = False)
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (@EntityId);", "12-3456789", "Lender Bank", "")
-        _recipient1 = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", "123-45-6781", "", "Ann")
-        _recipient2 = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (@EntityId, " & _filerId & ");", If(secondWithoutTin, "", "123-45-6782"), "", "Bob")
+        _filerId = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _recipient1 = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
+        _recipient2 = TestDatabase.InsertRecipient(_filerId, If(secondWithoutTin, "", "123-45-6782"), "Bob", "Lee")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, @Last, '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
-                   linkSql.Replace("@EntityId", "last_insert_rowid()") & " SELECT last_insert_rowid();"
-        Dim ds = DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)),
-            New SQLiteParameter("@First", firstName), New SQLiteParameter("@Last", If(firstName = "", "", "Lee"))})
-        Return CInt(ds.Tables(0).Rows(0)(0))
-    End Function
-
     Private Shared Function Forms1098() As DataTable
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, "SELECT * FROM IrsFormData1098 ORDER BY Id;").Tables(0)
-    End Function
-
-    Private Shared Function NewControl() As IrsForm1098UC
-        Dim uc As New IrsForm1098UC()
-        uc.CreateControl()
-        Return uc
+        Return TestDatabase.TableRows("IrsFormData1098")
     End Function
 
     <Fact>
     Public Sub Form1098IsSavedReloadedUpdatedAndVoided()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient1, _filerId)
         Assert.Equal("123-45-6781", uc.txtTaxpayerNo.Text)
         uc.txtMortage.Text = "1,234.50"
@@ -82,7 +58,7 @@ Public Class FormEntryTests
     <Fact>
     Public Sub SaveReportsBadAmountAndMissingRecipientTin()
         NewDatabase(secondWithoutTin:=True)
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient2, _filerId)
         uc.txtMortage.Text = "1.2.3"
         Dim messages = uc.Save()
@@ -97,7 +73,7 @@ Public Class FormEntryTests
         NewDatabase()
         Assert.Equal(2, _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", False).Rows.Count)
         Assert.Equal(0, _BaseIrsFormVM.GetFormRecipients(_filerId, "1098", True).Rows.Count)
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient2, _filerId)
         uc.txtMortage.Text = "700"
         Assert.Empty(uc.Save())
@@ -115,7 +91,7 @@ Public Class FormEntryTests
     <Fact>
     Public Sub Summary1096TotalsTwo1098Forms()
         NewDatabase()
-        Dim uc = NewControl()
+        Dim uc = TestWindows.NewControl(Of IrsForm1098UC)()
         uc.SetNewViewModel(_recipient1, _filerId)
         uc.txtMortage.Text = "1000"
         uc.txtPointPaid.Text = "50.25"
@@ -133,17 +109,12 @@ Public Class FormEntryTests
     <Fact>
     Public Sub DataListSavesA1098ThroughTheControl()
         NewDatabase()
-        Dim host As New MdiHostVM
-        host.GetFilers()
-        Using list As New DataList(host, IrsFormType.Form1098)
-            list.Show()
-            Application.DoEvents()
+        Using list = TestWindows.ShowDataList(IrsFormType.Form1098)
             Assert.Equal(_filerId, list.SelectedFiler.Id)
             Assert.Equal(2, list.dgvRecipFormsNotReadyForFiling.Rows.Count)
             Assert.False(list.btnSave.Enabled)
 
-            Dim onCellClick = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
-            onCellClick.Invoke(list.dgvRecipFormsNotReadyForFiling, {New DataGridViewCellEventArgs(1, 0)})
+            TestWindows.Raise(list.dgvRecipFormsNotReadyForFiling, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(list.btnSave.Enabled)
             list.IrsForm1098UC1.txtMortage.Text = "900"
             Assert.True(list.IrsForm1098UC1.Changes())

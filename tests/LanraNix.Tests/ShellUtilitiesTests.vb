@@ -1,20 +1,10 @@
 Imports System.ComponentModel
-Imports System.Data.SQLite
-Imports System.IO
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
 
 ''' <summary>
 ''' The database update window at start, the instruction documents the program opens and the FTE
 ''' calculator.
 ''' </summary>
 Public Class ShellUtilitiesTests
-
-    Private Shared Function Value(sql As String) As String
-        Return DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql).Tables(0).Rows(0)(0).ToString()
-    End Function
 
     ''' <summary>
     ''' A database whose UpdateControl holds no version (its vwFilers of an older shape) is upgraded
@@ -23,21 +13,19 @@ Public Class ShellUtilitiesTests
     <Fact>
     Public Sub StartUpgradesAnOldDatabaseInTheUpdateWindowOnce()
         TestDatabase.CreateRegistered()
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "DELETE FROM UpdateControl; DROP VIEW vwFilers;
-            CREATE VIEW vwFilers AS SELECT Filer.Id, TaxId, EntityName1 AS name1, CompOfficeCode AS location FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id;", Nothing)
+        TestDatabase.Execute("DELETE FROM UpdateControl; DROP VIEW vwFilers;
+            CREATE VIEW vwFilers AS SELECT Filer.Id, TaxId, EntityName1 AS name1, CompOfficeCode AS location FROM Filer INNER JOIN BusinessEntity ON Filer.FilerEntityId = BusinessEntity.Id;")
         Dim windows As New HashSet(Of DbUpdate)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub() windows.UnionWith(Application.OpenForms.OfType(Of DbUpdate)())
         timer.Start()
         For start = 1 To 2
-            Dim host = Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-            host.Show()
+            Dim host = TestWindows.ShowMainWindow()
             Assert.True(host.mnuTaxForm.Enabled)
             Assert.Equal(1, windows.Count)
-            Assert.Equal("1", Value("SELECT COUNT(*) FROM UpdateControl WHERE Version = 1"))
-            Assert.Equal("1", Value("SELECT COUNT(*) FROM sqlite_master WHERE name = 'vwFilers' AND sql LIKE '%EmployerFaxNum%'"))
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM UpdateControl WHERE Version = 1"))
+            Assert.Equal("1", TestDatabase.Value("SELECT COUNT(*) FROM sqlite_master WHERE name = 'vwFilers' AND sql LIKE '%EmployerFaxNum%'"))
+            TestWindows.CloseMainWindow(host)
         Next
         timer.Stop()
     End Sub
@@ -52,8 +40,7 @@ Public Class ShellUtilitiesTests
         TestDatabase.Create()
         Dim missing As New List(Of String)
         For Each edition In {(1, "LaserLink for 2018"), (2, "TFP for 2018"), (3, "2018 ACA Software by LanraNix")}
-            DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, "UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;",
-                {New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2)})
+            TestDatabase.Execute("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
             Using dialog As New Instructions
                 dialog.Show()
                 Dim panel = {dialog.pnLaserLink, dialog.pnTFP, dialog.pnlACA}.Single(Function(p) p.Visible)

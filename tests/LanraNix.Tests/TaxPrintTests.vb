@@ -1,10 +1,3 @@
-Imports System.Data.SQLite
-Imports LanraNix.TaxSoftware.Enums
-Imports LanraNix.TaxSoftware.View
-Imports LanraNix.TaxSoftware.ViewModel
-Imports LanraNix.Utilities
-Imports Assert = Xunit.Assert
-
 ''' <summary>
 ''' Print Tax Forms: the pages TaxPrint draws from the forms' data, the 1094-C notice before
 ''' printing, and the printer setup.
@@ -19,20 +12,12 @@ Public Class TaxPrintTests
     ''' </summary>
     Private Sub NewDatabase()
         TestDatabase.Create()
-        _filerId = AddEntity("INSERT INTO Filer (FilerEntityId) VALUES (last_insert_rowid());", "12-3456789", "Lender Bank", "")
-        _recipientId = AddEntity("INSERT INTO Recipient (RecipientEntityId, FilerId) VALUES (last_insert_rowid(), " & _filerId & ");", "123-45-6781", "", "Ann")
+        _filerId = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
+        _recipientId = TestDatabase.InsertRecipient(_filerId, "123-45-6781", "Ann", "Lee")
     End Sub
 
-    Private Shared Function AddEntity(linkSql As String, tin As String, name1 As String, firstName As String) As Integer
-        Dim sql = "INSERT INTO BusinessEntity (EntityName1, TaxId, IsTaxIdSSN, PersNameFirst, PersNameLast, AddressStreetLine1, AddressCity,
-                   AddressStateOrProvince, AddressPostalCode, AddressCountryCode, Phone) VALUES (@Name1, @TaxId, 1, @First, 'Lee', '1 Main St', 'Austin', 'TX', '78701', 'US', '5125550100');" &
-                   linkSql & " SELECT last_insert_rowid();"
-        Return CInt(DBUtils.ExecuteSQLiteDataset(TestDatabase.ConnectionString, sql, {
-            New SQLiteParameter("@Name1", name1), New SQLiteParameter("@TaxId", DataEncryption.Encrypt(tin)), New SQLiteParameter("@First", firstName)}).Tables(0).Rows(0)(0))
-    End Function
-
     Private Sub Execute(sql As String)
-        DBUtils.ExecuteSQLiteNonQuery(TestDatabase.ConnectionString, sql.Replace("@R", _recipientId.ToString()).Replace("@F", _filerId.ToString()), Nothing)
+        TestDatabase.Execute(sql, New SQLiteParameter("@R", _recipientId), New SQLiteParameter("@F", _filerId))
     End Sub
 
     Private Shared Function OpenTaxPrint(formType As String) As TaxPrint
@@ -119,8 +104,7 @@ Public Class TaxPrintTests
                 Assert.Equal(IrsFormType.ALE1095BForm, list.SelectedIrsForm)
             End Using
         Finally
-            host.Dispose()
-            Global.LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost = Nothing
+            TestWindows.CloseMainWindow(host)
         End Try
     End Sub
 
