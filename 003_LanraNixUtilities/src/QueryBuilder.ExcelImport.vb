@@ -44,13 +44,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds of the recipient's forms of a form type (menu text).
-    ''' </summary>
-    Public Shared Function GetClientIdsOfForm(ByVal formType As String) As String
-        Return "SELECT ClientId FROM [" & FormTableNames(formType) & "] WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters @FilerId, @FormType. Deletes the errors of the payer's last import of a form type.
     ''' </summary>
     Public Shared Function DeleteExcelErrors() As String

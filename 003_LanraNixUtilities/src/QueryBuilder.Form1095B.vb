@@ -40,13 +40,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1095-B forms use.
-    ''' </summary>
-    Public Shared Function GetClientIds1095B() As String
-        Return "SELECT ClientId FROM IrsFormData1095B WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: Columns1095B as @Name, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function Insert1095B() As String

@@ -18,13 +18,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1099-MISC forms use.
-    ''' </summary>
-    Public Shared Function GetClientIds1099Misc() As String
-        Return "SELECT ClientId FROM IrsFormData1099Misc WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: the 1099-MISC columns as @Name, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function Insert1099Misc() As String

@@ -18,13 +18,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1099-R forms use.
-    ''' </summary>
-    Public Shared Function GetClientIds1099R() As String
-        Return "SELECT ClientId FROM IrsFormData1099R WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: the 1099-R columns as @Name, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function Insert1099R() As String

@@ -24,13 +24,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's W-2 forms use.
-    ''' </summary>
-    Public Shared Function GetClientIdsW2() As String
-        Return "SELECT ClientId FROM IrsFormDataW2 WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: W2FormColumns, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function InsertW2() As String

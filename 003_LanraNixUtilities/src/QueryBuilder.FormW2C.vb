@@ -46,13 +46,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's W-2c forms use.
-    ''' </summary>
-    Public Shared Function GetClientIdsW2C() As String
-        Return "SELECT ClientId FROM IrsFormDataW2c WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: W2cColumns as @Name, plus @RecipientId, @ClientId, @TaxYear.
     ''' </summary>
     Public Shared Function InsertW2C() As String

@@ -81,10 +81,10 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1098 forms use.
+    ''' Parameter @RecipientId. The ClientIds of the recipient's forms of a form type (menu text).
     ''' </summary>
-    Public Shared Function GetClientIds1098() As String
-        Return "SELECT ClientId FROM IrsFormData1098 WHERE RecipientId = @RecipientId;"
+    Public Shared Function GetClientIdsOfForm(ByVal formType As String) As String
+        Return "SELECT ClientId FROM [" & FormTableNames(formType) & "] WHERE RecipientId = @RecipientId;"
     End Function
 
     ''' <summary>

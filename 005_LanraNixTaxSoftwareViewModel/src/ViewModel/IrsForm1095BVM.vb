@@ -112,7 +112,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1095B())
+            If isNew Then TransId = NewClientId("1095-B")
             Dim payer = GetTable(QueryBuilder.GetFilerForForm(), {New SQLiteParameter("@FilerId", currFilerId)}).Rows(0)
             Dim values As New Dictionary(Of String, Object) From {
                 {"RecipientDob", IsoDate(RecipientDob)}, {"OriginCoverage", OriginCoverage}, {"IRSBox9", IRSBox9},

@@ -49,7 +49,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1098())
+            If isNew Then TransId = NewClientId("1098")
             Execute(If(isNew, QueryBuilder.Insert1098(), QueryBuilder.Update1098()), {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),

@@ -68,7 +68,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1099R())
+            If isNew Then TransId = NewClientId("1099-R")
             Dim parameters As New List(Of SQLiteParameter) From {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),

@@ -57,7 +57,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1099Misc())
+            If isNew Then TransId = NewClientId("1099-MISC")
             Execute(If(isNew, QueryBuilder.Insert1099Misc(), QueryBuilder.Update1099Misc()), {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),

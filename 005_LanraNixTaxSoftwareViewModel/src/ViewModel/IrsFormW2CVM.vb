@@ -65,7 +65,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIdsW2C())
+            If isNew Then TransId = NewClientId("W-2C")
             Dim values As New Dictionary(Of String, Object) From {
                 {"YearCorrected", CInt(Val(YearCorrected))}, {"IsCorrectedNameOrSSN", IsCorrectedNameOrSSN},
                 {"ReportedSSN", If(String.IsNullOrWhiteSpace(ReportedSSN), Nothing, DataEncryption.Encrypt(ReportedSSN.Trim()))},

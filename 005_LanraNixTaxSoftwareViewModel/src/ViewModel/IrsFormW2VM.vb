@@ -102,7 +102,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIdsW2())
+            If isNew Then TransId = NewClientId("W-2")
             Dim values As Object() = {ControlNo, Amount(Wages), Amount(FedIncomeTWH), Amount(SSWages), Amount(SSTWH),
                 Amount(MedicareWagesTips), Amount(MedicareTWH), Amount(SSTips), Amount(AllocatedTips), VerificationCode,
                 Amount(DependentCareBenefits), Amount(NonqualifiedPlans), CodeA, CodeB, CodeC, CodeD, Amount(AmtA),

@@ -368,16 +368,10 @@ Namespace ViewModel
             Dim used As New Dictionary(Of Integer, List(Of String))
             For Each row As DataRow In _rows.Rows
                 Dim id = RecipientId(Value(row, "TaxId"))
-                If Not used.ContainsKey(id) Then
-                    used(id) = GetTable(QueryBuilder.GetClientIdsOfForm(FormType), {New SQLiteParameter("@RecipientId", id)}).
-                        Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-                End If
-                Dim i = 0
-                While used(id).Contains(GetLetter(i))
-                    i += 1
-                End While
-                used(id).Add(GetLetter(i))
-                _formKeys(row) = New KeyValuePair(Of Integer, String)(id, GetLetter(i))
+                If Not used.ContainsKey(id) Then used(id) = UsedClientIds(FormType, id)
+                Dim clientId = FreeClientId(used(id))
+                used(id).Add(clientId)
+                _formKeys(row) = New KeyValuePair(Of Integer, String)(id, clientId)
             Next
         End Sub
 

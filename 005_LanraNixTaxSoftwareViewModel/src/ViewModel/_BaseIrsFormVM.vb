@@ -44,17 +44,11 @@ Namespace ViewModel
         End Function
 
         ''' <summary>
-        ''' The first letter code (GetLetter) that none of the recipient's forms in usedSql (ClientId,
-        ''' parameter @RecipientId) uses yet.
+        ''' The first letter code (GetLetter) that none of the recipient's forms of formType (menu
+        ''' text) uses yet.
         ''' </summary>
-        Protected Function NewClientId(ByVal usedSql As String) As String
-            Dim used = GetTable(usedSql, {New SQLiteParameter("@RecipientId", RecipientId)}).
-                Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-            Dim i = 0
-            While used.Contains(GetLetter(i))
-                i += 1
-            End While
-            Return GetLetter(i)
+        Protected Function NewClientId(ByVal formType As String) As String
+            Return FreeClientId(UsedClientIds(formType, RecipientId))
         End Function
 
         ''' <summary>

@@ -76,6 +76,25 @@ Namespace ViewModel
         End Sub
 
         ''' <summary>
+        ''' The ClientIds (trimmed, upper case) of the recipient's forms of a form type (menu text).
+        ''' </summary>
+        Protected Shared Function UsedClientIds(formType As String, recipientId As Integer) As List(Of String)
+            Return GetTable(QueryBuilder.GetClientIdsOfForm(formType), {New SQLiteParameter("@RecipientId", recipientId)}).
+                Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
+        End Function
+
+        ''' <summary>
+        ''' The first letter code (GetLetter) that is not in used.
+        ''' </summary>
+        Protected Shared Function FreeClientId(used As List(Of String)) As String
+            Dim i = 0
+            While used.Contains(GetLetter(i))
+                i += 1
+            End While
+            Return GetLetter(i)
+        End Function
+
+        ''' <summary>
         ''' True for a BIT column holding 1 or the text 'TRUE' in any case.
         ''' </summary>
         Protected Shared Function IsTrue(value As Object) As Boolean
