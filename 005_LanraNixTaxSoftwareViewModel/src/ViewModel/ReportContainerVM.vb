@@ -62,12 +62,9 @@ Namespace ViewModel
                         Dt = GetTable(QueryBuilder.GetTotalsReport(StrTaxForm), payer())
                     End If
                 Case "Efile"
-                    Dt = GetTable(QueryBuilder.GetEmployeeEfileByFilter(StrTaxForm, CInt(Val(StrWhere))), Nothing)
-                    For Each row As DataRow In Dt.Rows
-                        row("TIN") = DataEncryption.Decrypt(row("TIN").ToString())
-                    Next
+                    Dt = New EfileReportVm().GetEmployeeEfileByFilter(StrTaxForm, StrWhere)
                 Case "Export"
-                    Dt = GetTable(QueryBuilder.GetExportedRecipientList(CInt(Val(StrWhere))), Nothing)
+                    Dt = New EfileReportVm().GetExportedRecipientList(StrWhere)
             End Select
             Dt.TableName = "Table1"
             If second IsNot Nothing Then second.TableName = "Table2"
