@@ -2,7 +2,7 @@ Partial Public Class QueryBuilder
 
     ''' <summary>
     ''' The month flags of a Part IV line as the IrsFormData1095B columns spell them (Is23Jan ...
-    ''' Is23Dec).
+    ''' Is23Dec); the 1095-C and 1094-C columns spell them the same way.
     ''' </summary>
     Public Shared ReadOnly Months1095B As String() = {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}
 
@@ -18,15 +18,18 @@ Partial Public Class QueryBuilder
             "EmployerStreet", "EmployerCity", "EmployerState", "EmployerPostal", "ProviderName", "ProviderEin", "ProviderPhone",
             "ProviderStreet", "ProviderCity", "ProviderState", "ProviderPostal", "IsVoid", "IsCorrected"}
         For line = 23 To 40
-            For Each part In {"_FirstName", "_MI", "_LastName", "_Suffix", "_TIN", "_Dob"}
-                columns.Add("L" & line & part)
-            Next
-            columns.Add("Is" & line & "AllMonths")
-            For Each coveredMonth In Months1095B
-                columns.Add("Is" & line & coveredMonth)
-            Next
+            columns.AddRange(CoveredLineColumns(line))
         Next
         Return columns.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The columns of a covered individual's line (1095-B Part IV, 1095-C Part III): the names,
+    ''' TIN, DOB, all-months flag and month flags.
+    ''' </summary>
+    Private Shared Function CoveredLineColumns(ByVal line As Integer) As IEnumerable(Of String)
+        Return {"_FirstName", "_MI", "_LastName", "_Suffix", "_TIN", "_Dob"}.Select(Function(part) "L" & line & part).
+            Concat({"AllMonths"}.Concat(Months1095B).Select(Function(coveredMonth) "Is" & line & coveredMonth))
     End Function
 
     ''' <summary>

@@ -64,12 +64,7 @@ Partial Public Class QueryBuilder
     Public Shared Function GetSummaryContinuationReport(ByVal formType As String) As String
         Dim form1095B As Boolean = formType = "1095-B"
         Dim first As Integer = If(form1095B, 29, 23)
-        Dim columns As New List(Of String)
-        For line As Integer = first To first + 11
-            Dim l As String = "L" & line
-            columns.Add(l & "_FirstName, " & l & "_MI, " & l & "_LastName, " & l & "_Suffix, " & l & "_TIN, " & l & "_Dob, Is" & line & "AllMonths, " &
-                        String.Join(", ", {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}.Select(Function(m) "Is" & line & m)))
-        Next
+        Dim columns = Enumerable.Range(first, 12).SelectMany(AddressOf CoveredLineColumns)
         Return "SELECT COMPFEDID, P_NAME, FEDERALID, PERSID, R_SSN, R_FNAME, R_LNAME, R_NAME2, " & String.Join(", ", columns) & "
                 FROM viewForm" & If(form1095B, "1095B", "1095C") & "PerRecipientPerFiler
                 WHERE COMPFEDID = @FilerId AND (@RecipientId = 0 OR PERSID = @RecipientId) AND IFNULL(IsVoid, 0) = 0
