@@ -30,6 +30,14 @@ Namespace ViewModel
             Return text.Replace(",", "").Replace("$", "").Trim()
         End Function
 
+        ''' <summary>
+        ''' True when text (a box text through CheckAmtField) is an amount from 0.00 to
+        ''' 99,999,999,999.99, the range of the form validators; amount gets its value.
+        ''' </summary>
+        Friend Shared Function IsAmountInRange(ByVal text As String, ByRef amount As Decimal) As Boolean
+            Return Decimal.TryParse(text, NumberStyles.Number, CultureInfo.InvariantCulture, amount) AndAlso amount >= 0 AndAlso amount <= 99999999999.99D
+        End Function
+
     End Class
 
 End Namespace

@@ -7,8 +7,6 @@ Namespace ViewModel
     ''' </summary>
     Public Class _1098Validator
 
-        Private Const MaxAmount As Decimal = 99999999999.99D
-
         Public Function Valid(ByVal vm As IrsForm1098VM) As Dictionary(Of String, String)
             Dim messages As New Dictionary(Of String, String)
             If vm.CurrRecipientVm Is Nothing OrElse String.IsNullOrWhiteSpace(vm.CurrRecipientVm.TaxId) Then
@@ -24,7 +22,7 @@ Namespace ViewModel
                 Dim text = ValidationList.CheckAmtField(box.Item2)
                 If text = String.Empty Then Continue For
                 Dim amount As Decimal
-                If Not Decimal.TryParse(text, NumberStyles.Number, CultureInfo.InvariantCulture, amount) OrElse amount < 0 OrElse amount > MaxAmount Then
+                If Not ValidationList.IsAmountInRange(text, amount) Then
                     messages.Add("Validation amount|" & box.Item3, box.Item1 & " must be an amount from 0.00 to 99,999,999,999.99.")
                 ElseIf amount > 0 Then
                     anyAmount = True

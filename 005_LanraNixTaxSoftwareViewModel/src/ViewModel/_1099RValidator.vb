@@ -7,8 +7,6 @@ Namespace ViewModel
     ''' </summary>
     Public Class _1099RValidator
 
-        Private Const MaxAmount As Decimal = 99999999999.99D
-
         ''' <summary>
         ''' The box 7 codes of the IRS guide.
         ''' </summary>
@@ -32,7 +30,7 @@ Namespace ViewModel
                 Dim text = ValidationList.CheckAmtField(box.Value)
                 If text = String.Empty Then Continue For
                 Dim amount As Decimal
-                If Not Decimal.TryParse(text, NumberStyles.Number, CultureInfo.InvariantCulture, amount) OrElse amount < 0 OrElse amount > MaxAmount Then
+                If Not ValidationList.IsAmountInRange(text, amount) Then
                     messages.Add("Validation amount|" & box.Key, BoxName(box.Key) & " must be an amount from 0.00 to 99,999,999,999.99.")
                 Else
                     values(box.Key) = amount

@@ -9,8 +9,6 @@ Namespace ViewModel.Validation.FormValidation
     ''' </summary>
     Public Class W2CValidator
 
-        Private Const MaxAmount As Decimal = 99999999999.99D
-
         Public Function Valid(ByVal vm As IrsFormW2CVM) As Dictionary(Of String, String)
             Dim messages As New Dictionary(Of String, String)
             If vm.CurrRecipientVm Is Nothing OrElse String.IsNullOrWhiteSpace(vm.CurrRecipientVm.TaxId) Then
@@ -44,7 +42,7 @@ Namespace ViewModel.Validation.FormValidation
                 Dim text = ValidationList.CheckAmtField(vm.Box(column))
                 If text = String.Empty Then Continue For
                 Dim amount As Decimal
-                If Not Decimal.TryParse(text, NumberStyles.Number, CultureInfo.InvariantCulture, amount) OrElse amount < 0 OrElse amount > MaxAmount Then
+                If Not ValidationList.IsAmountInRange(text, amount) Then
                     messages.Add("Validation amount|" & column, BoxName(column) & " must be an amount from 0.00 to 99,999,999,999.99.")
                 Else
                     amounts(column) = amount

@@ -1,13 +1,9 @@
-Imports System.Globalization
-
 Namespace ViewModel.Validation.FormValidation
 
     ''' <summary>
     ''' Checks of a W-2 before it is saved. An empty dictionary means valid.
     ''' </summary>
     Public Class W2Validator
-
-        Private Const MaxAmount As Decimal = 99999999999.99D
 
         Public Function Valid(ByVal vm As IrsFormW2VM) As Dictionary(Of String, String)
             Dim messages As New Dictionary(Of String, String)
@@ -37,7 +33,7 @@ Namespace ViewModel.Validation.FormValidation
                 Dim text = ValidationList.CheckAmtField(box.Item3)
                 If text = String.Empty Then Continue For
                 Dim amount As Decimal
-                If Not Decimal.TryParse(text, NumberStyles.Number, CultureInfo.InvariantCulture, amount) OrElse amount < 0 OrElse amount > MaxAmount Then
+                If Not ValidationList.IsAmountInRange(text, amount) Then
                     messages.Add("Validation amount|box" & box.Item1, box.Item2 & " must be an amount from 0.00 to 99,999,999,999.99.")
                 Else
                     amounts(box.Item1) = amount

@@ -1,13 +1,9 @@
-Imports System.Globalization
-
 Namespace ViewModel.Validation.FormValidation
 
     ''' <summary>
     ''' Checks of a 1099-MISC before it is saved. An empty dictionary means valid.
     ''' </summary>
     Public Class _1099MISCValidator
-
-        Private Const MaxAmount As Decimal = 99999999999.99D
 
         Public Function Valid(ByVal vm As IrsForm1099miscVM) As Dictionary(Of String, String)
             Dim messages As New Dictionary(Of String, String)
@@ -37,7 +33,7 @@ Namespace ViewModel.Validation.FormValidation
                 Dim text = ValidationList.CheckAmtField(box.Item2)
                 If text = String.Empty Then Continue For
                 Dim amount As Decimal
-                If Not Decimal.TryParse(text, NumberStyles.Number, CultureInfo.InvariantCulture, amount) OrElse amount < 0 OrElse amount > MaxAmount Then
+                If Not ValidationList.IsAmountInRange(text, amount) Then
                     messages.Add("Validation amount|" & box.Item3, box.Item1 & " must be an amount from 0.00 to 99,999,999,999.99.")
                 ElseIf amount > 0 AndAlso Not box.Item3.StartsWith("state") Then
                     anyAmount = True
