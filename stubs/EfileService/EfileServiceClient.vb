@@ -84,7 +84,7 @@ Public Class EfileServiceClient
         Directory.CreateDirectory(outbox)
         forms.WriteXml(Path.Combine(outbox, Date.Now.ToString("yyyyMMddHHmmssfff") & "_" & userId & "_" & formType & ".xml"), XmlWriteMode.WriteSchema)
         Dim count = forms.Tables.Cast(Of DataTable)().Sum(Function(t) t.Rows.Count)
-        Return New UploadFormsResponse With {.Successful = True, .FormCount = count,
+        Return New UploadFormsResponse With {.Successful = True,
             .Message = count & If(formType = "Payers_Recipients", " payer/recipient record(s)", " " & formType & " form(s)") & " received by " & _site & "."}
     End Function
 

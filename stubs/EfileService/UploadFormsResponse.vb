@@ -2,7 +2,5 @@
 ''' <summary>Answer of <see cref="EfileServiceClient.UploadForms"/>.</summary>
 Public Class UploadFormsResponse
     Public Property Successful As Boolean
-    ''' <summary>The number of rows (forms, or recipients of an export) received.</summary>
-    Public Property FormCount As Integer
     Public Property Message As String
 End Class
