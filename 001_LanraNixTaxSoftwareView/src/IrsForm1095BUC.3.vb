@@ -37,7 +37,7 @@ Partial Public Class IrsForm1095BUC
         recipient.PersonNameMiddle = row("PersNameMiddle").ToString()
         recipient.PersonNameLast = row("PersNameLast").ToString()
         recipient.PersonNameSuffix = row("PersNameSuffix").ToString()
-        recipient.EntityAddress = RowAddress(row)
+        recipient.EntityAddress = AddressInfo.FromRow(row)
         _VM.RecipientId = CInt(row("RecipientId"))
 
         txtRecipientNameFirst.Text = recipient.PersonNameFirst
@@ -67,7 +67,7 @@ Partial Public Class IrsForm1095BUC
         payer.TaxId = DataEncryption.Decrypt(row("TaxId").ToString())
         payer.EntityName1 = row("EntityName1").ToString()
         payer.EntityName2 = row("EntityName2").ToString()
-        payer.EntityAddress = RowAddress(row)
+        payer.EntityAddress = AddressInfo.FromRow(row)
         payer.Phone.Number = row("Phone").ToString()
 
         txtFilerName.Text = (payer.EntityName1 & " " & payer.EntityName2).Trim()
@@ -79,13 +79,6 @@ Partial Public Class IrsForm1095BUC
         txtFilerAddressZip.Text = payer.EntityAddress.StateOrProvince
         txtFilerAddressState.Text = CountryAndPostal(payer.EntityAddress)
     End Sub
-
-    Private Shared Function RowAddress(ByVal row As DataRow) As AddressInfo
-        Return New AddressInfo With {.AddressLine1 = row("AddressStreetLine1").ToString(),
-            .AddressLine2 = row("AddressStreetLine2").ToString(), .City = row("AddressCity").ToString(),
-            .StateOrProvince = row("AddressStateOrProvince").ToString(), .PostalCode = row("AddressPostalCode").ToString(),
-            .CountryCode = row("AddressCountryCode").ToString()}
-    End Function
 
     ''' <summary>
     ''' The postal code, after the country name when the country is not the US.

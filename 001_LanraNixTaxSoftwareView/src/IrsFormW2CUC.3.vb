@@ -23,7 +23,7 @@ Partial Public Class IrsFormW2CUC
         employee.PersonNameMiddle = row("PersNameMiddle").ToString()
         employee.PersonNameLast = row("PersNameLast").ToString()
         employee.PersonNameSuffix = row("PersNameSuffix").ToString()
-        employee.EntityAddress = RowAddress(row)
+        employee.EntityAddress = AddressInfo.FromRow(row)
         _VM.RecipientId = CInt(row("RecipientId"))
 
         txtRecipientSSN.Text = employee.TaxId
@@ -49,7 +49,7 @@ Partial Public Class IrsFormW2CUC
         payer.TaxId = DataEncryption.Decrypt(row("TaxId").ToString())
         payer.EntityName1 = row("EntityName1").ToString()
         payer.EntityName2 = row("EntityName2").ToString()
-        payer.EntityAddress = RowAddress(row)
+        payer.EntityAddress = AddressInfo.FromRow(row)
 
         txtFederalNum.Text = payer.TaxId
         txtFilerName.Text = (payer.EntityName1 & " " & payer.EntityName2).Trim()
@@ -57,12 +57,6 @@ Partial Public Class IrsFormW2CUC
         txtFilerAddressLine2.Text = payer.EntityAddress.AddressLine2
         txtFilerAddressCityStateZip.Text = CityStateZip(payer.EntityAddress)
     End Sub
-
-    Private Shared Function RowAddress(ByVal row As DataRow) As AddressInfo
-        Return New AddressInfo With {.AddressLine1 = row("AddressStreetLine1").ToString(), .AddressLine2 = row("AddressStreetLine2").ToString(),
-                                     .City = row("AddressCity").ToString(), .StateOrProvince = row("AddressStateOrProvince").ToString(),
-                                     .PostalCode = row("AddressPostalCode").ToString(), .CountryCode = row("AddressCountryCode").ToString()}
-    End Function
 
     ''' <summary>
     ''' "City, ST 12345"; an address outside the US ends with its country name.

@@ -15,6 +15,19 @@ Namespace ViewModel
         Public Property CountryCode As String = String.Empty
 
         ''' <summary>
+        ''' The address of a row with the Address* columns of BusinessEntity.
+        ''' </summary>
+        Public Shared Function FromRow(row As DataRow) As AddressInfo
+            Return New AddressInfo() With {
+                .AddressLine1 = row("AddressStreetLine1").ToString(),
+                .AddressLine2 = row("AddressStreetLine2").ToString(),
+                .City = row("AddressCity").ToString(),
+                .StateOrProvince = row("AddressStateOrProvince").ToString(),
+                .PostalCode = row("AddressPostalCode").ToString(),
+                .CountryCode = row("AddressCountryCode").ToString()}
+        End Function
+
+        ''' <summary>
         ''' Line 1, then ", " and line 2 when there is one.
         ''' </summary>
         Public ReadOnly Property AddressLines1and2 As String

@@ -61,13 +61,7 @@ Namespace ViewModel
             OfficeLocationCode = row("CompOfficeCode").ToString()
             EntityName1 = row("EntityName1").ToString()
             EntityName2 = row("EntityName2").ToString()
-            EntityAddress = New AddressInfo() With {
-                .AddressLine1 = row("AddressStreetLine1").ToString(),
-                .AddressLine2 = row("AddressStreetLine2").ToString(),
-                .City = row("AddressCity").ToString(),
-                .StateOrProvince = row("AddressStateOrProvince").ToString(),
-                .PostalCode = row("AddressPostalCode").ToString(),
-                .CountryCode = row("AddressCountryCode").ToString()}
+            EntityAddress = AddressInfo.FromRow(row)
             Phone = New PhoneNumberVM() With {.Number = row("Phone").ToString()}
         End Sub
 
