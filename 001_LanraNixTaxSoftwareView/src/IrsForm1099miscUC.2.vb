@@ -204,13 +204,14 @@ Partial Public Class IrsForm1099miscUC
         _VM.FederalTaxWithheld = ValidationList.CheckAmtField(txtFederalTaxWithheld.Text)
         _VM.FishingBoatProceeds = ValidationList.CheckAmtField(txtFishingBoatProceeds.Text)
         _VM.NonEmployeeCompensation = ValidationList.CheckAmtField(txtNonEmployeeCompensation.Text)
-        _VM.OtherIncome = ValidationList.CheckAmtField(txtOtherIncome.Text)
+        ' OtherIncome, Rents and Royalties are copied as typed, without CheckAmtField.
+        _VM.OtherIncome = txtOtherIncome.Text
         _VM.PmtExcessGoldenParachute = ValidationList.CheckAmtField(txtPmtExcessGoldenParachute.Text)
         _VM.PmtGrossProceedsToAttorney = ValidationList.CheckAmtField(txtPmtGrossProceedsToAttorney.Text)
         _VM.PmtMedicalAndHealthCare = ValidationList.CheckAmtField(txtPmtMedicalAndHealthCare.Text)
         _VM.PmtSubstituteInLieuOfDivOrInt = ValidationList.CheckAmtField(txtPmtSubstituteInLieuOfDivOrInt.Text)
-        _VM.Rents = ValidationList.CheckAmtField(txtRents.Text)
-        _VM.Royalties = ValidationList.CheckAmtField(txtRoyalties.Text)
+        _VM.Rents = txtRents.Text
+        _VM.Royalties = txtRoyalties.Text
         _VM.Section409ADeferrals = ValidationList.CheckAmtField(txtSection409ADeferrals.Text)
         _VM.Section409AIncome = ValidationList.CheckAmtField(txtSection409AIncome.Text)
         _VM.StateCode1 = txtStateCode1.Text

@@ -5,7 +5,8 @@ Namespace ViewModel
 
     ''' <summary>
     ''' One 1099-MISC (miscellaneous income) form of a recipient, row of IrsFormData1099Misc.
-    ''' Amounts are the box texts without commas; StateId1/2 are the payer's state numbers of box 17.
+    ''' Amounts are the box texts, saved without commas; StateId1/2 are the payer's state numbers
+    ''' of box 17.
     ''' </summary>
     Public Class IrsForm1099miscVM
         Inherits _BaseIrsFormVM

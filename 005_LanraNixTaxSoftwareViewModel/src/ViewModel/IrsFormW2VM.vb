@@ -6,7 +6,7 @@ Namespace ViewModel
 
     ''' <summary>
     ''' One W-2 (wage and tax statement) of an employee, row of IrsFormDataW2. Amounts are the box
-    ''' texts without commas; CodeA..CodeD are box 12 codes (W2Box12CodesEnum names) or "".
+    ''' texts, saved without commas; CodeA..CodeD are box 12 codes (W2Box12CodesEnum names) or "".
     ''' </summary>
     Public Class IrsFormW2VM
         Inherits _BaseIrsFormVM
