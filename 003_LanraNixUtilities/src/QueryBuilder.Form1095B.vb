@@ -61,13 +61,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function Delete1095B() As String
-        Return "DELETE FROM IrsFormData1095B WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameter @FilerId. Writes the payer's pending 1094-B row (FILING 'P') anew with the count of
     ''' its 1095-B forms that are not void, then reads it through viewForm1094BPerRecipientPerFiler.
     ''' </summary>

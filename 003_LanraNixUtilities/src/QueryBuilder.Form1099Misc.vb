@@ -54,11 +54,4 @@ Partial Public Class QueryBuilder
                 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function Delete1099Misc() As String
-        Return "DELETE FROM IrsFormData1099Misc WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
 End Class

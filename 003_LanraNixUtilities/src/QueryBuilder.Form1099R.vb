@@ -56,11 +56,4 @@ Partial Public Class QueryBuilder
                 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function Delete1099R() As String
-        Return "DELETE FROM IrsFormData1099R WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
 End Class

@@ -42,11 +42,4 @@ Partial Public Class QueryBuilder
                 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function DeleteW2() As String
-        Return "DELETE FROM IrsFormDataW2 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
 End Class

@@ -62,11 +62,4 @@ Partial Public Class QueryBuilder
                " WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function DeleteW2C() As String
-        Return "DELETE FROM IrsFormDataW2c WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
 End Class

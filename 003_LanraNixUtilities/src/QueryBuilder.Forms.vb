@@ -114,10 +114,11 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
+    ''' Parameters @RecipientId, @ClientId. Deletes the recipient's form of a form type (menu text)
+    ''' with that ClientId.
     ''' </summary>
-    Public Shared Function Delete1098() As String
-        Return "DELETE FROM IrsFormData1098 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
+    Public Shared Function DeleteForm(ByVal formType As String) As String
+        Return "DELETE FROM [" & FormTableNames(formType) & "] WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
 End Class

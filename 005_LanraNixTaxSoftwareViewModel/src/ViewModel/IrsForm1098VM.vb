@@ -79,8 +79,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.Delete1098(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("1098")
         End Sub
 
     End Class

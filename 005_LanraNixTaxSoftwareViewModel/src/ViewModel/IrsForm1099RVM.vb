@@ -117,8 +117,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.Delete1099R(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("1099-R")
         End Sub
 
         Private Shared Function WholeNumber(ByVal text As String) As Object

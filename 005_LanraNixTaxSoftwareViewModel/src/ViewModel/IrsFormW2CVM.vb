@@ -91,8 +91,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.DeleteW2C(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("W-2C")
         End Sub
 
     End Class

@@ -52,6 +52,14 @@ Namespace ViewModel
         End Function
 
         ''' <summary>
+        ''' Deletes the form RecipientId/TransId of formType (menu text) and forgets its ClientId.
+        ''' </summary>
+        Protected Sub DeleteForm(ByVal formType As String)
+            Execute(QueryBuilder.DeleteForm(formType), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
+            TransId = String.Empty
+        End Sub
+
+        ''' <summary>
         ''' The amount as a Decimal without commas; Nothing (NULL) when blank.
         ''' </summary>
         Protected Shared Function Amount(ByVal text As String) As Object
