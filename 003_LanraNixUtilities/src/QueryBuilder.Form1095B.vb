@@ -2,7 +2,7 @@ Partial Public Class QueryBuilder
 
     ''' <summary>
     ''' The month flags of a Part IV line as the IrsFormData1095B columns spell them (Is23Jan ...
-    ''' Is23Dec).
+    ''' Is23Dec); the 1095-C and 1094-C columns spell them the same way.
     ''' </summary>
     Public Shared ReadOnly Months1095B As String() = {"Jan", "Feb", "Mar", "April", "May", "June", "July", "Aug", "Sep", "Oct", "Nov", "Dec"}
 
@@ -18,15 +18,18 @@ Partial Public Class QueryBuilder
             "EmployerStreet", "EmployerCity", "EmployerState", "EmployerPostal", "ProviderName", "ProviderEin", "ProviderPhone",
             "ProviderStreet", "ProviderCity", "ProviderState", "ProviderPostal", "IsVoid", "IsCorrected"}
         For line = 23 To 40
-            For Each part In {"_FirstName", "_MI", "_LastName", "_Suffix", "_TIN", "_Dob"}
-                columns.Add("L" & line & part)
-            Next
-            columns.Add("Is" & line & "AllMonths")
-            For Each coveredMonth In Months1095B
-                columns.Add("Is" & line & coveredMonth)
-            Next
+            columns.AddRange(CoveredLineColumns(line))
         Next
         Return columns.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The columns of a covered individual's line (1095-B Part IV, 1095-C Part III): the names,
+    ''' TIN, DOB, all-months flag and month flags.
+    ''' </summary>
+    Private Shared Function CoveredLineColumns(ByVal line As Integer) As IEnumerable(Of String)
+        Return {"_FirstName", "_MI", "_LastName", "_Suffix", "_TIN", "_Dob"}.Select(Function(part) "L" & line & part).
+            Concat({"AllMonths"}.Concat(Months1095B).Select(Function(coveredMonth) "Is" & line & coveredMonth))
     End Function
 
     ''' <summary>
@@ -37,13 +40,6 @@ Partial Public Class QueryBuilder
                 FROM Recipient r INNER JOIN BusinessEntity be ON be.Id = r.RecipientEntityId
                 INNER JOIN IrsFormData1095B frm ON frm.RecipientId = r.Id AND frm.ClientId = @ClientId
                 WHERE r.Id = @RecipientId AND r.FilerId = @FilerId;"
-    End Function
-
-    ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1095-B forms use.
-    ''' </summary>
-    Public Shared Function GetClientIds1095B() As String
-        Return "SELECT ClientId FROM IrsFormData1095B WHERE RecipientId = @RecipientId;"
     End Function
 
     ''' <summary>
@@ -62,13 +58,6 @@ Partial Public Class QueryBuilder
         Return "UPDATE IrsFormData1095B SET RecipientIrsFormDataId = @FilerId, IsFinished = 1, " &
                String.Join(", ", Columns1095B.Select(Function(c) c & " = @" & c)) &
                " WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function Delete1095B() As String
-        Return "DELETE FROM IrsFormData1095B WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
     ''' <summary>

@@ -18,13 +18,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1099-MISC forms use.
-    ''' </summary>
-    Public Shared Function GetClientIds1099Misc() As String
-        Return "SELECT ClientId FROM IrsFormData1099Misc WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: the 1099-MISC columns as @Name, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function Insert1099Misc() As String
@@ -59,13 +52,6 @@ Partial Public Class QueryBuilder
                 PayerStateCode02 = @PayerStateCode02, AmtIncomeState01 = @AmtIncomeState01, AmtIncomeState02 = @AmtIncomeState02,
                 IsCorrected = @IsCorrected, IsFinished = 1
                 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function Delete1099Misc() As String
-        Return "DELETE FROM IrsFormData1099Misc WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
 End Class

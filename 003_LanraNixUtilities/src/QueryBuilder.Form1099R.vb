@@ -18,13 +18,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1099-R forms use.
-    ''' </summary>
-    Public Shared Function GetClientIds1099R() As String
-        Return "SELECT ClientId FROM IrsFormData1099R WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: the 1099-R columns as @Name, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function Insert1099R() As String
@@ -61,13 +54,6 @@ Partial Public Class QueryBuilder
                 LocalDistribution1 = @LocalDistribution1, LocalDistribution2 = @LocalDistribution2, IsVoid = @IsVoid,
                 IsCorrected = @IsCorrected, IsFinished = 1
                 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function Delete1099R() As String
-        Return "DELETE FROM IrsFormData1099R WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
 End Class

@@ -24,13 +24,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's W-2 forms use.
-    ''' </summary>
-    Public Shared Function GetClientIdsW2() As String
-        Return "SELECT ClientId FROM IrsFormDataW2 WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: W2FormColumns, plus @RecipientId, @ClientId, @FilerId, @TaxYear.
     ''' </summary>
     Public Shared Function InsertW2() As String
@@ -47,13 +40,6 @@ Partial Public Class QueryBuilder
         Return "UPDATE IrsFormDataW2 SET RecipientIrsFormDataId = @FilerId, " &
                 String.Join(", ", W2FormColumns.Select(Function(c) c & " = @" & c)) & ", IsFinished = 1
                 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function DeleteW2() As String
-        Return "DELETE FROM IrsFormDataW2 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
 End Class

@@ -46,13 +46,6 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's W-2c forms use.
-    ''' </summary>
-    Public Shared Function GetClientIdsW2C() As String
-        Return "SELECT ClientId FROM IrsFormDataW2c WHERE RecipientId = @RecipientId;"
-    End Function
-
-    ''' <summary>
     ''' Parameters: W2cColumns as @Name, plus @RecipientId, @ClientId, @TaxYear.
     ''' </summary>
     Public Shared Function InsertW2C() As String
@@ -67,13 +60,6 @@ Partial Public Class QueryBuilder
     Public Shared Function UpdateW2C() As String
         Return "UPDATE IrsFormDataW2c SET IsFinished = 1, " & String.Join(", ", W2cColumns.Select(Function(c) c & " = @" & c)) &
                " WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
-    End Function
-
-    ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
-    ''' </summary>
-    Public Shared Function DeleteW2C() As String
-        Return "DELETE FROM IrsFormDataW2c WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
 End Class

@@ -81,10 +81,10 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameter @RecipientId. The ClientIds the recipient's 1098 forms use.
+    ''' Parameter @RecipientId. The ClientIds of the recipient's forms of a form type (menu text).
     ''' </summary>
-    Public Shared Function GetClientIds1098() As String
-        Return "SELECT ClientId FROM IrsFormData1098 WHERE RecipientId = @RecipientId;"
+    Public Shared Function GetClientIdsOfForm(ByVal formType As String) As String
+        Return "SELECT ClientId FROM [" & FormTableNames(formType) & "] WHERE RecipientId = @RecipientId;"
     End Function
 
     ''' <summary>
@@ -114,10 +114,11 @@ Partial Public Class QueryBuilder
     End Function
 
     ''' <summary>
-    ''' Parameters @RecipientId, @ClientId.
+    ''' Parameters @RecipientId, @ClientId. Deletes the recipient's form of a form type (menu text)
+    ''' with that ClientId.
     ''' </summary>
-    Public Shared Function Delete1098() As String
-        Return "DELETE FROM IrsFormData1098 WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
+    Public Shared Function DeleteForm(ByVal formType As String) As String
+        Return "DELETE FROM [" & FormTableNames(formType) & "] WHERE RecipientId = @RecipientId AND ClientId = @ClientId;"
     End Function
 
 End Class

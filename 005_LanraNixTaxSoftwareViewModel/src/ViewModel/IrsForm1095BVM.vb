@@ -112,7 +112,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1095B())
+            If isNew Then TransId = NewClientId("1095-B")
             Dim payer = GetTable(QueryBuilder.GetFilerForForm(), {New SQLiteParameter("@FilerId", currFilerId)}).Rows(0)
             Dim values As New Dictionary(Of String, Object) From {
                 {"RecipientDob", IsoDate(RecipientDob)}, {"OriginCoverage", OriginCoverage}, {"IRSBox9", IRSBox9},
@@ -156,8 +156,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.Delete1095B(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("1095-B")
         End Sub
 
         ''' <summary>

@@ -68,7 +68,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1099R())
+            If isNew Then TransId = NewClientId("1099-R")
             Dim parameters As New List(Of SQLiteParameter) From {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),
@@ -117,8 +117,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.Delete1099R(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("1099-R")
         End Sub
 
         Private Shared Function WholeNumber(ByVal text As String) As Object

@@ -5,7 +5,8 @@ Namespace ViewModel
 
     ''' <summary>
     ''' One 1099-MISC (miscellaneous income) form of a recipient, row of IrsFormData1099Misc.
-    ''' Amounts are the box texts without commas; StateId1/2 are the payer's state numbers of box 17.
+    ''' Amounts are the box texts, saved without commas; StateId1/2 are the payer's state numbers
+    ''' of box 17.
     ''' </summary>
     Public Class IrsForm1099miscVM
         Inherits _BaseIrsFormVM
@@ -57,7 +58,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIds1099Misc())
+            If isNew Then TransId = NewClientId("1099-MISC")
             Execute(If(isNew, QueryBuilder.Insert1099Misc(), QueryBuilder.Update1099Misc()), {
                 New SQLiteParameter("@RecipientId", RecipientId),
                 New SQLiteParameter("@ClientId", TransId),
@@ -96,8 +97,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.Delete1099Misc(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("1099-MISC")
         End Sub
 
     End Class

@@ -65,7 +65,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIdsW2C())
+            If isNew Then TransId = NewClientId("W-2C")
             Dim values As New Dictionary(Of String, Object) From {
                 {"YearCorrected", CInt(Val(YearCorrected))}, {"IsCorrectedNameOrSSN", IsCorrectedNameOrSSN},
                 {"ReportedSSN", If(String.IsNullOrWhiteSpace(ReportedSSN), Nothing, DataEncryption.Encrypt(ReportedSSN.Trim()))},
@@ -91,8 +91,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.DeleteW2C(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("W-2C")
         End Sub
 
     End Class

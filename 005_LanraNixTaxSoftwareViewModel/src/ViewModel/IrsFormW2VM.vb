@@ -6,7 +6,7 @@ Namespace ViewModel
 
     ''' <summary>
     ''' One W-2 (wage and tax statement) of an employee, row of IrsFormDataW2. Amounts are the box
-    ''' texts without commas; CodeA..CodeD are box 12 codes (W2Box12CodesEnum names) or "".
+    ''' texts, saved without commas; CodeA..CodeD are box 12 codes (W2Box12CodesEnum names) or "".
     ''' </summary>
     Public Class IrsFormW2VM
         Inherits _BaseIrsFormVM
@@ -102,7 +102,7 @@ Namespace ViewModel
         ''' </summary>
         Public Function UpdateTaxData() As Dictionary(Of String, String)
             Dim isNew = String.IsNullOrEmpty(TransId)
-            If isNew Then TransId = NewClientId(QueryBuilder.GetClientIdsW2())
+            If isNew Then TransId = NewClientId("W-2")
             Dim values As Object() = {ControlNo, Amount(Wages), Amount(FedIncomeTWH), Amount(SSWages), Amount(SSTWH),
                 Amount(MedicareWagesTips), Amount(MedicareTWH), Amount(SSTips), Amount(AllocatedTips), VerificationCode,
                 Amount(DependentCareBenefits), Amount(NonqualifiedPlans), CodeA, CodeB, CodeC, CodeD, Amount(AmtA),
@@ -124,8 +124,7 @@ Namespace ViewModel
         ''' Deletes the form RecipientId/TransId.
         ''' </summary>
         Public Sub Delete()
-            Execute(QueryBuilder.DeleteW2(), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
-            TransId = String.Empty
+            DeleteForm("W-2")
         End Sub
 
     End Class

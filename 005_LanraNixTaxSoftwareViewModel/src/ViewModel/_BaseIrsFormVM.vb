@@ -44,18 +44,20 @@ Namespace ViewModel
         End Function
 
         ''' <summary>
-        ''' The first letter code (GetLetter) that none of the recipient's forms in usedSql (ClientId,
-        ''' parameter @RecipientId) uses yet.
+        ''' The first letter code (GetLetter) that none of the recipient's forms of formType (menu
+        ''' text) uses yet.
         ''' </summary>
-        Protected Function NewClientId(ByVal usedSql As String) As String
-            Dim used = GetTable(usedSql, {New SQLiteParameter("@RecipientId", RecipientId)}).
-                Rows.Cast(Of DataRow).Select(Function(r) r("ClientId").ToString().Trim().ToUpper()).ToList()
-            Dim i = 0
-            While used.Contains(GetLetter(i))
-                i += 1
-            End While
-            Return GetLetter(i)
+        Protected Function NewClientId(ByVal formType As String) As String
+            Return FreeClientId(UsedClientIds(formType, RecipientId))
         End Function
+
+        ''' <summary>
+        ''' Deletes the form RecipientId/TransId of formType (menu text) and forgets its ClientId.
+        ''' </summary>
+        Protected Sub DeleteForm(ByVal formType As String)
+            Execute(QueryBuilder.DeleteForm(formType), {New SQLiteParameter("@RecipientId", RecipientId), New SQLiteParameter("@ClientId", TransId)})
+            TransId = String.Empty
+        End Sub
 
         ''' <summary>
         ''' The amount as a Decimal without commas; Nothing (NULL) when blank.
