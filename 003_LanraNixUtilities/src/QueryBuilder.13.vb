@@ -293,12 +293,11 @@ Partial Public Class QueryBuilder
 
         ' When PersNameFirst is NULL or empty, the label is TaxId, a dash and EntityName2.
         ' Otherwise it is TaxId, a dash and the full personal name. For example, 111, Ann, B, Lee
-        ' gives "111-Ann B Lee". In SQLite, || with a NULL yields NULL, so a NULL middle name
-        ' makes the whole label NULL.
+        ' gives "111-Ann B Lee". A NULL middle name counts as empty.
         Stmt = "Select frm.id As fid, r.id, 
                 case when (bus.PersNameFirst is Null or bus.PersNameFirst = '') 
                 then bus.TaxId || '-' || bus.EntityName2 
-                else bus.TaxId || '-' || bus.PersNameFirst || ' ' || bus.PersNameMiddle || ' ' || bus.PersNameLast end 
+                else bus.TaxId || '-' || bus.PersNameFirst || ' ' || IFNULL(bus.PersNameMiddle, '') || ' ' || bus.PersNameLast end 
                 as TaxIdAndEntityName from Recipient r INNER JOIN Filer f on r.FilerId=f.id "
         If formType = "W-2" Then
             Stmt += "INNER JOIN IrsFormDataW2 frm ON r.Id = frm.RecipientId "
@@ -374,7 +373,7 @@ Partial Public Class QueryBuilder
         Stmt = "Select r.Id As fid, 
                 case when (bus.PersNameLast is Null or bus.PersNameLast = '') 
                 then bus.TaxId || '-' || bus.EntityName2 
-                else bus.TaxId || '-' || bus.PersNameFirst || ' ' || bus.PersNameMiddle || ' ' || bus.PersNameLast end 
+                else bus.TaxId || '-' || bus.PersNameFirst || ' ' || IFNULL(bus.PersNameMiddle, '') || ' ' || bus.PersNameLast end 
                 as TaxIdAndEntityName from Recipient r INNER JOIN Filer f on r.FilerId = f.id "
 
         ' This query does not join a form table, so it has no IsVoid, IsCorrected or IsEfile
@@ -409,10 +408,9 @@ Partial Public Class QueryBuilder
     Public Shared Function CollectRecipientsOfPayerToExport(ByVal formId As Integer) As String
         Dim Stmt As String = String.Empty
 
-        ' PName joins EntityName1 and EntityName2 with a space. A NULL EntityName2 makes PName
-        ' NULL.
+        ' PName joins EntityName1 and EntityName2 with a space; a NULL EntityName2 counts as empty.
         Stmt = "SELECT rbus.Id, pbus.Id as PId, 'Payers_Recipients' as FormType, pbus.TaxId as PFIN, 
-                pbus.EntityName1 || ' ' || pbus.EntityName2 as PName, 
+                pbus.EntityName1 || ' ' || IFNULL(pbus.EntityName2, '') as PName, 
 	            pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, 
 	            pbus.AddressCity as PCity, pbus.AddressStateOrProvince as PState, 
 	            pbus.AddressPostalCode as PZip, pbus.Phone as PPhone, '' as PPhoneExt, rbus.TaxId as RFIN, 
@@ -437,7 +435,7 @@ Partial Public Class QueryBuilder
         ' The columns and aliases match CollectRecipientsOfPayerToExport. Only the WHERE differs:
         ' formId here is a recipient id.
         Stmt = "SELECT rbus.Id, pbus.Id as PId, 'Payers_Recipients' as FormType, pbus.TaxId as PFIN, 
-                pbus.EntityName1 || ' ' || pbus.EntityName2 as PName, 
+                pbus.EntityName1 || ' ' || IFNULL(pbus.EntityName2, '') as PName, 
 	            pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, 
 	            pbus.AddressCity as PCity, pbus.AddressStateOrProvince as PState, 
 	            pbus.AddressPostalCode as PZip, pbus.Phone as PPhone, '' as PPhoneExt, rbus.TaxId as RFIN, 

@@ -29,8 +29,8 @@ Partial Public Class QueryBuilder
         End If
 
         ' Doubling single quotes keeps the form type a valid SQL string literal. || is SQLite
-        ' concatenation, so PName is NULL when either payer name part is NULL.
-        strSQL = "SELECT '" & Replace(formType, "'", "''") & "' as FormType, pbus.TaxId as PFIN, pbus.EntityName1 || ' ' || pbus.EntityName2 as PName, pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, pbus.AddressCity as PCity, pbus.AddressStateOrProvince as PState, pbus.AddressPostalCode as PZip, pbus.Phone as PPhone, rbus.TaxId as RFIN, 
+        ' concatenation; a NULL EntityName2 counts as empty in PName.
+        strSQL = "SELECT '" & Replace(formType, "'", "''") & "' as FormType, pbus.TaxId as PFIN, pbus.EntityName1 || ' ' || IFNULL(pbus.EntityName2, '') as PName, pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, pbus.AddressCity as PCity, pbus.AddressStateOrProvince as PState, pbus.AddressPostalCode as PZip, pbus.Phone as PPhone, rbus.TaxId as RFIN, 
                 rbus.PersNameFirst as RName1, rbus.PersNameLast as RName2, rbus.EMail as REmail, rbus.AddressStreetLine1 as RAddress1, rbus.AddressStreetLine2 as RAddress2, rbus.AddressCity as RCity, rbus.addressStateOrProvince as RState, rbus.AddressCountryCode as RCountry, rbus.AddressPostalCode as RZip, rbus.Phone as RPhone, 
                 rbus.EntityName2 as RcompName, irs.*, f.Id as FilerId" & strField & " FROM "
 
@@ -126,7 +126,7 @@ Partial Public Class QueryBuilder
             strField = ""
         End If
 
-        strSQL = "SELECT '" & Replace(formType, "'", "''") & "' as FormType, pbus.TaxId as PFIN, pbus.EntityName1 || ' ' || pbus.EntityName2 as PName, pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, pbus.AddressCity as PCity, pbus.AddressStateOrProvince as PState, pbus.AddressPostalCode as PZip, pbus.Phone as PPhone, rbus.TaxId as RFIN, 
+        strSQL = "SELECT '" & Replace(formType, "'", "''") & "' as FormType, pbus.TaxId as PFIN, pbus.EntityName1 || ' ' || IFNULL(pbus.EntityName2, '') as PName, pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, pbus.AddressCity as PCity, pbus.AddressStateOrProvince as PState, pbus.AddressPostalCode as PZip, pbus.Phone as PPhone, rbus.TaxId as RFIN, 
                 rbus.PersNameFirst as RName1, rbus.PersNameLast as RName2, rbus.EMail as REmail, rbus.AddressStreetLine1 as RAddress1, rbus.AddressStreetLine2 as RAddress2, rbus.AddressCity as RCity, rbus.addressStateOrProvince as RState, rbus.AddressCountryCode as RCountry, rbus.AddressPostalCode as RZip, rbus.Phone as RPhone, 
                 rbus.EntityName2 as RcompName, irs.*" & strField & " FROM "
 
@@ -197,7 +197,7 @@ Partial Public Class QueryBuilder
 
         ' In each CASE a stored 0 yields 'True'. Any other value, including NULL, which matches no
         ' WHEN, yields 'False'. The _bit columns are text, not numbers.
-        strSQL = "SELECT '" & Replace(FormType, "'", "''") & "' AS FormType, pbus.TaxId as PFIN, pbus.EntityName1 || ' ' || pbus.EntityName2 as PName, pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, pbus.AddressCity as PCity, 
+        strSQL = "SELECT '" & Replace(FormType, "'", "''") & "' AS FormType, pbus.TaxId as PFIN, pbus.EntityName1 || ' ' || IFNULL(pbus.EntityName2, '') as PName, pbus.AddressStreetLine1 as PAddress1, pbus.AddressStreetLine2 as PAddress2, pbus.AddressCity as PCity, 
                 pbus.AddressStateOrProvince as PState, pbus.AddressPostalCode as PZip, 
                 irs.FilerContactFirstName as CName1, irs.FilerContactMI as CName2, irs.FilerContactLastName as CName3, irs.FilerContactSuffix as CName4, 
                 pbus.Phone as CPhone, irs.*, '' as f11a, '' as f14a, 

@@ -20,8 +20,6 @@ Public Class EfileTests
         _payer = TestDatabase.InsertPayer("12-3456789", "Lender Bank")
         _bob = TestDatabase.InsertRecipient(_payer, "401-23-4561", "Bob", "Zane")
         _ann = TestDatabase.InsertRecipient(_payer, "401-23-4562", "Ann", "Young")
-        ' Empty, not NULL: the e-file labels join the middle name in, and a NULL would blank them.
-        TestDatabase.Execute("UPDATE BusinessEntity SET EntityName2 = '', PersNameMiddle = '';")
         For Each recipient In {_bob, _ann}
             TestDatabase.Execute("INSERT INTO IrsFormData1098 (RecipientId, AmtMortgageInterest, IsSameAddress, IsVoid, IsCorrected, TaxYear, IsPrinted, ClientId, IsEFile, IsFinished)
                      VALUES (" & recipient & ", 1000, 0, 0, 0, 2018, 0, 'A', 0, 1);")
