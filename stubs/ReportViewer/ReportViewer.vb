@@ -98,21 +98,21 @@ Public Class ReportViewer
         Dim rows = _grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
         Using font As New Font(_grid.Font.FontFamily, 6.0F), bold As New Font(font, FontStyle.Bold), titleFont As New Font(_title.Font.FontFamily, 12.0F, FontStyle.Bold)
             Dim y As Single = bounds.Top
-            g.DrawString(_title.Text, titleFont, Brushes.Black, bounds.Left, y)
+            DrawText(g, _title.Text, titleFont, New RectangleF(bounds.Left, y, bounds.Width, titleFont.GetHeight(100.0F)), StringFormat.GenericDefault)
             y += titleFont.GetHeight(100.0F) + 4
             Dim lineHeight = bold.GetHeight(100.0F) + 2
             Dim format As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap Or StringFormatFlags.NoClip}
             Dim columns = If(bands.Count = 0, New List(Of DataGridViewColumn), bands(_printBand))
             Dim x As Single = bounds.Left
             For Each column In columns
-                g.DrawString(column.HeaderText, bold, Brushes.Black, New RectangleF(x, y, column.Width * scale, lineHeight), format)
+                DrawText(g, column.HeaderText, bold, New RectangleF(x, y, column.Width * scale, lineHeight), format)
                 x += column.Width * scale
             Next
             y += lineHeight
             Do While _printRow < rows.Count AndAlso y + lineHeight <= bounds.Bottom
                 x = bounds.Left
                 For Each column In columns
-                    g.DrawString(Convert.ToString(rows(_printRow).Cells(column.Index).FormattedValue), font, Brushes.Black, New RectangleF(x, y, column.Width * scale, lineHeight), format)
+                    DrawText(g, Convert.ToString(rows(_printRow).Cells(column.Index).FormattedValue), font, New RectangleF(x, y, column.Width * scale, lineHeight), format)
                     x += column.Width * scale
                 Next
                 y += lineHeight
@@ -125,5 +125,16 @@ Public Class ReportViewer
         End If
         e.HasMorePages = _printBand < bands.Count
         If Not e.HasMorePages Then _printBand = 0
+    End Sub
+
+    ''' <summary>
+    ''' Draws text as a filled path in page units: Mono's printer places plain text at another scale
+    ''' than lines (points for hundredths of an inch), which pushed the last columns off the page.
+    ''' </summary>
+    Private Shared Sub DrawText(g As Graphics, text As String, font As Font, area As RectangleF, format As StringFormat)
+        Using path As New Drawing2D.GraphicsPath()
+            path.AddString(text, font.FontFamily, CInt(font.Style), font.SizeInPoints * 100 / 72, area, format)
+            g.FillPath(Brushes.Black, path)
+        End Using
     End Sub
 End Class
