@@ -88,6 +88,26 @@ Public Class TaxPrintTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The 1096 lists one item for each form type the payer has, with that type's count and totals;
+    ''' the types of no forms, and the types' differing sum columns, do not stop it.
+    ''' </summary>
+    <Fact>
+    Public Sub Form1096ListsEachFormTypeOfThePayerWithItsTotals()
+        NewDatabase()
+        For Each interest In {5432.1, 3210.55}
+            TestDatabase.InsertRow("IrsFormData1098", New Dictionary(Of String, Object) From {{"RecipientId", _recipientId}, {"AmtMortgageInterest", interest}, {"TaxYear", 2018}})
+        Next
+        TestDatabase.InsertRow("IrsFormData1099Misc", New Dictionary(Of String, Object) From {{"RecipientId", _recipientId}, {"AmtRent", 1500}, {"AmtFederalIncomeTaxWithheld", 100.25}, {"TaxYear", 2018}})
+
+        Dim vm As New TaxPrintVM
+        Dim forms = vm.LoadForms("1096", _filerId, DataList.Forms1096)
+        Assert.Equal({"1096 for 1098", "1096 for 1099-MISC"}, forms.Rows.Cast(Of DataRow).Select(Function(r) r("ItemText").ToString()))
+        Dim boxes = forms.Rows.Cast(Of DataRow).Select(Function(r) vm.Boxes(r).ToDictionary(Function(b) b.Label.Split(" "c)(0), Function(b) b.Value)).ToList()
+        Assert.Equal({"2", "0.00", "8,642.65", "12-3456789"}, {boxes(0)("3"), boxes(0)("4"), boxes(0)("5"), boxes(0)("1")})
+        Assert.Equal({"1", "100.25", "1,500.00", "1099-MISC"}, {boxes(1)("3"), boxes(1)("4"), boxes(1)("5"), boxes(1)("6")})
+    End Sub
+
     <Fact>
     Public Sub Form1094CNoticeContinuesOrReopensTheList()
         NewDatabase()

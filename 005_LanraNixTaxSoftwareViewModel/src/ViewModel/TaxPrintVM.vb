@@ -105,10 +105,13 @@ Namespace ViewModel
                 For Each form In forms1096
                     Dim table = GetTable(QueryBuilder.Get1096DataForPrint(filerId, QueryBuilder.FormTableNames(form), 0, 2), Nothing)
                     table.Columns.Add("FormName")
+                    ' A sum's column type follows its values (integer or real), so the rows are copied
+                    ' into columns that take any type rather than merged.
+                    If result.Columns.Count = 0 Then result.Columns.AddRange(table.Columns.Cast(Of DataColumn).Select(Function(c) New DataColumn(c.ColumnName, GetType(Object))).ToArray())
                     For Each row As DataRow In table.Rows
                         row("FormName") = form
+                        result.Rows.Add(row.ItemArray)
                     Next
-                    result.Merge(table)
                 Next
             ElseIf formType = "W-3" Then
                 result = GetTable(QueryBuilder.GetW3DataForPrint(filerId, String.Empty, String.Empty), Nothing)
