@@ -42,7 +42,7 @@ Partial Friend Class MdiHost
             ' this icon and the "Companies & Employees" label.
             If CurrMdiHostVm.TaxSoftware = "2018 ACA Software by LanraNix" Then
                 Me.Icon = My.Resources.ACA_App
-                mnuData.Text = "Companies & Employees"
+                mnuData.Text = "Companies && Employees"
             End If
             ' LaserLink is tested first, so a title containing both names gets the LaserLink icon.
             If Me.Text.Contains("LaserLink") Then

@@ -43,11 +43,11 @@ Friend Class MenuBuilder
     End Sub
 
     ''' <summary>
-    ''' Shows the form items whose text is in forms (all when Nothing). A heading is shown when a
-    ''' form of its group is, a separator when forms are shown on both sides of it.
+    ''' Shows the form items whose text is in forms (all when Nothing). A heading (a bold item) is
+    ''' shown when a form of its group is, a separator when forms are shown on both sides of it.
     ''' </summary>
     Private Shared Sub ShowForms(items As ToolStripItemCollection, forms As String())
-        Dim isForm = Function(item As ToolStripItem) TypeOf item Is ToolStripMenuItem AndAlso Not item.Text.EndsWith(":")
+        Dim isForm = Function(item As ToolStripItem) TypeOf item Is ToolStripMenuItem AndAlso Not item.Font.Bold
         Dim groups As New List(Of List(Of ToolStripItem)) From {New List(Of ToolStripItem)}
         For Each item As ToolStripItem In items
             If TypeOf item Is ToolStripSeparator Then
@@ -61,7 +61,7 @@ Friend Class MenuBuilder
             Dim shown = False
             For Each item In group.Where(isForm)
                 item.Visible = forms Is Nothing OrElse forms.Contains(item.Text)
-                shown = shown OrElse item.Visible
+                shown = shown OrElse item.Available
             Next
             For Each item In group.Where(Function(i) Not isForm(i))
                 item.Visible = shown AndAlso (anyShown OrElse TypeOf item IsNot ToolStripSeparator)

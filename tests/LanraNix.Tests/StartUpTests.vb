@@ -33,23 +33,31 @@ Public Class StartUpTests
 
     ''' <summary>
     ''' The main window, loaded behind a key and registration of the test's own, shows the Tax
-    ''' Forms menu of each edition: LaserLink every form, TFP and ACA their own.
+    ''' Forms menu of each edition: LaserLink every form, TFP and ACA their own, in the Tax Forms
+    ''' menu and the right-click menu under the headings of their groups, with a separator
+    ''' between shown groups.
     ''' </summary>
     <Fact>
     Public Sub MainWindowShowsTheMenusOfTheEdition()
         TestDatabase.CreateRegistered()
 
-        Dim editions = {(1, "LaserLink for 2018", "1099-PATR", ""),
-                        (2, "TFP for 2018", "1096", "1099-PATR"),
-                        (3, "2018 ACA Software by LanraNix", "1095-B", "1098")}
+        Dim headings = {"Nonemployee Forms", "Employee Forms", "Affordable Care Act (ACA) Forms", "Transmittal Forms"}
+        Dim editions = {(1, "LaserLink for 2018", "1099-PATR", Nothing, headings, 7, "Payers && Recipients"),
+                        (2, "TFP for 2018", "1096", "1099-PATR", {headings(0), headings(1), headings(3)}, 3, "Payers && Recipients"),
+                        (3, "2018 ACA Software by LanraNix", "1095-B", "1098", {headings(2), headings(3)}, 1, "Companies && Employees")}
         For Each edition In editions
             TestDatabase.Execute("UPDATE Setting SET SoftwareId = @Id, SoftwareTitle = @Title;", New SQLiteParameter("@Id", edition.Item1), New SQLiteParameter("@Title", edition.Item2))
             Dim host = TestWindows.ShowMainWindow()
             Dim menu = host.mnuTaxForm.DropDownItems.Cast(Of ToolStripItem)()
             Assert.Equal(edition.Item2, host.Text)
             Assert.True(menu.Single(Function(item) item.Text = edition.Item3).Available)
-            Assert.False(menu.Any(Function(item) item.Text = edition.Item4 AndAlso item.Available))
+            Assert.False(menu.Any(Function(item) item.Text.Equals(edition.Item4) AndAlso item.Available))
             Assert.Equal(edition.Item1 = 3, host.FTECalculator.Available)
+            For Each items In {menu, host.mnuPopup1.Items.Cast(Of ToolStripItem)()}
+                Assert.Equal(edition.Item5, items.Where(Function(item) item.Available).Select(Function(item) item.Text.TrimEnd(":"c)).Intersect(headings))
+                Assert.Equal(edition.Item6, items.Count(Function(item) TypeOf item Is ToolStripSeparator AndAlso item.Available))
+            Next
+            Assert.Equal(edition.Item7, host.mnuData.Text)
             Assert.True(host.mnuTaxForm.Enabled)
             TestWindows.CloseMainWindow(host)
         Next
