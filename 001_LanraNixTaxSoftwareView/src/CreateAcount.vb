@@ -101,6 +101,7 @@ Public Class CreateAcount
         End If
         ' The service address stays empty when no site URL was found.
         If websiteUrl <> String.Empty Then webzip = websiteUrl & _currMdiHostVm.webservice
+        Dim client As EfileServiceClient = Nothing
 
 
         Try
@@ -126,7 +127,7 @@ Public Class CreateAcount
             Else
                 price = _currMdiHostVm.efilePrice
             End If
-            Dim client As New EfileServiceClient(webzip)
+            client = New EfileServiceClient(webzip)
             Dim InstallGuid As String
             ' The first click with no stored GUID creates one and records it with IsAccountCreated
             ' False, keeping the existing UserId and ErrorLink. Every later service call for this
@@ -309,8 +310,8 @@ Public Class CreateAcount
                 If response.AccountCreated = True AndAlso response.Successful Then
 
 
-                    ' Errors from the label and local database updates are swallowed, so the
-                    ' success message still shows if the local record was not written.
+                    ' Errors from the label and local database updates are passed on to the outer
+                    ' handler, so the success message is not shown if the local record was not written.
                     Try
                         ' Example: 5 free credits and price "$1.50" produce "First 5 filings are
                         ' free. After the 5th filing you will be charged $1.50 per form...".
@@ -330,6 +331,7 @@ Public Class CreateAcount
                         sqliteParameters1(0) = New SQLiteParameter("@IsUsed", True)
                         DBUtils.ExecuteSQLiteNonQuery(connectionstring1, QueryBuilder.UpdatePreparer, sqliteParameters1)
                     Catch ex As Exception
+                        Throw
                     End Try
 
                     MsgBox("Your account is successfully created.", MsgBoxStyle.Information, "Create E-file Account")
@@ -396,6 +398,18 @@ Public Class CreateAcount
             sw.Close()
             sw = Nothing
             MsgBox(errormsg, MsgBoxStyle.OkOnly, "Efiling Error")
+        Finally
+            If client IsNot Nothing Then
+                If client.State = CommunicationState.Faulted Then
+                    client.Abort()
+                Else
+                    Try
+                        client.Close()
+                    Catch
+                        client.Abort()
+                    End Try
+                End If
+            End If
         End Try
 
     End Sub

@@ -8,6 +8,22 @@ Imports System.Text
 ''' The accounts live in accounts.xml under the folder of appSetting "EfileServiceStore", else "E-file" beside the exe.</summary>
 Public Class EfileServiceClient
     Private ReadOnly _site As String
+    Private _state As ServiceModel.CommunicationState = ServiceModel.CommunicationState.Opened
+
+    ''' <summary>Opened until Close or Abort; the stand-in holds no channel, so they only mark it closed.</summary>
+    Public ReadOnly Property State As ServiceModel.CommunicationState
+        Get
+            Return _state
+        End Get
+    End Property
+
+    Public Sub Close()
+        _state = ServiceModel.CommunicationState.Closed
+    End Sub
+
+    Public Sub Abort()
+        _state = ServiceModel.CommunicationState.Closed
+    End Sub
 
     ''' <summary>serviceUrl is the full service address (partner site and service path).</summary>
     Public Sub New(serviceUrl As String)
