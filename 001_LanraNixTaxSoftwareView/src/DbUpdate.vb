@@ -29,10 +29,18 @@ Public Class DbUpdate
     ''' </summary>
     Private Function AsyncCallback(ar As IAsyncResult) As AsyncCallback
         Dim asyncStart As Action = DirectCast(ar.AsyncState, Action)
-        asyncStart.EndInvoke(ar)
+        Dim failure As Exception = Nothing
+        Try
+            asyncStart.EndInvoke(ar)
+        Catch ex As Exception
+            failure = ex
+        End Try
 
         Dim method As New MethodInvoker(
             Sub()
+                If failure IsNot Nothing Then
+                    MessageBox.Show(Me, failure.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
                 ' This must be set before Close, or FormClosing cancels the close.
                 _finished = True
                 Me.Close()
