@@ -45,7 +45,9 @@ Public Class Downloading
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 100
         ' Percent of bytes received, so 250 of 1000 bytes sets the bar to 25.
-        ProgressBar1.Value = (e.BytesReceived / e.TotalBytesToReceive) * 100
+        If e.TotalBytesToReceive > 0 Then
+            ProgressBar1.Value = (e.BytesReceived / e.TotalBytesToReceive) * 100
+        End If
         MdiHostVM.bUpdate = True
 
     End Sub
