@@ -37,6 +37,7 @@ Public Class EfileReport
         End If
     End Sub
     Private Sub cmdPrint_Click(sender As System.Object, e As System.EventArgs) Handles cmdPrint.Click
+        If cboPayer.SelectedValue Is Nothing Then Exit Sub
         With _Viewer
 
             .StrTaxForm = form
