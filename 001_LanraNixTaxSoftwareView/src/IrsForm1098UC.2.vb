@@ -176,7 +176,7 @@ Partial Public Class IrsForm1098UC
         _VM.IsCorrected = chkIsCorrected.Checked
         _VM.HasSameAddress = chkHasSameAddress.Checked
         _VM.Mortage = ValidationList.CheckAmtField(txtMortage.Text)
-        _VM.OutStandingMor = txtOutStandingMor.Text
+        _VM.OutStandingMor = ValidationList.CheckAmtField(txtOutStandingMor.Text)
         _VM.IsVoid = chkIsVoid.CheckState
         _VM.Origination = dtpOrigination.Text
         _VM.RefundOverpaid = ValidationList.CheckAmtField(txtRefundOverpaid.Text)
