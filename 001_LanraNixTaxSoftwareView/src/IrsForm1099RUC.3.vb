@@ -95,13 +95,14 @@ Partial Public Class IrsForm1099RUC
             ' The recipient's Phone is not created here, unlike the filer's, so
             ' CurrRecipientVm.Phone must already exist.
             _VM.CurrRecipientVm.Phone.Number = _BaseIrsFormVM.DtTax.Rows(0)("Phone").ToString()
-            ' The filer ID is read from DtFiler row 0 even inside this recipient block, so an
-            ' empty DtFiler makes this line throw even when DtTax has rows.
-            Dim dt As DataTable = (New StateCodeVM).GetStateByStateCode(_BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(_BaseIrsFormVM.DtFiler.Rows(0)("filerId").ToString()))
+            ' The filer ID is read from DtFiler row 0 even inside this recipient block, so the
+            ' state lookup is skipped when DtFiler is empty.
+            Dim dt As DataTable = Nothing
+            If _BaseIrsFormVM.DtFiler.Rows.Count > 0 Then dt = (New StateCodeVM).GetStateByStateCode(_BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString().Trim(), CInt(_BaseIrsFormVM.DtFiler.Rows(0)("filerId").ToString()))
             ' The state ID is only suggested when the box is empty and the recipient's country is
             ' US, so a value the user typed is never overwritten.
             If txtStateIdNo1.Text = "" Then
-                If (dt.Rows.Count > 0) AndAlso (_BaseIrsFormVM.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US") Then
+                If (dt IsNot Nothing AndAlso dt.Rows.Count > 0) AndAlso (_BaseIrsFormVM.DtTax.Rows(0)("AddressCountryCode").ToString().ToUpper().Trim() = "US") Then
                     txtStateIdNo1.Text = dt.Rows(0)("StateID").ToString().Trim()
                     txtState1.Text = _BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString().ToUpper().Trim()
                 End If
