@@ -297,9 +297,9 @@ Partial Public Class IrsForm1098UC
             txtMortage.Text = GetNumEmpty(_BaseIrsFormVM.DtTax.Rows(0)("AmtMortgageInterest").ToString)
             txtOutStandingMor.Text = GetNumEmpty(_BaseIrsFormVM.DtTax.Rows(0)("AmtOutstanding").ToString)
             ' An empty date leaves the picker as it was. Otherwise the stored value is parsed and
-            ' shown as MM/dd/yyyy, for example "03/07/2021".
+            ' shown as MM/dd/yyyy in every culture, for example "03/07/2021".
             If Not String.IsNullOrEmpty(_BaseIrsFormVM.DtTax.Rows(0)("OriginationDate").ToString) Then
-                dtpOrigination.Text = CDate(_BaseIrsFormVM.DtTax.Rows(0)("OriginationDate").ToString).ToString("MM/dd/yyyy")
+                dtpOrigination.Text = CDate(_BaseIrsFormVM.DtTax.Rows(0)("OriginationDate").ToString).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
             End If
             txtRefundOverpaid.Text = GetNumEmpty(_BaseIrsFormVM.DtTax.Rows(0)("AmtOverPaid").ToString)
             txtMortgageIns.Text = GetNumEmpty(_BaseIrsFormVM.DtTax.Rows(0)("AmtInsurance").ToString)

@@ -106,8 +106,8 @@ Partial Public Class IrsForm1099RUC
             'objeto  nulo o  vacio 
             If Not (String.IsNullOrEmpty(_BaseIrsFormVM.DtTax.Rows(0)("PaymentDate").ToString())) Then
                 ' The stored text is parsed with the current culture and then shown as
-                ' MM/dd/yyyy.
-                dtpPaymentDate.Text = CType(_BaseIrsFormVM.DtTax.Rows(0)("PaymentDate").ToString(), Date).ToString("MM/dd/yyyy")
+                ' MM/dd/yyyy, with slashes in every culture.
+                dtpPaymentDate.Text = CType(_BaseIrsFormVM.DtTax.Rows(0)("PaymentDate").ToString(), Date).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
             End If
             ' The colour is set to black whether or not a date was loaded.
             dtpPaymentDate.ForeColor = Black
@@ -254,6 +254,7 @@ Partial Public Class IrsForm1099RUC
 
                 End If
             End If
+            recipt.Dispose()
         Else
             'Editing
             Dim recipt = New RecipientVM(_CurrMdiHostVM, _VM.CurrRecipientVm.ParentFilerVm, _VM.RecipientId)
@@ -261,6 +262,7 @@ Partial Public Class IrsForm1099RUC
             ' The dialog result is ignored, so payer and recipient data are reloaded even
             ' after a cancel.
             form.ShowDialog()
+            form.Dispose()
             _VM.RetrievePayerData(_VM.CurrRecipientVm.ParentFilerVm.Id)
             _VM.RetrieveRecipientData(_VM.CurrRecipientVm.Id, _VM.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
@@ -291,6 +293,7 @@ Partial Public Class IrsForm1099RUC
         Payer.GetData()
         Payer.StartPosition = FormStartPosition.CenterParent
         Payer.ShowDialog(Me)
+        Payer.Dispose()
 
         'fill the new data
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
