@@ -138,6 +138,7 @@ Partial Public Class IrsForm1099RUC
             Me.ResetTaxDataForCorrection()
             Dim f As CorrectMessage = New CorrectMessage
             f.ShowDialog(Me)
+            f.Dispose()
         Else
             ' With no TransId there is no saved record to reload, so the fields are left as they
             ' are.
@@ -162,6 +163,7 @@ Partial Public Class IrsForm1099RUC
                 txtState1.Text = ""
                 Dim myWindow As StateId = New StateId(payerId)
                 myWindow.ShowDialog(Me)
+                myWindow.Dispose()
             End If
 
             ' The ID is filled only when the box is blank, so a value already entered is kept.
@@ -190,6 +192,7 @@ Partial Public Class IrsForm1099RUC
                 txtState2.Text = ""
                 Dim myWindow As StateId = New StateId(payerId)
                 myWindow.ShowDialog(Me)
+                myWindow.Dispose()
             End If
 
             ' The ID is filled only when the box is blank, so a value already entered is kept.
