@@ -212,11 +212,11 @@ Partial Public Class IrsFormw2UC
         _VM.IsThirdPartySickPay = cbIsThirdPartySickPay.CheckState
 
         _VM.OtherLine1 = txtOtherLine1.Text
-        _VM.OtherAmtLine1 = txtOtherAmt1.Text
+        _VM.OtherAmtLine1 = txtOtherAmt1.Text.Replace(",", String.Empty)
         _VM.OtherLine2 = txtOtherLine2.Text
-        _VM.OtherAmtLine2 = txtOtherAmt2.Text
+        _VM.OtherAmtLine2 = txtOtherAmt2.Text.Replace(",", String.Empty)
         _VM.OtherLine3 = txtOtherLine3.Text
-        _VM.OtherAmtLine3 = txtOtherAmt3.Text
+        _VM.OtherAmtLine3 = txtOtherAmt3.Text.Replace(",", String.Empty)
 
         _VM.StateCode1 = txtStateCode1.Text
         _VM.StateCode2 = txtStateCode2.Text
