@@ -140,15 +140,17 @@ Partial Public Class IrsFormw2UC
             _VM.CurrRecipientVm.Id = _BaseIrsFormVM.DtTax.Rows(0)("Id").ToString
 
             ' Check for State/StateProfile
-            Dim dt = (New StateCodeVM).GetStateByStateCode(_BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString.Trim,
-                                                                 _BaseIrsFormVM.DtFiler.Rows(0)("filerId").ToString)
+            If _BaseIrsFormVM.DtFiler.Rows.Count > 0 Then
+                Dim dt = (New StateCodeVM).GetStateByStateCode(_BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString.Trim,
+                                                                     _BaseIrsFormVM.DtFiler.Rows(0)("filerId").ToString)
 
-            ' The state code and ID are filled only when the box is still empty, the lookup found
-            ' a row for this state and filer, and the address is in the US. A state the user
-            ' already entered is kept.
-            If txtStateCode1.Text = "" AndAlso dt.Rows.Count > 0 AndAlso _BaseIrsFormVM.DtTax.Rows(0)("AddressCountryCode").ToString.ToUpper.Trim = "US" Then
-                txtStateCode1.Text = _BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString.ToUpper.Trim
-                txtStateId1.Text = dt.Rows(0)("StateID").ToString.Trim
+                ' The state code and ID are filled only when the box is still empty, the lookup found
+                ' a row for this state and filer, and the address is in the US. A state the user
+                ' already entered is kept.
+                If txtStateCode1.Text = "" AndAlso dt.Rows.Count > 0 AndAlso _BaseIrsFormVM.DtTax.Rows(0)("AddressCountryCode").ToString.ToUpper.Trim = "US" Then
+                    txtStateCode1.Text = _BaseIrsFormVM.DtTax.Rows(0)("AddressStateOrProvince").ToString.ToUpper.Trim
+                    txtStateId1.Text = dt.Rows(0)("StateID").ToString.Trim
+                End If
             End If
 
             ' The control number is prefilled only when blank, so a typed value survives a reload.
@@ -157,10 +159,10 @@ Partial Public Class IrsFormw2UC
             End If
         End If
 
-        ' This runs whether or not any rows were loaded. If either classification is blank, an
+        ' This runs whenever a parent filer exists. If either classification is blank, an
         ' error is shown and the filer dialog opens. Afterwards the payer data is reloaded and the
         ' fields are refreshed. The values are not checked again.
-        If String.IsNullOrWhiteSpace(_VM.CurrRecipientVm.ParentFilerVm.KindOfPayer) OrElse String.IsNullOrWhiteSpace(_VM.CurrRecipientVm.ParentFilerVm.KindOfEmployer) Then
+        If _VM.CurrRecipientVm.ParentFilerVm IsNot Nothing AndAlso (String.IsNullOrWhiteSpace(_VM.CurrRecipientVm.ParentFilerVm.KindOfPayer) OrElse String.IsNullOrWhiteSpace(_VM.CurrRecipientVm.ParentFilerVm.KindOfEmployer)) Then
             MsgBox("'Kind of Payer' and 'Kind of Employer' are required to file Form W-2.", vbCritical, "W-2")
             Dim f As FilerVm = New FilerVm(_currMdiHostVm, _VM.CurrRecipientVm.ParentFilerVm.Id, String.Empty)
             Dim frm As New Filer(_currMdiHostVm, f, Nothing, Filer.EntityTypeEnum.FFiler)
@@ -180,6 +182,7 @@ Partial Public Class IrsFormw2UC
             ' ShowDialog blocks until the dialog closes, so the reload below sees whatever was
             ' saved there.
             frm.ShowDialog(Me)
+            frm.Dispose()
             _VM.RetrievePayerData(_VM.CurrRecipientVm.ParentFilerVm.Id)
             FillPayerData()
         End If
