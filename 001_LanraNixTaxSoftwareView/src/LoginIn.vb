@@ -119,8 +119,9 @@ Public Class LoginIn
             End If
         End If
 
+        Dim LoginInChannelFactoryEfileClient As efileservice.EfileServiceClient = Nothing
         Try
-            Dim LoginInChannelFactoryEfileClient = New efileservice.EfileServiceClient(websiteEfileAccount)
+            LoginInChannelFactoryEfileClient = New efileservice.EfileServiceClient(websiteEfileAccount)
             Dim status As efileservice.CreateOrGetAccountResponse
 
             ' Only the email and password are filled in. All the arguments after them are blank.
@@ -396,6 +397,18 @@ Public Class LoginIn
             sw.Close()
             sw = Nothing
             MsgBox(errorMessage, MsgBoxStyle.OkOnly, "Efiling Error")
+        Finally
+            If LoginInChannelFactoryEfileClient IsNot Nothing Then
+                If LoginInChannelFactoryEfileClient.State = Servicemodel.CommunicationState.Faulted Then
+                    LoginInChannelFactoryEfileClient.Abort()
+                Else
+                    Try
+                        LoginInChannelFactoryEfileClient.Close()
+                    Catch
+                        LoginInChannelFactoryEfileClient.Abort()
+                    End Try
+                End If
+            End If
         End Try
 
     End Sub
