@@ -242,6 +242,8 @@ Friend Class ManagePayersAndRecipients
             MyMsg.FlushMemory()
         Catch ex As Exception
             MsgBox(ex.Message, , "Manage Payers/Recipients")
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
 
 
