@@ -161,6 +161,8 @@ Partial Class MdiHost
             proc.Start()
             Process.GetCurrentProcess.Kill()
         Catch ex As Exception
+            Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Running Update", MessageBoxButtons.OK)
         End Try
     End Sub
 
