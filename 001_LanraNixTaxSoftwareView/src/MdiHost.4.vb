@@ -388,7 +388,9 @@ Partial Friend Class MdiHost
                 Else
                     RemoveOwnedForm(currDataList)
                     currDataList.Close()
-                    If Not currDataList.IsDisposed Then Exit Sub
+                    If MdiChildren.Contains(currDataList) Then
+                        Exit Sub
+                    End If
                     currDataList = Nothing
                 End If
             End If
