@@ -420,11 +420,12 @@ Partial Class MdiHost
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub UninstallOldUpdater()
-        Dim pid As New Process
-        'uninstall
-        pid.StartInfo.FileName = "msiexec"
-        pid.StartInfo.Arguments = " /x {9EE8A46B-30B5-449F-8FF2-89775DCCF1BC} /q"
-        pid.Start()
+        Using pid As New Process
+            'uninstall
+            pid.StartInfo.FileName = "msiexec"
+            pid.StartInfo.Arguments = " /x {9EE8A46B-30B5-449F-8FF2-89775DCCF1BC} /q"
+            pid.Start()
+        End Using
     End Sub
 
     ''' <summary>
@@ -432,20 +433,22 @@ Partial Class MdiHost
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub UninstallOldTFPUpdater()
-        Dim pid As New Process
-        pid.StartInfo.FileName = "msiexec"
-        pid.StartInfo.Arguments = " /x {79EAEF11-2180-41EE-BEF0-ACE9BADFC203} /q"
-        pid.Start()
+        Using pid As New Process
+            pid.StartInfo.FileName = "msiexec"
+            pid.StartInfo.Arguments = " /x {79EAEF11-2180-41EE-BEF0-ACE9BADFC203} /q"
+            pid.Start()
+        End Using
     End Sub
     ''' <summary>
     ''' Uninstall old updates
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub UninstallOldACAUpdater()
-        Dim pid As New Process
-        pid.StartInfo.FileName = "msiexec"
-        pid.StartInfo.Arguments = " /x {257483AD-2968-4A91-A20B-3B58329789DC} /q"
-        pid.Start()
+        Using pid As New Process
+            pid.StartInfo.FileName = "msiexec"
+            pid.StartInfo.Arguments = " /x {257483AD-2968-4A91-A20B-3B58329789DC} /q"
+            pid.Start()
+        End Using
     End Sub
     ''' <summary>
     ''' Open Video Help
