@@ -41,8 +41,8 @@ Public Class OptionToEfile
         Dim ds = DBUtils.ExecuteSQLiteDataset(strConn, QueryBuilder.GetPreparer)
         CurrMdiHostVm.CreateExportPayerTable()
         ' Only the first row of the preparer query is read. "True" leads to sign-in and anything
-        ' else to account creation. An empty result throws here.
-        If ds.Tables(0).Rows(0)("IsUsed").ToString = "True" Then
+        ' else to account creation. An empty result also leads to account creation.
+        If ds.Tables(0).Rows.Count > 0 AndAlso ds.Tables(0).Rows(0)("IsUsed").ToString = "True" Then
             If Not String.IsNullOrEmpty(ds.Tables(0).Rows(0)("IsUsed").ToString) Then
 
                 Dim msgResult As New LoginIn(CurrMdiHostVm, MdiHost, "ExportPayerList") With {.StartPosition = FormStartPosition.CenterScreen}
