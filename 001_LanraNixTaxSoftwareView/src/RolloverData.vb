@@ -22,8 +22,8 @@ Friend Class RollOverData
         ' Cancelling leaves FileName empty, so txtPath keeps its previous value and cmdOpen_Click
         ' reloads that path.
         MainCommonDialogOpen.FileName = ""
-        ' Errors raised in cmdOpen_Click are also caught here, so any failure while loading ends
-        ' silently at L0.
+        ' Errors raised in cmdOpen_Click are also caught here, so any failure while loading is
+        ' reported at L0.
         On Error GoTo L0
         MainCommonDialogOpen.ShowDialog()
         If (Not MainCommonDialogOpen.FileName = String.Empty) Then
@@ -35,6 +35,11 @@ Friend Class RollOverData
 
 L0:
         Dim lngError As Integer = Err.Number
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Import Prior Year Data")
+        lblMessage.Text = ""
+        lblMessage.Refresh()
+        txtPath.Width = 330
+        cmdBrowse.Visible = True
     End Sub
 
     Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
