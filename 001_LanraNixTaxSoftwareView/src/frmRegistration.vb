@@ -126,7 +126,12 @@ Friend Class frmRegistration
             Process.Start(_currMdiHostVm.RegisterSite)
             System.Threading.Thread.Sleep(500)
             Dim rollOverDataVm = New RolloverDataVM
-            Call rollOverDataVm.CheckLastYearDataImport()
+            Dim returnText As String = rollOverDataVm.CheckLastYearDataImport()
+            If returnText <> "NoAction" Then
+                Dim rollOverData As New RollOverData
+                rollOverData.txtPath.Text = returnText
+                Call rollOverData.ShowDialog()
+            End If
             Call Me.Dispose()
         Catch ex As Exception
             MsgBox("Cannot open default browser. Please visit following link to finish the registration." & vbNewLine + _currMdiHostVm.RegisterSite)
