@@ -23,7 +23,7 @@ Partial Public Class QueryBuilder
         ' spaces and the postal code. For example, "US" and "12345" give "US,  12345". In SQLite,
         ' || yields NULL if either part is NULL, so a missing country code blanks the whole zip.
         ' FilerState and RecState carry the raw state code stored on the entity.
-        Return "DROP VIEW viewForm1095BPerRecipientPerFiler;
+        Return "DROP VIEW IF EXISTS viewForm1095BPerRecipientPerFiler;
                 CREATE VIEW viewForm1095BPerRecipientPerFiler AS
                 SELECT Filer.Id AS COMPFEDID, FilerEntity.EntityName1 AS P_NAME,
                    FilerEntity.EntityName2 AS P_NAME2, FilerEntity.CompOfficeCode AS Location,
@@ -124,7 +124,7 @@ Partial Public Class QueryBuilder
         ' that lookup is an inner join, a filer whose state code has no match in the lookup table
         ' drops out of the view entirely. FilerZip uses the same country-code, comma, two-space
         ' and postal-code format, and it also becomes NULL when either part is NULL.
-        Return "DROP VIEW viewForm1094BPerRecipientPerFiler;
+        Return "DROP VIEW IF EXISTS viewForm1094BPerRecipientPerFiler;
                 CREATE VIEW viewForm1094BPerRecipientPerFiler AS
                     SELECT Filer.Id AS COMPFEDID,
                            FilerEntity.EntityName1 AS P_NAME, FilerEntity.EntityName2 AS P_NAME2,
