@@ -117,7 +117,7 @@ Partial Public Class QueryBuilder
     Public Shared Function CreateTable1094C() As String
         Dim qry As String = "DROP TABLE IF EXISTS sqlitestudio_temp_table;
                 PRAGMA foreign_keys = 0;
-                DROP TABLE IrsFormData1094C;
+                DROP TABLE IF EXISTS IrsFormData1094C;
                 CREATE TABLE IrsFormData1094C (
                     Id                            INTEGER      PRIMARY KEY AUTOINCREMENT
                                                                NOT NULL,
@@ -275,7 +275,7 @@ Partial Public Class QueryBuilder
                     IsReserved                    BIT,
                     ProviderReserved              NCHAR (40)   COLLATE NOCASE);  
             PRAGMA foreign_keys = 1;
-                DROP VIEW viewForm1094CPerRecipientPerFiler;
+                DROP VIEW IF EXISTS viewForm1094CPerRecipientPerFiler;
                 CREATE VIEW viewForm1094CPerRecipientPerFiler AS
                     SELECT Filer.Id AS COMPFEDID, FilerEntity.EntityName1 AS P_NAME, FilerEntity.EntityName2 AS P_NAME2,
                        FilerEntity.TaxId AS FEDERALID, FilerEntity.AddressStreetLine1 AS P_ADDRLN1, FilerEntity.AddressStreetLine2 AS P_ADDRLN2,

@@ -29,6 +29,11 @@ Public Class StartUpTests
         ' A second start finds the database and runs the checks again without harm.
         vm.UpdateDatabaseBeforeLaunch()
         Assert.Equal("NoAction", New RolloverDataVM().CheckLastYearDataImport())
+
+        ' A database from before the 1094-C table and its view gets them at start.
+        TestDatabase.Execute("DROP VIEW viewForm1094CPerRecipientPerFiler; DROP TABLE IrsFormData1094C;")
+        vm.UpdateDatabaseBeforeLaunch()
+        Assert.Equal("0", TestDatabase.Value("SELECT COUNT(*) FROM viewForm1094CPerRecipientPerFiler"))
     End Sub
 
     ''' <summary>
