@@ -320,10 +320,15 @@ Partial Public Class QueryBuilder
     Public Shared Function Get1099GDataForAll(ByRef filingMethod As String) As String
         Dim finalVal As String = String.Empty
 
-        ' Both money columns sum a constant 0, so only totalForms reflects the stored forms.
+        ' Withheld tax comes from AmtFederalTax. TotalAmount adds the separately summed payment boxes.
         Dim tempSql = "SELECT f.Id As Id, COUNT(1) AS totalForms,
-                                            SUM(IfNull(0, 0)) AS FederalIncomeTaxWithheld,
-                                            SUM(IfNull(0, 0)) AS TotalAmount,
+                                            SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalIncomeTaxWithheld,
+                                            SUM(IfNull(frm.AmtUnemployment, 0)) +
+                                            SUM(IfNull(frm.AmtStateRefunds, 0)) +
+                                            SUM(IfNull(frm.AmtRTAA, 0)) +
+                                            SUM(IfNull(frm.AmtGrants, 0)) +
+                                            SUM(IfNull(frm.AmtAgriculture, 0)) +
+                                            SUM(IfNull(frm.AmtMarketGain, 0)) AS TotalAmount,
                                             0 AS WithNEC
                                             FROM Filer f 
                                             INNER JOIN Recipient r ON f.Id = r.FilerId 

@@ -64,8 +64,13 @@ Partial Public Class QueryBuilder
                             SUM(IfNull(frm.AmtExemptInterest, 0)) AS TotalReportedAmount,
                             0 AS WithNEC "
             Case "IrsFormData1099G"
-                qry = qry + "SUM(IfNull(0, 0)) AS FederalTaxWithheld,
-                            SUM(IfNull(0, 0)) AS TotalReportedAmount,
+                qry = qry + "SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalTaxWithheld,
+                            SUM(IfNull(frm.AmtUnemployment, 0)) +
+                            SUM(IfNull(frm.AmtStateRefunds, 0)) +
+                            SUM(IfNull(frm.AmtRTAA, 0)) +
+                            SUM(IfNull(frm.AmtGrants, 0)) +
+                            SUM(IfNull(frm.AmtAgriculture, 0)) +
+                            SUM(IfNull(frm.AmtMarketGain, 0)) AS TotalReportedAmount,
                             0 AS WithNEC "
             Case "IrsFormData1099Int"
                 qry = qry + "SUM(IfNull(frm.FederalIncome, 0)) AS FederalTaxWithheld,

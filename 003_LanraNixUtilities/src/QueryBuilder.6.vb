@@ -73,8 +73,13 @@ Partial Public Class QueryBuilder
                             0 AS WithNEC "
             Case "IrsFormData1099G"
                 sqlQuery &= "SELECT f.Id As Id, COUNT(1) AS TotalFormCount, 
-                            SUM(IfNull(0, 0)) AS FederalTaxWithheld,
-                            SUM(IfNull(0, 0)) AS TotalReportedAmount,
+                            SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalTaxWithheld,
+                            SUM(IfNull(frm.AmtUnemployment, 0)) +
+                            SUM(IfNull(frm.AmtStateRefunds, 0)) +
+                            SUM(IfNull(frm.AmtRTAA, 0)) +
+                            SUM(IfNull(frm.AmtGrants, 0)) +
+                            SUM(IfNull(frm.AmtAgriculture, 0)) +
+                            SUM(IfNull(frm.AmtMarketGain, 0)) AS TotalReportedAmount,
                             0 AS WithNEC "
             Case "IrsFormData1099Int"
                 sqlQuery &= "SELECT f.Id As Id, COUNT(1) AS TotalFormCount, 
