@@ -331,7 +331,7 @@ Partial Public Class QueryBuilder
     Public Shared Function GetW2gDataForAll(ByRef filingMethod As String) As String
         Dim whereClause As String = String.Empty
         Dim selectW2GSelectStatement As String = "SELECT f.Id As Id, COUNT(1) AS totalForms,
-                                            SUM(IfNull(0, 0)) AS FederalIncomeTaxWithheld,
+                                            SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalIncomeTaxWithheld,
                                             SUM(IfNull(frm.AmtReportWinnings, 0)) AS TotalAmount,
                                             0 AS WithNEC
                                             FROM Filer f 

@@ -173,7 +173,7 @@ Partial Public Class QueryBuilder
                             SUM(IfNull(frm.AmtTotalContributions, 0)) AS TotalReportedAmount,
                             0 AS WithNEC "
             Case "IrsFormDataW2G"
-                qry = qry + "SUM(IfNull(0, 0)) AS FederalTaxWithheld,
+                qry = qry + "SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalTaxWithheld,
                             SUM(IfNull(frm.AmtReportWinnings, 0)) AS TotalReportedAmount,
                             0 AS WithNEC "
         End Select

@@ -195,7 +195,7 @@ Partial Public Class QueryBuilder
                             0 AS WithNEC "
             Case "IrsFormDataW2G"
                 sqlQuery &= "SELECT f.Id As Id, COUNT(1) AS TotalFormCount, 
-                            SUM(IfNull(0, 0)) AS FederalTaxWithheld,
+                            SUM(IfNull(frm.AmtFederalTax, 0)) AS FederalTaxWithheld,
                             SUM(IfNull(frm.AmtReportWinnings, 0)) AS TotalReportedAmount,
                             0 AS WithNEC "
         End Select
