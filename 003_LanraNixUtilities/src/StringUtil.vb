@@ -62,7 +62,7 @@ Public Module StringUtil
     ''' </summary>
     Public Function GetRight(ByVal value As String, ByVal length As Integer) As String
         Dim sRight As String = ""
-        If length > 1 Then
+        If length > 0 Then
             sRight = value.Substring(value.Length - length)
         End If
         Return sRight
@@ -172,10 +172,14 @@ Public Module StringUtil
         CorrectFormatSsn = strIn
         If Len(strIn) = 0 Then
         Else
-            If sReplaced = "/" Then
+            If InStr(strIn, "/") > 0 Then
+                sReplaced = "/"
                 strOut = Replace(strIn, sReplaced, sReplace)
-            ElseIf sReplaced = "." Then
+            ElseIf InStr(strIn, ".") > 0 Then
+                sReplaced = "."
                 strOut = Replace(strIn, sReplaced, sReplace)
+            Else
+                strOut = strIn
             End If
             CorrectFormatSsn = strOut
         End If
