@@ -113,7 +113,7 @@ Partial Public Class IrsForm1099miscUC
         ' Check for a string that yields decimal 0 number.
         ' if the Num is 0, "0", "0.00" Or " " then
         ' return True
-        ' Added check for values less than 0 for bug #64
+        ' A value less than 0 also returns True.
         If String.IsNullOrEmpty(Num) Then
             Return False
         ElseIf ValidationList.FormatNumber(Num.Trim().Replace(",", String.Empty), True).ToString = "0" Or ValidationList.FormatNumber(Num.Trim().Replace(",", String.Empty), True).ToString = "0.00" Then

@@ -477,7 +477,6 @@ Partial Class MdiHost
         MdiHostVM.bUpdate = False
         StartUpdating()
         CheckForUpdate()
-        'Bug #72
     End Sub
     ''' <summary>
     ''' Request for Extension
@@ -488,7 +487,6 @@ Partial Class MdiHost
     Private Sub mnuRequest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRequest.Click
         Process.Start(CurrMdiHostVm.ExtensionRequest)
     End Sub
-    'Bug#42404 UI: HelpMenu_Print: Print menu is enabled in the main dialog 
     Private Sub mnuPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrint.Click
     End Sub
     ''' <summary>

@@ -43,7 +43,7 @@ Public Class StateId
     End Sub
     Private Sub StateList()
         GrideList.ReadOnly = True
-        GrideList.DataSource = _VM.GetStateCode() 'MST - 6072 Cl - 1
+        GrideList.DataSource = _VM.GetStateCode()
         ' GetStateCode's column order is relied on: column 0 is the key parsed on delete, and
         ' columns 1 and 2 are read as state code and ID on grid click.
         GrideList.Columns(0).Visible = False
@@ -72,7 +72,6 @@ Public Class StateId
             _VM.StateID = txtStateId.Text.Trim
             _VM.StateCode = cboState.Text.Trim
             _VM.Filerld = Fid
-            'code for MST-6072 - CL - 2
             If BtSave.Text = "Save" Then
                 _VM.SaveStateCode()
                 _VM.UpdateStateIdTaxForms()
@@ -128,7 +127,6 @@ Public Class StateId
 
     Private Sub cboState_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboState.SelectedIndexChanged
 
-        ' Code for MST-6072 - CL - 3
         Dim vStateId As DataTable
         vStateId = _VM.GetStateByStateCode(cboState.Text.Trim, Fid)
         If vStateId.Rows.Count > 0 Then
