@@ -11,7 +11,7 @@ Public Class StateId
 
         InitializeComponent()
         Fid = FilerId
-        _VM.Filerld = FilerId
+        _VM.FilerId = FilerId
 
         ' Binds the grid in the constructor, before Load fills the state list.
         StateList()
@@ -71,7 +71,7 @@ Public Class StateId
 
             _VM.StateID = txtStateId.Text.Trim
             _VM.StateCode = cboState.Text.Trim
-            _VM.Filerld = Fid
+            _VM.FilerId = Fid
             If BtSave.Text = "Save" Then
                 _VM.SaveStateCode()
                 _VM.UpdateStateIdTaxForms()

@@ -18,7 +18,7 @@ Public Class Form1099MiscTests
         _payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
         _ann = TestDatabase.NewRecipient(host, _payer, "Ann", "Lee", "234-56-7890")
         _bob = TestDatabase.NewRecipient(host, _payer, "Bob", "Lee", "234-56-7891")
-        Dim state As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = "TX", .StateID = "TX-0042"}
+        Dim state As New StateCodeVM With {.FilerId = _payer.Id, .StateCode = "TX", .StateID = "TX-0042"}
         state.SaveStateCode()
     End Sub
 

@@ -18,7 +18,7 @@ Public Class FormW2CTests
         _payer = TestDatabase.NewEmployer()
         _employee = TestDatabase.NewEmployee(_payer, "401-23-4561", "Ann")
         TestDatabase.NewEmployee(_payer, "401-23-4562", "Bob")
-        Dim stateVm As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = "TX", .StateID = "TX-111"}
+        Dim stateVm As New StateCodeVM With {.FilerId = _payer.Id, .StateCode = "TX", .StateID = "TX-111"}
         stateVm.SaveStateCode()
     End Sub
 

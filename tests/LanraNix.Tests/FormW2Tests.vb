@@ -20,7 +20,7 @@ Public Class FormW2Tests
         _employee1 = TestDatabase.NewEmployee(_payer, "401-23-4561", "Ann")
         _employee2 = TestDatabase.NewEmployee(_payer, "401-23-4562", "Bob")
         For Each state In {Tuple.Create("TX", "TX-111"), Tuple.Create("CA", "CA-222")}
-            Dim stateVm As New StateCodeVM With {.Filerld = _payer.Id, .StateCode = state.Item1, .StateID = state.Item2}
+            Dim stateVm As New StateCodeVM With {.FilerId = _payer.Id, .StateCode = state.Item1, .StateID = state.Item2}
             stateVm.SaveStateCode()
         Next
     End Sub

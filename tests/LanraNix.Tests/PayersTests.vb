@@ -129,7 +129,7 @@ Public Class PayersTests
         Dim payer = TestDatabase.NewPayer(host, "Acme Corp", "12-3456789")
         Dim w2 = AddW2(TestDatabase.NewRecipient(host, payer, "Ann", "Lee", "234-56-7890").Id, "CA")
 
-        Dim vm As New StateCodeVM With {.Filerld = payer.Id, .StateCode = "CA", .StateID = "111-2222-3"}
+        Dim vm As New StateCodeVM With {.FilerId = payer.Id, .StateCode = "CA", .StateID = "111-2222-3"}
         vm.SaveStateCode()
         vm.UpdateStateIdTaxForms()
         Dim stateIdOfW2 = Function() TestDatabase.Value("SELECT StateId1 FROM IrsFormDataW2 WHERE Id = " & w2).Trim()

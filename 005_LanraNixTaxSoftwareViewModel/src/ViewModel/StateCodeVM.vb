@@ -9,9 +9,9 @@ Namespace ViewModel
     Public Class StateCodeVM
         Inherits _BaseVM
         ''' <summary>
-        ''' The payer's Filer.Id (spelled with a lower-case L, as the callers use it).
+        ''' The payer's Filer.Id.
         ''' </summary>
-        Public Property Filerld As Integer
+        Public Property FilerId As Integer
         Public Property StateCode As String
         Public Property StateID As String
         ''' <summary>
@@ -23,7 +23,7 @@ Namespace ViewModel
         ''' Columns Id, StateCode, StateID, FilerID of the payer's rows.
         ''' </summary>
         Public Function GetStateCode() As DataTable
-            Return GetTable(QueryBuilder.GetStateCodesOfFiler(), {New SQLiteParameter("@FilerId", Filerld)})
+            Return GetTable(QueryBuilder.GetStateCodesOfFiler(), {New SQLiteParameter("@FilerId", FilerId)})
         End Function
 
         ''' <summary>
@@ -50,7 +50,7 @@ Namespace ViewModel
         End Sub
 
         Private Function StateParameters() As SQLiteParameter()
-            Return {New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateID", StateID), New SQLiteParameter("@FilerId", Filerld)}
+            Return {New SQLiteParameter("@StateCode", StateCode), New SQLiteParameter("@StateID", StateID), New SQLiteParameter("@FilerId", FilerId)}
         End Function
     End Class
 End Namespace
