@@ -944,7 +944,7 @@ Partial Friend Class Filer
         If _currMdiHostVm.SoftwareVersion = ApplicationPermissionEnum.AcaConsumer Or (GetFormType = "ACACompany") Or (GetFormType = "ACA") Then
             If _entityType = EntityTypeEnum.Filer Then
                 If GetIfMsgbox = 0 Then
-                    param1(1) = New System.Data.SQLite.SQLiteParameter("@CountryCode", CType(cboCountry.SelectedValue.ToString(), String))
+                    param1(1) = New System.Data.SQLite.SQLiteParameter("@CountryCode", cboCountry.SelectedValue.ToString())
                     Dim connString = ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString()
                     GetCountriesList = DBUtils.ExecuteSQLiteDataset(connString, QueryBuilder.GetACASelfCountryName, param1)
                     If (GetCountriesList.Tables(0) Is Nothing) OrElse (GetCountriesList.Tables(0).Rows.Count <= 0) Then

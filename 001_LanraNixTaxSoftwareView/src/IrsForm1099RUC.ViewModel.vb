@@ -79,7 +79,7 @@ Partial Public Class IrsForm1099RUC
         End If
 
         Dim minDate As DateTime = DateTime.Parse("1900-1-1")
-        Dim maxDate As DateTime = New DateTime(CInt(ViewModel._BaseVM.SoftwareTaxYear), 12, 31)
+        Dim maxDate As DateTime = New DateTime(ViewModel._BaseVM.SoftwareTaxYear, 12, 31)
 
         Dim result As DateTime
 
@@ -96,8 +96,8 @@ Partial Public Class IrsForm1099RUC
         ' Blank text fails TryParse, so an empty payment date skips both range checks.
         If DateTime.TryParse(dtpPaymentDate.Text, result) Then
             ' A date with no time parses as midnight, so 12/31 of SoftwareTaxYear itself passes.
-            If DateTime.Compare(CDate(dtpPaymentDate.Text), Convert.ToDateTime(maxDate)) > 0 Then
-                MsgBox("Date of payment has to be on or before 12/31/" & CStr(ViewModel._BaseVM.SoftwareTaxYear) & ".")
+            If DateTime.Compare(CDate(dtpPaymentDate.Text), maxDate) > 0 Then
+                MsgBox("Date of payment has to be on or before 12/31/" & ViewModel._BaseVM.SoftwareTaxYear & ".")
 
                 Return Nothing
             End If

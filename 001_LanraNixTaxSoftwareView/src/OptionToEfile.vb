@@ -37,7 +37,7 @@ Public Class OptionToEfile
         Next
 
         Dim strConn As String
-        strConn = CType(ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString, String)
+        strConn = ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString
         Dim ds = DBUtils.ExecuteSQLiteDataset(strConn, QueryBuilder.GetPreparer)
         CurrMdiHostVm.CreateExportPayerTable()
         ' Only the first row of the preparer query is read. "True" leads to sign-in and anything
