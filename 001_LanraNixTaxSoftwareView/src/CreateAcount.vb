@@ -312,27 +312,23 @@ Public Class CreateAcount
 
                     ' Errors from the label and local database updates are passed on to the outer
                     ' handler, so the success message is not shown if the local record was not written.
-                    Try
-                        ' Example: 5 free credits and price "$1.50" produce "First 5 filings are
-                        ' free. After the 5th filing you will be charged $1.50 per form...".
-                        CreateAccountStep31.lblEfileCost.Text = String.Format("Note:  First {0} filings are free.  After the {0}th filing you will be charged " & price & " per form for E-file Only.", response.FreeFilingCredits.ToString)
-                        CreateAccountStep31.lblEfileCost.Visible = True
-                        Dim sqliteParameters3 As SQLiteParameter() = New SQLiteParameter(5) {}
-                        sqliteParameters3(0) = New SQLiteParameter("@InstallGuid", InstallGuid)
-                        sqliteParameters3(1) = New SQLiteParameter("@Userid", response.UserId.ToString())
-                        sqliteParameters3(2) = New SQLiteParameter("@ErrorLink", websiteUrl & "/General/ForgotPassword.aspx")
-                        sqliteParameters3(3) = New SQLiteParameter("@UserEmail", CreateAccountStep11.txtEmail.Text)
-                        sqliteParameters3(4) = New SQLiteParameter("@IsAccountCreated", True)
+                    ' Example: 5 free credits and price "$1.50" produce "First 5 filings are
+                    ' free. After the 5th filing you will be charged $1.50 per form...".
+                    CreateAccountStep31.lblEfileCost.Text = String.Format("Note:  First {0} filings are free.  After the {0}th filing you will be charged " & price & " per form for E-file Only.", response.FreeFilingCredits.ToString)
+                    CreateAccountStep31.lblEfileCost.Visible = True
+                    Dim sqliteParameters3 As SQLiteParameter() = New SQLiteParameter(5) {}
+                    sqliteParameters3(0) = New SQLiteParameter("@InstallGuid", InstallGuid)
+                    sqliteParameters3(1) = New SQLiteParameter("@Userid", response.UserId.ToString())
+                    sqliteParameters3(2) = New SQLiteParameter("@ErrorLink", websiteUrl & "/General/ForgotPassword.aspx")
+                    sqliteParameters3(3) = New SQLiteParameter("@UserEmail", CreateAccountStep11.txtEmail.Text)
+                    sqliteParameters3(4) = New SQLiteParameter("@IsAccountCreated", True)
 
-                        DBUtils.ExecuteSQLiteNonQuery(connectionstring1, QueryBuilder.UpdateGUID, sqliteParameters3)
+                    DBUtils.ExecuteSQLiteNonQuery(connectionstring1, QueryBuilder.UpdateGUID, sqliteParameters3)
 
-                        Dim sqliteParameters1 As SQLiteParameter() = New SQLiteParameter(1) {}
+                    Dim sqliteParameters1 As SQLiteParameter() = New SQLiteParameter(1) {}
 
-                        sqliteParameters1(0) = New SQLiteParameter("@IsUsed", True)
-                        DBUtils.ExecuteSQLiteNonQuery(connectionstring1, QueryBuilder.UpdatePreparer, sqliteParameters1)
-                    Catch ex As Exception
-                        Throw
-                    End Try
+                    sqliteParameters1(0) = New SQLiteParameter("@IsUsed", True)
+                    DBUtils.ExecuteSQLiteNonQuery(connectionstring1, QueryBuilder.UpdatePreparer, sqliteParameters1)
 
                     MsgBox("Your account is successfully created.", MsgBoxStyle.Information, "Create E-file Account")
                     CreateAccountStep31.Label6.Text = "Account Successfully Created!"
