@@ -388,9 +388,7 @@ Partial Friend Class MdiHost
                 Else
                     RemoveOwnedForm(currDataList)
                     currDataList.Close()
-                    If MdiChildren.Contains(currDataList) Then
-                        Exit Sub
-                    End If
+                    If MdiChildren.Contains(currDataList) Then Exit Sub
                     currDataList = Nothing
                 End If
             End If
