@@ -17,7 +17,7 @@ Partial Public Class IrsFormW2CUC
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ' The controls InitializeComponent creates (IrsFormW2CUC.1.Designer.vb, then parts 2 to 5).
+    ' The controls InitializeComponent creates (IrsFormW2CUC.InitializeComponentAndPart1.Designer.vb, then parts 2 to 5).
     Friend WithEvents lblInstruction As System.Windows.Forms.Label
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
