@@ -34,7 +34,6 @@ Friend Class RollOverData
         Exit Sub
 
 L0:
-        Dim lngError As Integer = Err.Number
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Import Prior Year Data")
         lblMessage.Text = ""
         lblMessage.Refresh()
