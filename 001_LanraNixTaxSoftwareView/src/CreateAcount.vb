@@ -395,17 +395,7 @@ Public Class CreateAcount
             sw = Nothing
             MsgBox(errormsg, MsgBoxStyle.OkOnly, "Efiling Error")
         Finally
-            If client IsNot Nothing Then
-                If client.State = CommunicationState.Faulted Then
-                    client.Abort()
-                Else
-                    Try
-                        client.Close()
-                    Catch
-                        client.Abort()
-                    End Try
-                End If
-            End If
+            CloseOrAbort(client)
         End Try
 
     End Sub

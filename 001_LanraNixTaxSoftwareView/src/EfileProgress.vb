@@ -35,8 +35,9 @@ Public Class EfileProgress
 
         Dim response As UploadFormsResponse = Nothing
         _vm.efileStatus = "False"
+        Dim client As EfileServiceClient = Nothing
         Try
-            Dim client As New EfileServiceClient(partnerSite & hostVm.webservice)
+            client = New EfileServiceClient(partnerSite & hostVm.webservice)
             response = client.UploadForms(preparer("ProductKey").ToString, _vm.CdSoftware, preparer("InstallGuid").ToString, preparer("UserId").ToString, _vm.SelectedItem, _vm.GetFormsToSend())
             If response.Successful Then
                 _vm.MarkSent()
@@ -61,6 +62,8 @@ Public Class EfileProgress
                 End While
             End Using
             MsgBox("Unknown Efiling Error.", MsgBoxStyle.OkOnly, "Efiling Error")
+        Finally
+            CloseOrAbort(client)
         End Try
 
         Close()

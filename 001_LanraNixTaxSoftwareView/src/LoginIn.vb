@@ -398,17 +398,7 @@ Public Class LoginIn
             sw = Nothing
             MsgBox(errorMessage, MsgBoxStyle.OkOnly, "Efiling Error")
         Finally
-            If LoginInChannelFactoryEfileClient IsNot Nothing Then
-                If LoginInChannelFactoryEfileClient.State = Servicemodel.CommunicationState.Faulted Then
-                    LoginInChannelFactoryEfileClient.Abort()
-                Else
-                    Try
-                        LoginInChannelFactoryEfileClient.Close()
-                    Catch
-                        LoginInChannelFactoryEfileClient.Abort()
-                    End Try
-                End If
-            End If
+            CloseOrAbort(LoginInChannelFactoryEfileClient)
         End Try
 
     End Sub
