@@ -104,15 +104,8 @@ Public Class StateId
             ' Deletes the grid's current row, not the state shown in the combo box.
             _VM.SId = Int32.Parse(GrideList.CurrentRow.Cells(0).Value.ToString)
             _VM.Delete()
-            Dim vStored As DataTable
-            vStored = _VM.GetStateByStateCode(cboState.Text.Trim, Fid)
-            If vStored.Rows.Count > 0 Then
-                BtSave.Text = "Update"
-                txtStateId.Text = vStored.Rows(0)("StateID").ToString.Trim
-            Else
-                txtStateId.Clear()
-                BtSave.Text = "Save"
-            End If
+            ' The caption and ID follow the state still chosen in the combo box, as on choosing it.
+            cboState_SelectedIndexChanged(cboState, EventArgs.Empty)
         End If
         StateList()
     End Sub
