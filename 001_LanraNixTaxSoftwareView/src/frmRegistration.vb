@@ -86,17 +86,24 @@ Friend Class frmRegistration
         If (picRegister_0.Visible = True) And (cmdNext.Enabled = False) Then
             End
         ElseIf (picRegister_1.Visible = True) And (cmdNext.Enabled = True) Then
-            Dim returnText As String
-            Dim rollOverDataVm = New RolloverDataVM
-            returnText = rollOverDataVm.CheckLastYearDataImport()
-            If returnText <> "NoAction" Then
-                Dim rollOverData As New RollOverData
-                rollOverData.txtPath.Text = returnText
-                Call rollOverData.ShowDialog()
-            End If
+            Call OfferLastYearImport()
             Call Dispose()
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Opens the prior-year import on last year's database when CheckLastYearDataImport finds one.
+    ''' </summary>
+    Private Sub OfferLastYearImport()
+        Dim returnText As String
+        Dim rollOverDataVm = New RolloverDataVM
+        returnText = rollOverDataVm.CheckLastYearDataImport()
+        If returnText <> "NoAction" Then
+            Dim rollOverData As New RollOverData
+            rollOverData.txtPath.Text = returnText
+            Call rollOverData.ShowDialog()
+        End If
     End Sub
 
     Private Sub cmdNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
@@ -125,13 +132,7 @@ Friend Class frmRegistration
             _vm.HasRegistered()
             Process.Start(_currMdiHostVm.RegisterSite)
             System.Threading.Thread.Sleep(500)
-            Dim rollOverDataVm = New RolloverDataVM
-            Dim returnText As String = rollOverDataVm.CheckLastYearDataImport()
-            If returnText <> "NoAction" Then
-                Dim rollOverData As New RollOverData
-                rollOverData.txtPath.Text = returnText
-                Call rollOverData.ShowDialog()
-            End If
+            Call OfferLastYearImport()
             Call Me.Dispose()
         Catch ex As Exception
             MsgBox("Cannot open default browser. Please visit following link to finish the registration." & vbNewLine + _currMdiHostVm.RegisterSite)
