@@ -206,7 +206,7 @@ Partial Public Class QueryBuilder
         ElseIf formType = "W-2" Then
             ' W-2 rows are filtered on AmtWages instead of IsCorrected, so corrected W-2 forms
             ' still count toward a payer.
-            Stmt += " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
+            Stmt += " and (frm.AmtWages NOT NULL AND frm.AmtWages <> '') "
         End If
         ' isEfile 0 or 1 filters on IsEfile, and any other value leaves e-filed and non-e-filed
         ' forms together.
@@ -341,7 +341,7 @@ Partial Public Class QueryBuilder
         If formType <> "W-2" AndAlso formType <> "W-2C" Then
             Stmt += " and frm.IsCorrected = 0 "
         ElseIf formType = "W-2" Then
-            Stmt += " and (frm.AmtWages NOT NULL OR frm.AmtWages <> '') "
+            Stmt += " and (frm.AmtWages NOT NULL AND frm.AmtWages <> '') "
         End If
         If isEfile = 0 Then
             Stmt += " And IsEfile = 0 "

@@ -116,6 +116,11 @@ Public Class EfileTests
                  UPDATE TemplateRelation SET FormBoxName = 'Box1' WHERE FormDBName = 'AmtMortgageInterest' AND FormType = '1098';")
         Dim vm As New EfileFormsVM With {.TableList = New List(Of DataTable), .TableListFor94C = New List(Of DataTable), .SelectedItem = "1098", .SelectedValue = CStr(_payer)}
         vm.UpdateTemplateRelation("1098")
+        ' A W-2 whose wages are blank lists neither its payer nor its recipient to e-file.
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {{"RecipientId", _bob}, {"TaxYear", 2018}, {"ClientId", "A"}, {"IsFinished", 1}})
+        TestDatabase.Execute("UPDATE IrsFormDataW2 SET AmtWages = '';")
+        Assert.Equal(0, vm.GetFilerByFormType("W-2", 0).Rows.Count)
+        Assert.Equal(0, vm.GetEmployeeByFormType("W-2", 0, CStr(_payer), "TIN").Rows.Count)
         Assert.Equal(_payer, CInt(vm.GetFilerByFormType("1098", 0).Rows(0)("Id")))
         Dim toEfile = vm.GetEmployeeByFormType("1098", 0, CStr(_payer), "Last Name")
         Assert.Equal({"401-23-4562-Ann  Young", "401-23-4561-Bob  Zane"}, Labels(toEfile))
