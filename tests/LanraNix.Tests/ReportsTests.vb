@@ -167,6 +167,15 @@ Public Class ReportsTests
         Using viewer = ShowViewer("Totals Report", "W-2")
             Assert.Equal({"12-3456789"}, Shown(viewer, "TaxId"))
         End Using
+
+        ' The report data set's 1099-PATR totals count the payer's forms, whatever its phone holds.
+        TestDatabase.Execute("UPDATE BusinessEntity SET Phone = NULL;")
+        AddForm("IrsFormData1099Patr", _ann, ("AmtPatronage", 10D))
+        AddForm("IrsFormData1099Patr", _bob, ("AmtPatronage", 20D))
+        Using connection As New SQLiteConnection(TestDatabase.ConnectionString)
+            Dim patronage As New DataSetReportsTableAdapters.IrsForm1099PatrTotalsTableAdapter With {.Connection = connection}
+            Assert.Equal(2L, CLng(patronage.GetData().Rows.Cast(Of DataRow)().Single()("CountOfCOMPFEDID")))
+        End Using
     End Sub
 
     ''' <summary>

@@ -408,7 +408,7 @@ Namespace DataSetReportsTableAdapters
                 "x) AS FederalTax, SUM(Patr.AmtRedemption) AS Redemption, SUM(Patr.AmtDomestic) A"& _ 
                 "S Domestic, SUM(Patr.AmtInvestment) AS Investment, SUM(Patr.AmtWorkCredit) AS Wo"& _ 
                 "rkCredit, SUM(Patr.AmtAdjustment) AS Adjustment, SUM(Patr.AmtOtherCredits) AS Ot"& _ 
-                "herCredits, COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer IN"& _ 
+                "herCredits, COUNT(Patr.Id) AS CountOfCOMPFEDID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Filer IN"& _ 
                 "NER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Recipient ON Filer.Id = Recipient.FilerId INNER "& _ 
                 "JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         BusinessEntity AS FilerEntity ON Filer.FilerEntit"& _ 
                 "yId = FilerEntity.Id LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         IrsFormData1099Patr AS Patr"& _ 
