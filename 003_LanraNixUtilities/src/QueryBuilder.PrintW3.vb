@@ -23,13 +23,16 @@ Partial Public Class QueryBuilder
         sql = "select sw2.*, w3.*, sw2codes.SumCodeAmt, sw2codes.W2Num AS W2number, sw2codes.HasCode 
             from (select f.Id, f.TaxId, f.name1, f.name2, f.address1, f.address2, 
             f.city, f.state, f.CountryCode, f.zip, f.Type, f.Kind, f.Phone, f.contactname, f.CompContactEmail, f.EmployerFaxNum, "
+        Dim inSlot1 As String = "1", inSlot2 As String = "1"
         ' StateCode and StateId exist as constant columns only when filtering, so callers reading
         ' them must expect them to be absent otherwise.
         If statecode.Length = 2 Then
             sql += "'" & EscapeSqlText(statecode) & "' as StateCode, '" & EscapeSqlText(stateid) & "' as StateId, "
+            inSlot1 = "w2.StateCode1 = '" & EscapeSqlText(statecode) & "'"
+            inSlot2 = "w2.StateCode2 = '" & EscapeSqlText(statecode) & "'"
         End If
         ' Each state or local total adds the slot 1 and slot 2 sums; an all-empty slot counts as
-        ' 0. Under a state filter, a W-2 matched on one slot still adds the other slot's amounts.
+        ' 0. Under a state filter, the state totals add only the slots of that state.
         sql += "SUM(w2.Wages) as SumWages, 
                 SUM(w2.FEDTX_WH) as SumFedIncomeTWH, 
                 SUM(w2.SS_WAGES) as SumSSWages, 
@@ -40,8 +43,8 @@ Partial Public Class QueryBuilder
                 SUM(w2.ALLOC_TIPS) as SumAllocatedTips, 
                 SUM(w2.DEP_BENF) as SumDependentCareBenefits, 
                 SUM(w2.NON_PLAN) as SumNonqualifiedPlans, 
-                IFNULL(SUM(w2.AmtStateIncome1),0) + IFNULL(SUM(w2.AmtStateIncome2),0) as SumStateIncome, 
-                IFNULL(SUM(w2.AmtStateWages1),0) + IFNULL(SUM(w2.AmtStateWages2),0) as SumStateWages, 
+                IFNULL(SUM(case when " & inSlot1 & " then w2.AmtStateIncome1 end),0) + IFNULL(SUM(case when " & inSlot2 & " then w2.AmtStateIncome2 end),0) as SumStateIncome, 
+                IFNULL(SUM(case when " & inSlot1 & " then w2.AmtStateWages1 end),0) + IFNULL(SUM(case when " & inSlot2 & " then w2.AmtStateWages2 end),0) as SumStateWages, 
                 IFNULL(SUM(w2.AmtLocalWages1),0) + IFNULL(SUM(w2.AmtLocalWages2),0) as SumLocalWages, 
                 IFNULL(SUM(w2.AmtLocalIncome1),0) + IFNULL(SUM(w2.AmtLocalIncome2),0) as SumLocalincome     
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 

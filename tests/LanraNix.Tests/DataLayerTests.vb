@@ -80,6 +80,13 @@ Public Class DataLayerTests
             Assert.Equal(800D, CDec(row("SumLocalWages")))
             Assert.Equal(8D, CDec(row("SumLocalincome")))
         Next
+        ' A W-2 of NY in slot 1 and CA in slot 2 adds only its CA slot to the CA totals.
+        TestDatabase.InsertRow("IrsFormDataW2", New Dictionary(Of String, Object) From {
+            {"RecipientId", NewRecipient(filerId)}, {"IsFinished", 1}, {"AmtWages", 500}, {"StateCode1", "NY"}, {"AmtStateWages1", 300},
+            {"AmtStateIncome1", 30}, {"StateCode2", "CA"}, {"AmtStateWages2", 200}, {"AmtStateIncome2", 20}})
+        Dim california = DBUtils.ExecuteSQLiteDataset(cs, QueryBuilder.GetW3DataForPrint(filerId, "CA", "123")).Tables(0).Rows(0)
+        Assert.Equal(1100D, CDec(california("SumStateWages")))
+        Assert.Equal(60D, CDec(california("SumStateIncome")))
     End Sub
 
     <Fact>
