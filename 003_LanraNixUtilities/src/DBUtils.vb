@@ -379,9 +379,10 @@ Public Class DBUtils
                    Return val
                Catch ex As Exception
                    Try
-                       ' Same rule as the SQLite version: a failed rollback ends the loop with
-                       ' the rollback's exception.
-                       transaction.Rollback()
+                       ' A transaction the server has already rolled back, as it does for a
+                       ' deadlock victim, has no connection and is not rolled back again. Any
+                       ' other failed rollback ends the loop with the rollback's exception.
+                       If transaction.Connection IsNot Nothing Then transaction.Rollback()
                    Catch ex2 As Exception
                        ' This catch block will handle any errors that may have occurred
                        ' on the server that would cause the rollback to fail, such as
