@@ -737,10 +737,9 @@ Partial Friend Class Filer
                 Return
             End If
         End If
-        ' Unlike optTax_CheckedChanged, this does not check for "New" in the title. Leaving the
-        ' tax ID field while editing also refills the name and address fields from the first
-        ' matching stored row.
-        If txtTaxId.Text <> "000-00-0000" AndAlso _entityType = EntityTypeEnum.Recipient Then
+        ' As in optTax_CheckedChanged, only a new recipient is pre-filled from the first matching
+        ' stored row; an edited one keeps its own fields and account number.
+        If txtTaxId.Text <> "000-00-0000" AndAlso _entityType = EntityTypeEnum.Recipient AndAlso Me.Text.Contains("New") Then
             _CurrentRecipientVM = New RecipientVM()
             Dim recipdt As DataTable = _CurrentRecipientVM.GetRecipientByTaxId(DataEncryption.Encrypt(txtTaxId.Text))
             If recipdt.Rows.Count > 0 Then

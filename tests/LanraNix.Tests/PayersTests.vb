@@ -71,6 +71,13 @@ Public Class PayersTests
         Assert.Equal("Ann Lee-Smith", byId.AllName)
         Assert.Equal(payer.Id, byId.ParentFilerVm.Id)
         Assert.Equal("Lee Consulting", byId.EntityName2)
+        ' Editing her in the dialog, leaving the tax ID field keeps her account number.
+        byId.ControlId = "ACC-7"
+        Using dialog As New Filer(host, payer, byId, Filer.EntityTypeEnum.Recipient)
+            dialog.Show()
+            TestWindows.Raise(dialog.txtTaxId, "OnLeave", EventArgs.Empty)
+            Assert.Equal("ACC-7", dialog.txtAccount.Text)
+        End Using
 
         Dim nameless As New RecipientVM(host, payer, 0)
         Assert.Equal({"Please enter the recipient's name."}, nameless.Update().Values)
