@@ -52,7 +52,7 @@ Partial Public Class QueryBuilder
         ' This filter must match the one in the code subquery, so W2Num and the code totals cover
         ' the same W-2s as the wage totals.
         If statecode.Length = 2 Then
-            sql += " And (w2.StateCode1 = '" & EscapeSqlText(statecode) & "' or w2.StateCode2 = '" & EscapeSqlText(statecode) & "') "
+            sql += " And (" & inSlot1 & " or " & inSlot2 & ") "
         End If
         ' Grouping with no matching W-2s yields no row, and the inner join then drops the filer
         ' entirely, giving an empty result rather than zeros. Each W-2 has four code slots, A to
@@ -148,7 +148,7 @@ Partial Public Class QueryBuilder
                 from vwFilers f inner join Recipient r on f.Id = r.FilerId 
                 inner join viewFormW2PerRecipientPerFiler w2 on r.Id = w2.PERSID where f.Id = " & filerId
         If statecode.Length = 2 Then
-            sql += " And (w2.StateCode1 = '" & EscapeSqlText(statecode) & "' or w2.StateCode2 = '" & EscapeSqlText(statecode) & "') "
+            sql += " And (" & inSlot1 & " or " & inSlot2 & ") "
         End If
         ' The inner grouping yields one row per W-2 (PERSID, ID_CLIENT), so Count(*) in the outer
         ' query counts W-2s, not code slots.
